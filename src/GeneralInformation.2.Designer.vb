@@ -1,0 +1,60 @@
+Partial Class GeneralInformation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents optPayPalbasket As System.Windows.Forms.RadioButton
+    Friend WithEvents optScSbasket As System.Windows.Forms.RadioButton
+    Friend WithEvents PayPalCurrencyTextBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EnablePayPalCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents EnablePayOptionsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents txtAddOption As System.Windows.Forms.TextBox
+    Friend WithEvents txtPayment As System.Windows.Forms.TextBox
+    Friend WithEvents PayPalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LocationsButton0 As System.Windows.Forms.Button
+    Friend WithEvents LabelTaxInfo1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents TaxName1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TaxName2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tax3ShippingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Tax2ShippingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TaxName3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tax1ShippingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxShipping As System.Windows.Forms.ComboBox
+    Friend WithEvents TypeShippingTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxRange As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton4 As System.Windows.Forms.Button
+    Friend WithEvents HandlingFeeTextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents ShRange2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ShRange1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Sh5TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh4TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh0TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh3TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh1TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh2TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ShTableStart6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ShTableStart1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ShTableStart5 As System.Windows.Forms.TextBox
+    Friend WithEvents ShTableStart4 As System.Windows.Forms.TextBox
+    Friend WithEvents ShTableStart2 As System.Windows.Forms.TextBox
+    Friend WithEvents Sh6TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh7TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShTableStart0 As System.Windows.Forms.TextBox
+    Friend WithEvents Sh8TableBoxTextBox As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class GeneralInformation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Sh9TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sh10TableBoxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxPound As System.Windows.Forms.GroupBox
+    Friend WithEvents Enable1MethodCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandlingFeeTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton5 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Min1MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Max1MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Free1MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandlingFeeTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton6 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Min2MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Free2MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Max2MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandlingFeeTextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton7 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Min3MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Max3MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Free3MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandlingFeeTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton8 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Min4MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Free4MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Max4MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandlingFeeTextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocationsButton9 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Min5MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Free5MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Max5MethodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Method1NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Method5NameTextBox As System.Windows.Forms.TextBox
+End Class

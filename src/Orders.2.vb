@@ -1,0 +1,169 @@
+Partial Public Class Orders
+    Inherits System.Windows.Forms.Form
+
+    Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.OrdersBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
+
+    End Sub
+
+    Private Sub Orders_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If ExportOrder.Visible = True Then
+            ExportOrder.Close()
+        End If
+    End Sub
+
+    Private Sub Orders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
+        Me.OrdersBindingSource.Sort = "ID DESC"
+        Me.TotalNumberToolStrip.Text = " Display Total: " & Me.OrdersBindingSource.Count
+        Me.TabControl2.Visible = False
+        Me.PrintOrderLiDetailsToolStripMenuItem.Visible = True
+        Me.PrintOToolStripMenuItem.Visible = True
+    End Sub
+
+    Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
+        AddNew()
+    End Sub
+
+    Public Sub AddNew()
+        If Me.TabControl2.Visible = True Then Exit Sub
+
+        Me.OrdersBindingSource.Sort = "ID DESC"
+        If Me.OrdersBindingSource.Count > 0 Then
+            Me.OrdersBindingSource.MoveFirst()
+            vLasID = Me.OrdersBindingSource.Current("ID")
+        End If
+
+        Me.TabControl1.Visible = False
+        Me.TabControl2.Visible = True
+
+        Me.PrintOrderLiDetailsToolStripMenuItem.Visible = False
+        Me.PrintOToolStripMenuItem.Visible = False
+
+        Me.OrdersBindingSource.AddNew()
+        Me.NewTextBox.Text = ""
+        Me.NewTextBox.Focus()
+    End Sub
+
+    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
+        If Me.TabControl2.Visible = True Then
+            Me.OrdersBindingSource.MoveLast()
+            Me.BindingNavigatorDeleteItem.PerformClick()
+            Me.OrdersBindingSource.MoveLast()
+        Else
+            Me.OrdersBindingSource.MoveLast()
+        End If
+
+        Me.TabControl1.Visible = True
+        Me.TabControl2.Visible = False
+
+        Me.PrintOrderLiDetailsToolStripMenuItem.Visible = True
+        Me.PrintOToolStripMenuItem.Visible = True
+
+        Me.TabControl1.SelectTab(0)
+        Me.NewTextBox.Text = ""
+
+    End Sub
+
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+        If Trim(Me.NewTextBox.Text) = "" Then
+            Exit Sub
+        End If
+
+        DecryptButton_Click(sender, e)
+
+
+        If InStr(1, LCase(Me.NewTextBox.Text), LCase("Billing Address")) > 1 _
+            And InStr(1, LCase(Me.NewTextBox.Text), LCase("Shipping Address")) > 1 Then
+            ImportData()
+            Me.TabControl1.Visible = True
+            Me.TabControl2.Visible = False
+            Me.PrintOrderLiDetailsToolStripMenuItem.Visible = True
+            Me.PrintOToolStripMenuItem.Visible = True
+            GoSave()
+            Me.TotalNumberToolStrip.Text = " Display Total: " & Me.OrdersBindingSource.Count
+            Application.DoEvents()
+            Me.TabControl1.SelectTab(0)
+            SetFieldVisible()
+            Me.OrdersBindingSource.MoveFirst()
+            Sound.PlayWaveFile(vAppPath & "\Sounds\Save.wav")
+            Exit Sub
+        End If
+
+    End Sub
+
+    Sub DecryptNumber()
+        Dim vTextstr As String
+        vTextstr = Me.NewTextBox.Text
+
+        Dim vD5Str As String
+        Dim vD5Str0 As String
+        Dim vD5Str1 As String
+        Dim vD6Str0 As String
+        Dim vD6Str1 As String
+        Dim vINputStr As String
+        Dim vEndInteger As Integer
+        Dim vLen0 As Integer
+
+        Dim VD5Integer As Integer
+        Dim VD6Integer As Integer
+        Dim vEmpty As Boolean = False
+        If Trim(vTextstr) <> "" Then
+            vINputStr = Trim(vTextstr)
+            VD5Integer = InStr(1, vINputStr, "KJKIL") + 5
+            VD6Integer = InStr(1, vINputStr, "UJLK") + 4
+            vEndInteger = InStr(1, vINputStr, "IUOIU")
+            If VD5Integer + 5 >= vEndInteger Then
+                vEmpty = True
+            Else
+                vD5Str0 = Mid(vINputStr, VD5Integer, VD6Integer - VD5Integer - 4)
+                vD5Str = Str(Val(vD5Str0) * 8)
+
+                vD6Str0 = Mid(vINputStr, VD6Integer, vEndInteger - VD6Integer)
+                vD6Str1 = Trim(Str(Val(vD6Str0) * 4))
+
+                vLen0 = Len(vD6Str1)
+                Dim vLen1 As Integer
+                vLen1 = Mid(vINputStr, vEndInteger + 5, 1)
+
+                Select Case vLen1 - vLen0
+                    Case 0
+                        vD6Str1 = "" & vD6Str1 & ""
+                    Case 1
+                        vD6Str1 = "0" & vD6Str1 & ""
+                    Case 2
+                        vD6Str1 = "00" & vD6Str1 & ""
+                    Case 3
+                        vD6Str1 = "000" & vD6Str1 & ""
+                    Case 4
+                        vD6Str1 = "0000" & vD6Str1 & ""
+                    Case 5
+                        vD6Str1 = "00000" & vD6Str1 & ""
+                    Case 6
+                        vD6Str1 = "000000" & vD6Str1 & ""
+                    Case 7
+                        vD6Str1 = "0000000" & vD6Str1 & ""
+                    Case 8
+                        vD6Str1 = "00000000" & vD6Str1 & ""
+                    Case 9
+                        vD6Str1 = "000000000" & vD6Str1 & ""
+                End Select
+
+                Dim vDecryptStr As String
+                vDecryptStr = vINputStr
+                vDecryptStr = Replace(vDecryptStr, Trim(vD5Str0), Trim(vD5Str))
+                vDecryptStr = Replace(vDecryptStr, Trim(vD6Str0), Trim(vD6Str1))
+                vDecryptStr = Replace(vDecryptStr, "KJKIL", "")
+                vDecryptStr = Replace(vDecryptStr, "UJLK", "")
+                vDecryptStr = Replace(vDecryptStr, "IUOIU" & Trim(Str(vLen1)), "")
+                vDecryptStr = Replace(vDecryptStr, "Issuing Bank:", vbCrLf & "Issuing Bank:")
+                Me.NewTextBox.Text = vDecryptStr
+                vEmpty = True
+            End If
+
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class PageEditor
+    Inherits System.Windows.Forms.Form
+
+End Class
