@@ -4,6 +4,9 @@ Option Explicit On
 Partial Public Class DemoStore6DataSet
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class OrdersDataTable
         Inherits Global.System.Data.TypedTableBase(Of OrdersRow)
         
@@ -106,6 +109,403 @@ Partial Public Class DemoStore6DataSet
         Private columnExtra7FieldName As Global.System.Data.DataColumn
         
         Private columnExtra8FieldName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Orders"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Email_OrderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail_Order
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Order_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrder_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Name_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnName_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Company_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Address_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property City_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property State_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Zip_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZip_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Country_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Phone_BillingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhone_Billing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Name_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnName_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Company_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Address_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property City_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property State_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Zip_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZip_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Country_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Phone_ShippingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhone_Shipping
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Type_of_PaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType_of_Payment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Name_on_CardColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnName_on_Card
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Card_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCard_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Issuing_BankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIssuing_Bank
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CVV2_Card_CodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCVV2_Card_Code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Expiration_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpiration_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SubTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FreightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFreight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra1FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra1Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra2FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra2Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra3FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra3Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra4FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra4Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra5FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra5Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra6FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra6Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra7FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra7Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra8FieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra8Field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra1FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra1FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra2FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra2FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra3FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra3FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra4FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra4FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra5FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra5FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra6FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra6FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra7FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra7FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Extra8FieldNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtra8FieldName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As OrdersRow
+            Get
+                Return CType(Me.Rows(index),OrdersRow)
+            End Get
+        End Property
         
         Public Event OrdersRowChanging As OrdersRowChangeEventHandler
         

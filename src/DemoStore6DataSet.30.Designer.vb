@@ -4,10 +4,433 @@ Option Explicit On
 Partial Public Class DemoStore6DataSet
     Inherits Global.System.Data.DataSet
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class ProductsRow
         Inherits Global.System.Data.DataRow
         
         Private tableProducts As ProductsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableProducts = CType(Me.Table,ProductsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableProducts.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableProducts.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ItemN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.ItemNColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemN' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.ItemNColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CatCtrl() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.CatCtrlColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CatCtrl' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.CatCtrlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Category() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.CategoryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Category' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.CategoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Name' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Description() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.DescriptionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.DescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property L_Htm() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.L_HtmColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'L_Htm' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.L_HtmColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property D_Htm() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.D_HtmColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D_Htm' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.D_HtmColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Special_Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Special_PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Special Price' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Special_PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sales_Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Sales_PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sales Price' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Sales_PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cost_Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Cost_PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cost Price' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Cost_PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Weigth() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.WeigthColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Weigth' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.WeigthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Image() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.ImageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Image' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.ImageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property StretchImage() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.StretchImageColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StretchImage' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.StretchImageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ImageW() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.ImageWColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImageW' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.ImageWColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ImageH() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.ImageHColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImageH' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.ImageHColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Customize() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.CustomizeColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Customize' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.CustomizeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Options1() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Options1Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Options1' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Options1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Options2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Options2Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Options2' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Options2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Options3() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.Options3Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Options3' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.Options3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OptDesc1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.OptDesc1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OptDesc1' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.OptDesc1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OptDesc2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.OptDesc2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OptDesc2' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.OptDesc2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OptDesc3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.OptDesc3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OptDesc3' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.OptDesc3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ShowFirstPage() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.ShowFirstPageColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShowFirstPage' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.ShowFirstPageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CatKEY() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.CatKEYColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CatKEY' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.CatKEYColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MinQty() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.MinQtyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MinQty' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.MinQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MaxQty() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.MaxQtyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MaxQty' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.MaxQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SteQty() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.SteQtyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SteQty' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.SteQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OnSaleFirst() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.OnSaleFirstColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OnSaleFirst' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.OnSaleFirstColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property chkSaleCat() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableProducts.chkSaleCatColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chkSaleCat' in table 'Products' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProducts.chkSaleCatColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Enable() As Boolean

@@ -13,11 +13,6 @@ Partial Public Class FTPForm
 
 #Region " Private Methods "
 
-    ''' <summary>
-    ''' Always ends with "\" so a name can be appended directly, and the ".." step depends on that
-    ''' trailing separator.
-    ''' </summary>
-    Private Property CurrentLocalDirectory() As String
 
     Private Sub loadLocalDirectory(ByVal dirName As String)
         If dirName = ".." Then

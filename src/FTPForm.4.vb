@@ -5,7 +5,6 @@ Imports System.Net
 Partial Public Class FTPForm
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents CurrentLocalDirectory As String
 
 
     ''' <summary>

@@ -56,6 +56,7 @@ Partial Public Class FTPForm
     ''' unless it is replaced through the indexer.
     ''' </summary>
     Private timeZones As SortedList(Of String, Integer)
+    Private _CurrentLocalDirectory As String
 
 
     ''' <summary>

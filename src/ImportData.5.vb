@@ -375,4 +375,111 @@ Partial Public Class ImportData
 
     End Sub
 
+    Public Sub ImportCategory(ByVal From_DataBasePath As String)
+        ImportTable(From_DataBasePath, "Category", CategoryBindingSource, Nothing)
+    End Sub
+
+    Public Sub ImportProduct(ByVal From_DataBasePath As String)
+        ImportTable(From_DataBasePath, "Products", ProductsBindingSource, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The image control list; older databases that have none leave it as it is.
+    ''' </summary>
+    Public Sub ImportImage(ByVal From_DataBasePath As String)
+        If ValidateDataBase(From_DataBasePath, "Images") = True Then
+            ImportTable(From_DataBasePath, "Images", ImagesBindingSource, Nothing)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Links whose two products are both in the shop.
+    ''' </summary>
+    Public Sub ImportRelated(ByVal From_DataBasePath As String)
+        ImportTable(From_DataBasePath, "Related", RelatedBindingSource, _
+            Function(Q_Row As DataRow) ProductsBindingSource.Find("ID", Q_Row("RelKey")) > -1 And ProductsBindingSource.Find("ID", Q_Row("ProKey")) > -1)
+    End Sub
+
+    Public Sub ImportExPages(ByVal From_DataBasePath As String)
+        ImportTable(From_DataBasePath, "ExPages", ExPagesBindingSource, Nothing)
+    End Sub
+
+    Public Sub ImportOrder(ByVal From_DataBasePath As String)
+        ImportTable(From_DataBasePath, "Orders", OrdersBindingSource, Nothing)
+    End Sub
+
+    Private Sub ClearExPagesTable()
+        Try
+            Me.ExPagesBindingSource.MoveFirst()
+            For Q_Col As Integer = 0 To Me.ExPagesBindingSource.Count - 1
+                Me.ExPagesBindingNavigator.DeleteItem.PerformClick()
+                Me.ExPagesBindingSource.MoveNext()
+                Application.DoEvents()
+            Next
+
+            Me.Validate()
+            Me.ExPagesBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
+
+            Application.DoEvents()
+        Catch ex As Exception
+            vCancel = True
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Copies the rows of the older database's table into the table behind Target, as ImportOption
+    ''' does: each column the two tables share by name is copied, with ' turned into ´ in short
+    ''' texts (names end up in filter expressions; long texts such as page HTML are kept as they
+    ''' are). Keep, when given, drops the rows it returns False for. The table is then saved; on
+    ''' error the import stops.
+    ''' </summary>
+    Private Sub ImportTable(ByVal From_DataBasePath As String, ByVal Q_TableName As String, ByVal Target As BindingSource, ByVal Keep As Func(Of DataRow, Boolean))
+        Dim Q_CN As OleDb.OleDbConnection = GetConnection(From_DataBasePath)
+
+        Try
+            Dim Q_DataSet As New DataSet
+            Dim Q_DataAdapter As New OleDb.OleDbDataAdapter("Select * From " & Q_TableName, Q_CN)
+            Q_DataAdapter.Fill(Q_DataSet, Q_TableName)
+            Dim Q_Table As DataTable = Q_DataSet.Tables(Q_TableName)
+            Dim T_Table As DataTable = CType(Target.List, DataView).Table
+
+            ImportProgressBar.Maximum = Q_Table.Rows.Count
+            ImportProgressBar.Value = 0
+
+            For Each Q_Row As DataRow In Q_Table.Rows
+                If Keep Is Nothing OrElse Keep(Q_Row) Then
+                    Dim T_Row As DataRow = T_Table.NewRow()
+                    For Each T_Col As DataColumn In T_Table.Columns
+                        If Q_Table.Columns.Contains(T_Col.ColumnName) AndAlso Not IsDBNull(Q_Row(T_Col.ColumnName)) Then
+                            Dim Q_Value As Object = Q_Row(T_Col.ColumnName)
+                            If TypeOf Q_Value Is String And T_Col.MaxLength > 0 And T_Col.MaxLength <= 255 Then Q_Value = Replace(Q_Value, "'", "´")
+                            ' A value the new column cannot hold is left empty rather than stopping the import.
+                            Try
+                                T_Row(T_Col.ColumnName) = Q_Value
+                            Catch ex As Exception
+                            End Try
+                        End If
+                    Next
+                    T_Table.Rows.Add(T_Row)
+                End If
+
+                Application.DoEvents()
+                ImportProgressBar.Value += 1
+            Next
+
+            Me.Validate()
+            Target.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
+
+            Q_CN.Close()
+            Q_CN.Dispose()
+
+        Catch ex As Exception
+            vCancel = True
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
 End Class

@@ -362,4 +362,132 @@ Partial Public Class MDIMain
         Cursor = Cursors.Default
     End Sub
 
+    Private Sub AboutUsPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutUsPageToolStripMenuItem.Click
+        OpenStandardPage("ABOUT", sender, e)
+    End Sub
+
+    Private Sub ConditionsPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConditionsPageToolStripMenuItem.Click
+        OpenStandardPage("CONDITIONS", sender, e)
+    End Sub
+
+    Private Sub OrderStatusPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderStatusPageToolStripMenuItem.Click
+        OpenStandardPage("STATUS", sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Opens a standard page in PageEditor as the first page and checkout items do, creating the
+    ''' page when it is missing. SitePages' rules apply: the about page keeps the Extra button with
+    ''' only its middle add-on tab; the conditions and status pages have no add-ons.
+    ''' </summary>
+    Private Sub OpenStandardPage(ByVal vType As String, ByVal sender As Object, ByVal e As System.EventArgs)
+        If PageEditor.Visible = True Then
+            PageEditor.Close()
+        End If
+        SitePages.MdiParent = Me
+        SitePages.Show()
+        SitePages.BringToFront()
+        If SitePages.ExPagesBindingSource.Find("Type", vType) = -1 Then
+            CreateMissingPage(vType)
+        End If
+        SitePages.ExPagesBindingSource.Position = SitePages.ExPagesBindingSource.Find("Type", vType)
+        Application.DoEvents()
+        PageEditor.MdiParent = Me
+        PageEditor.Show()
+        PageEditor.BringToFront()
+        SitePages.TextBoxNew.Text = "False"
+        PageEditor.TextBoxNew.Text = SitePages.TextBoxNew.Text
+        PageEditor.NameTextBox.Text = Trim(SitePages.NameTextBox.Text)
+        PageEditor.IDTextBox.Text = Trim(SitePages.IDTextBox.Text)
+        PageEditor.AxHTMLed1.DocumentHTML = Trim(SitePages.PageTextTextBox.Text)
+        PageEditor.DisableLinkCheckBox.Checked = SitePages.DisableLinkCheckBox.Checked
+        PageEditor.URLTextBox.Text = Trim(SitePages.URLTextBox.Text)
+        PageEditor.EmailTextBox.Text = Trim(SitePages.EmailTextBox.Text)
+        PageEditor.SubjectTextBox.Text = Trim(SitePages.SubjectTextBox.Text)
+        PageEditor.ConfirmationTextBox.Text = Trim(SitePages.ConfURLTextBox.Text)
+        PageEditor.AddOnTab.Visible = False
+        PageEditor.Products1GroupBox.Visible = False
+        PageEditor.Products2GroupBox.Visible = False
+        If vType = "ABOUT" Then
+            PageEditor.PagePanel.Height = PageEditor.Height - 116
+            PageEditor.ExtraButton.Visible = True
+            PageEditor.AddOnTab.TabPages.RemoveAt(2)
+            PageEditor.AddOnTab.TabPages.RemoveAt(0)
+            PageEditor.GoExtraButton(sender, e)
+        Else
+            PageEditor.PagePanel.Height = PageEditor.Height - 101
+            PageEditor.ExtraButton.Visible = False
+        End If
+        ' LinkType 1 to 4 picks the layout, as in SitePages; any other value keeps three columns.
+        Dim vLayouts() As String = {"3 columns", "1 column", "2 columns left menu", "2 columns right menu", "3 columns"}
+        If vLanguage = "Portuguese" Then vLayouts = New String() {"3 colunas", "1 coluna", "2 colunas menu à esquerda", "2 colunas menu à direita", "3 colunas"}
+        Dim vLinkType As Integer = Val(SitePages.LinkTypeTextBox.Text)
+        If vLinkType < 1 Or vLinkType > 4 Then vLinkType = 0
+        PageEditor.Layout.Text = vLayouts(vLinkType)
+    End Sub
+
+    Private Sub TemplatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemplatesToolStripMenuItem.Click
+        Templates.MdiParent = Me
+        Templates.Show()
+        Templates.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' The first Edit item (it keeps its template name) and the Orders toolbar button open the
+    ''' orders window.
+    ''' </summary>
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+        Orders.MdiParent = Me
+        Orders.Show()
+        Orders.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Undo and Redo act on the active child window. The forms that keep an undo list define GoUndo
+    ''' and GoRedo and enable these entries; for any other window, or none, nothing happens.
+    ''' </summary>
+    Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click, ToolStripButton1.Click
+        Try
+            CObj(Me.ActiveMdiChild).GoUndo()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click, ToolStripButton2.Click
+        Try
+            CObj(Me.ActiveMdiChild).GoRedo()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub GoToSCSWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToSCSWebToolStripMenuItem.Click
+        Browser.MdiParent = Me
+        Browser.Show()
+        Browser.BringToFront()
+        Browser.ComboBoxAddress.Text = "http://www.vendor.example/"
+        Browser.Go()
+    End Sub
+
+    ''' <summary>
+    ''' Button23 stands right after Create in the site-building group: it previews the site just
+    ''' built, as Tools > Web Site Preview > Local Drive does.
+    ''' </summary>
+    Private Sub _Toolbar1_Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button23.Click
+        LocalDriveToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Button22 shares the last group but one with Orders, the entries that deal with the site on
+    ''' the Internet: it publishes the site, as Tools > Upload FTP Transfer does.
+    ''' </summary>
+    Private Sub _Toolbar1_Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button22.Click
+        UploadFTPTransferToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Button24 stands alone at the end of the toolbar, where help goes: it opens the help contents.
+    ''' </summary>
+    Private Sub _Toolbar1_Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button24.Click
+        ContentsToolStripMenuItem_Click(sender, e)
+    End Sub
+
 End Class

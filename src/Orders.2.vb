@@ -166,4 +166,56 @@ Partial Public Class Orders
         End If
     End Sub
 
+    ''' <summary>
+    ''' Reads the decrypted order e-mail in NewTextBox into the new order row. Lines read
+    ''' "Label: value"; the label names the order's column (Order Number, Date, Email, Type of Payment,
+    ''' Card Number, SubTotal, Freight, Method, Tax, Amount, Comment, ...). After a "Billing Address"
+    ''' or "Shipping Address" line, Name, Company, Address, City, State, Zip, Country and Phone belong
+    ''' to that address. "Items" (or "Description") starts the item list: the lines after it without a
+    ''' label are added to the description. Any other label is one of the checkout's extra fields and
+    ''' takes the next free Extra field. The whole e-mail is kept in Email Order.
+    ''' </summary>
+    Private Sub ImportData()
+        Dim vTable As DataTable = Me.DemoStore6DataSet.Orders
+        Dim vBlock As String = ""
+        Dim vColumn As String = ""
+        Dim vExtra As Integer = 0
+        Me.OrdersBindingSource.Current("ID") = vLasID + 1
+        Me.OrdersBindingSource.Current("Email Order") = Me.NewTextBox.Text
+        For Each vLine As String In Split(Replace(Me.NewTextBox.Text, vbCr, ""), vbLf)
+            vLine = Trim(vLine)
+            Dim vColon As Integer = InStr(vLine, ":")
+            If LCase(vLine).StartsWith("billing address") Or LCase(vLine).StartsWith("shipping address") Then
+                vBlock = " " & StrConv(Split(vLine, " ")(0), VbStrConv.ProperCase)
+                vColumn = ""
+            ElseIf vColon = 0 Then
+                If vColumn = "Description" And vLine <> "" Then
+                    Me.OrdersBindingSource.Current("Description") = Trim(Me.OrdersBindingSource.Current("Description") & vbCrLf & vLine)
+                End If
+            Else
+                Dim vLabel As String = Trim(Left(vLine, vColon - 1))
+                Dim vValue As String = Trim(Mid(vLine, vColon + 1))
+                vColumn = vLabel
+                If vBlock <> "" And InStr("|name|company|address|city|state|zip|country|phone|", "|" & LCase(vLabel) & "|") > 0 Then
+                    vColumn = vLabel & vBlock
+                Else
+                    vBlock = ""
+                End If
+                If LCase(vLabel) = "items" Then vColumn = "Description"
+                If LCase(vLabel) = "total" Then vColumn = "Amount"
+                If LCase(vLabel) = "e-mail" Then vColumn = "Email"
+                If vTable.Columns.Contains(vColumn) And Not vColumn.StartsWith("Extra") And vColumn <> "ID" Then
+                    Try
+                        Me.OrdersBindingSource.Current(vColumn) = vValue
+                    Catch ex As Exception
+                    End Try
+                ElseIf vExtra < 8 And vValue <> "" Then
+                    vExtra += 1
+                    Me.OrdersBindingSource.Current("Extra" & vExtra & "FieldName") = vLabel
+                    Me.OrdersBindingSource.Current("Extra" & vExtra & "Field") = vValue
+                End If
+            End If
+        Next
+    End Sub
+
 End Class

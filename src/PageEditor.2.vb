@@ -94,5 +94,93 @@ Partial Public Class PageEditor
 
     End Sub
 
+    ''' <summary>
+    ''' Shows or hides the add-on tabs under the page. The callers hide the tabs first, so the page
+    ''' opens with them shown; the button's picture points the way the next click goes.
+    ''' </summary>
+    Private Sub ExtraButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExtraButton.Click
+        If AddOnTab.Visible = True Then
+            AddOnTab.Visible = False
+            PagePanel.Height = Me.Height - 116
+            ExtraButton.ImageIndex = 1
+        Else
+            AddOnTab.Visible = True
+            PagePanel.Height = AddOnTab.Top - PagePanel.Top
+            ExtraButton.ImageIndex = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A messenger's ID and chat styles can be set only while that messenger is enabled.
+    ''' </summary>
+    Private Sub MsnEnableCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MsnEnableCheckBox.CheckedChanged
+        MsnIDTextBox.Enabled = MsnEnableCheckBox.Checked
+        MSNPanel.Enabled = MsnEnableCheckBox.Checked
+    End Sub
+
+    Private Sub AolEnableCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AolEnableCheckBox.CheckedChanged
+        AolIDTextBox.Enabled = AolEnableCheckBox.Checked
+        AOLPanel.Enabled = AolEnableCheckBox.Checked
+    End Sub
+
+    Private Sub GooEnableCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GooEnableCheckBox.CheckedChanged
+        GooIDTextBox.Enabled = GooEnableCheckBox.Checked
+        GOOPanel.Enabled = GooEnableCheckBox.Checked
+    End Sub
+
+    Private Sub SkyEnableCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SkyEnableCheckBox.CheckedChanged
+        SkyIDTextBox.Enabled = SkyEnableCheckBox.Checked
+        SKYPanel.Enabled = SkyEnableCheckBox.Checked
+    End Sub
+
+    Private Sub YahEnableCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YahEnableCheckBox.CheckedChanged
+        YahIDTextBox.Enabled = YahEnableCheckBox.Checked
+        YAHPanel.Enabled = YahEnableCheckBox.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Each messenger's picture opens that messenger's site, where its ID is made.
+    ''' </summary>
+    Private Sub MessengerPictureBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MSNPictureBox.Click, AOLPictureBox.Click, GOOPictureBox.Click, SKYPictureBox.Click, YAHPictureBox.Click
+        Dim vURL As String = "http://messenger.live.com/"
+        If sender Is AOLPictureBox Then vURL = "http://www.aim.com/"
+        If sender Is GOOPictureBox Then vURL = "http://www.google.com/talk/"
+        If sender Is SKYPictureBox Then vURL = "http://www.skype.com/"
+        If sender Is YAHPictureBox Then vURL = "http://messenger.yahoo.com/"
+        Browser.MdiParent = MDIMain
+        Browser.Show()
+        Browser.BringToFront()
+        Browser.ComboBoxAddress.Text = vURL
+        Browser.Go()
+    End Sub
+
+    Private Sub MessengerPictureBox_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles MSNPictureBox.MouseHover, AOLPictureBox.MouseHover, GOOPictureBox.MouseHover, SKYPictureBox.MouseHover, YAHPictureBox.MouseHover
+        Me.Cursor = Cursors.Hand
+    End Sub
+
+    Private Sub MessengerPictureBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MSNPictureBox.MouseLeave, AOLPictureBox.MouseLeave, GOOPictureBox.MouseLeave, SKYPictureBox.MouseLeave, YAHPictureBox.MouseLeave
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub ButtonGetColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetColors.Click
+        Try
+            With Me.ColorDialog1
+                If .ShowDialog() = DialogResult.OK Then
+                    FlashBgColorTextBox.Text = RGB2HTMLColor(.Color.R, .Color.G, .Color.B)
+                End If
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The flash sizes are pixel counts: only digits and Backspace are taken.
+    ''' </summary>
+    Private Sub FlashSizeTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FlashWidthTextBox.KeyPress, FlashHeightTextBox.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) Then
+            e.Handled = True
+        End If
+    End Sub
 
 End Class

@@ -314,4 +314,52 @@ Partial Public Class PageEditor
 
 #End Region
 
+#Region "UNDO STATE, SETTINGS AND IMAGES"
+    Private Sub frmUndoRedoManager_CanUndoChanged(ByVal Sender As Object, ByVal CanUndo As Boolean) Handles frmUndoRedoManager.CanUndoChanged
+        MDIMain.UndoToolStripMenuItem.Enabled = CanUndo
+        MDIMain.ToolStripButton1.Enabled = CanUndo
+    End Sub
+
+    Private Sub frmUndoRedoManager_UndoRedoStacksChanged(ByVal Sender As Object) Handles frmUndoRedoManager.UndoRedoStacksChanged
+        txtRedo.Text = vbCrLf & frmUndoRedoManager.GetRedoStack()
+        txtUndo.Text = vbCrLf & frmUndoRedoManager.GetUndoStack()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the price list's columns under the keys Create.LoadingSettings reads, so the next
+    ''' build of the products page uses them.
+    ''' </summary>
+    Sub SavingSettings()
+        SaveSetting(My.Application.Info.Title, "Settings", "chkItem", chkItem.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkName", chkName.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkMsrp", chkMsrp.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkSales", chkSales.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkGeneralTotal", chkGeneralTotal.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkTotal", chkTotal.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkCategory", chkCategory.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "chkSmallFont", chkSmallFont.Checked)
+    End Sub
+
+    ''' <summary>
+    ''' Adds each local image the page shows (src of a .gif, .jpg or .png that is not on the web) to
+    ''' the Images list, when it is not there yet, so that Create copies it into the site. The rows
+    ''' are saved by Apply's UpdateAll.
+    ''' </summary>
+    Sub GetImagesListToSave(ByVal strDocumentHTML As String)
+        Dim vNextID As Integer = 1
+        For Each vRow As DataRow In DemoStore6DataSet.Images.Rows
+            If vRow.RowState <> DataRowState.Deleted AndAlso vRow("ID") >= vNextID Then vNextID = vRow("ID") + 1
+        Next
+        For Each vMatch As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(strDocumentHTML, "src\s*=\s*[""']?([^""'\s>]+\.(gif|jpg|png))", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim vName As String = vMatch.Groups(1).Value
+            If InStr(LCase(vName), "://") > 0 And InStr(LCase(vName), "file://") = 0 Then Continue For
+            vName = Mid(vName, InStrRev(Replace(vName, "\", "/"), "/") + 1)
+            If ImagesBindingSource.Find("Name", vName) = -1 Then
+                DemoStore6DataSet.Images.AddImagesRow(vNextID, vName, "EXTRA")
+                vNextID += 1
+            End If
+        Next
+    End Sub
+#End Region
+
 End Class

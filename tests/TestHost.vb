@@ -1,0 +1,166 @@
+''' <summary>
+''' What every test needs: one UI thread with a message loop, a fresh program folder with its own database,
+''' and message boxes answered automatically (their texts kept in Messages).
+''' </summary>
+Public Module TestHost
+
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of MsgBoxResult)
+    ''' <summary>Called for any other modal form that opens while a test runs; returns True once it has handled it.</summary>
+    Public DialogHandler As Func(Of Form, Boolean)
+
+    Private vUi As Control
+    Private vUiThread As Thread
+    Private ReadOnly vHandled As New HashSet(Of Form)
+
+    Private Sub StartUi()
+        ' Application.Exit (an expired trial) ends the loop: a new one is started then.
+        If vUiThread IsNot Nothing AndAlso vUiThread.IsAlive Then Exit Sub
+        Dim vReady As New ManualResetEvent(False)
+        vUiThread = New Thread(
+            Sub()
+                vUi = New Control()
+                vUi.CreateControl()
+                Dim vTimer As New Windows.Forms.Timer With {.Interval = 50}
+                AddHandler vTimer.Tick, AddressOf AnswerDialogs
+                vTimer.Start()
+                vReady.Set()
+                Application.Run()
+            End Sub)
+        vUiThread.IsBackground = True
+        vUiThread.SetApartmentState(ApartmentState.STA)
+        vUiThread.Start()
+        vReady.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the code on the UI thread and waits for it, rethrowing its exception.</summary>
+    Public Sub OnUi(ByVal vAction As Action)
+        StartUi()
+        Dim vError As Exception = Nothing
+        vUi.Invoke(New MethodInvoker(
+            Sub()
+                Try
+                    vAction()
+                Catch ex As Exception
+                    vError = ex
+                End Try
+            End Sub))
+        If vError IsNot Nothing Then Throw New Exception(vError.Message, vError)
+    End Sub
+
+    ''' <summary>Lets the message loop run for a while (timers, posted events, modal answers).</summary>
+    Public Sub Pump(ByVal vMilliseconds As Integer)
+        OnUi(Sub()
+                 Dim vEnd As Date = Now.AddMilliseconds(vMilliseconds)
+                 Do While Now < vEnd
+                     Application.DoEvents()
+                     Thread.Sleep(10)
+                 Loop
+             End Sub)
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not vForm.Visible OrElse Not vForm.Modal OrElse vHandled.Contains(vForm) Then Continue For
+            If vForm.GetType().Name = "MessageBoxForm" Then
+                vHandled.Add(vForm)
+                Messages.Add(MessageText(vForm))
+                Dim vButtons = vForm.Controls.OfType(Of Button)().ToList()
+                Dim vWanted As DialogResult = If(Answers.Count > 0, CType(Answers.Dequeue(), DialogResult), DialogResult.None)
+                Dim vButton As Button = vButtons.FirstOrDefault(Function(b) b.DialogResult = vWanted)
+                If vButton Is Nothing Then vButton = vButtons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes Or b.DialogResult = DialogResult.OK)
+                If vButton Is Nothing Then vButton = vButtons.First()
+                vButton.PerformClick()
+            ElseIf DialogHandler IsNot Nothing AndAlso DialogHandler(vForm) Then
+                vHandled.Add(vForm)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Answers the next open or save file dialog with this file.</summary>
+    Public Sub AnswerFileDialog(ByVal vFile As String)
+        DialogHandler = Function(f)
+                            Dim vOwner = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                            If vOwner Is Nothing OrElse Not TypeOf vOwner.GetValue(f) Is FileDialog Then Return False
+                            CType(vOwner.GetValue(f), FileDialog).FileName = vFile
+                            f.DialogResult = DialogResult.OK
+                            Return True
+                        End Function
+    End Sub
+
+    Private Function MessageText(ByVal vForm As Form) As String
+        For Each vField In vForm.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If vField.FieldType Is GetType(String) AndAlso vField.Name.Contains("text") Then Return CStr(vField.GetValue(vForm))
+        Next
+        Return vForm.Text
+    End Function
+
+    ''' <summary>The folder the program runs from in tests (beside the test assembly).</summary>
+    Public ReadOnly Property ProgramFolder As String
+        Get
+            Return Path.GetDirectoryName(GetType(ModuleSCS).Assembly.Location)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' A fresh program folder with the run-time files and a new database made from DataNew.bak; the program's
+    ''' globals and its connection string point at it. Forms left open by an earlier test are closed first.
+    ''' </summary>
+    Public Function NewAppFolder() As String
+        OnUi(Sub()
+                 For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                     vForm.Dispose()
+                 Next
+                 Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+             End Sub)
+        ModuleSCS.vLanguage = "English"
+        Messages.Clear()
+        Answers.Clear()
+        DialogHandler = Nothing
+        Dim vFolder As String = Path.Combine(Path.GetTempPath(), "valvofen-tests", Guid.NewGuid().ToString("N"))
+        CopyFolder(ProgramFolder, vFolder)
+        Directory.CreateDirectory(Path.Combine(vFolder, "Data"))
+        Dim vData As String = Path.Combine(vFolder, "Data", "DemoStore6.mdb")
+        File.Copy(Path.Combine(vFolder, "DataNew.bak"), vData, True)
+        ModuleSCS.vAppPath = vFolder
+        ModuleSCS.vDataPath = vData
+        SetConnection(vData)
+        Return vFolder
+    End Function
+
+    ''' <summary>Points the program's connection string at a database, as File > Open does in the program's configuration.</summary>
+    Public Sub SetConnection(ByVal vData As String)
+        Dim vValue As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & vData
+        VALVOFEN.My.MySettings.Default("DemoStore6ConnectionString") = vValue
+        Dim vConfig = Configuration.ConfigurationManager.OpenExeConfiguration(Application.ExecutablePath)
+        Dim vName As String = "VALVOFEN.My.MySettings.DemoStore6ConnectionString"
+        vConfig.ConnectionStrings.ConnectionStrings.Remove(vName)
+        vConfig.ConnectionStrings.ConnectionStrings.Add(New Configuration.ConnectionStringSettings(vName, vValue, "System.Data.OleDb"))
+        vConfig.Save()
+        Configuration.ConfigurationManager.RefreshSection("connectionStrings")
+    End Sub
+
+    Private Sub CopyFolder(ByVal vFrom As String, ByVal vTo As String)
+        Directory.CreateDirectory(vTo)
+        For Each vFile As String In Directory.GetFiles(vFrom)
+            Dim vExt As String = Path.GetExtension(vFile).ToLower()
+            If vExt <> ".dll" And vExt <> ".pdb" And vExt <> ".xml" And vExt <> ".mdb" Then File.Copy(vFile, Path.Combine(vTo, Path.GetFileName(vFile)))
+        Next
+        For Each vDir As String In Directory.GetDirectories(vFrom)
+            Dim vName As String = Path.GetFileName(vDir)
+            If vName <> "Data" AndAlso vName.Length > 0 AndAlso Not vName.Contains("-") Then CopyFolder(vDir, Path.Combine(vTo, vName))
+        Next
+    End Sub
+
+    ''' <summary>One query's rows from a database file, read directly with SQLite (not through the program).</summary>
+    Public Function Query(ByVal vSql As String, Optional ByVal vData As String = Nothing) As DataTable
+        Dim vTable As New DataTable
+        Using vConnection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & If(vData, ModuleSCS.vDataPath))
+            Using vAdapter As New Mono.Data.Sqlite.SqliteDataAdapter(vSql, vConnection)
+                vAdapter.Fill(vTable)
+            End Using
+        End Using
+        Return vTable
+    End Function
+
+End Module
