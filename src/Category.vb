@@ -20,6 +20,8 @@ Public Class Category
     End Sub
 
     Private Sub Category_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        Product.FollowNewRows(CategoryBindingSource)
         ' After the fill, the next free Position and CatCtrl are each taken as the last value in
         ' that sort plus one. With an empty table both remain 1.
         Me.CategoryTableAdapter.Fill(Me.DemoStore6DataSet.Category)
@@ -101,9 +103,9 @@ Public Class Category
                     vMyImage = .FileName
                     vCutPosition = Len(vMyImage)
                     vMyChar = Mid(vMyImage, vCutPosition, 1)
-                    ' This scans back from the end to the last backslash, so that only the file
-                    ' name is kept.
-                    Do While Not vMyChar = "\" And 0 < vCutPosition
+                    ' This scans back from the end to the last backslash (or slash, as Mono's
+                    ' dialog gives), so that only the file name is kept.
+                    Do While Not vMyChar = "\" And Not vMyChar = "/" And 0 < vCutPosition
                         vCutPosition = vCutPosition - 1
                         vMyChar = Mid(vMyImage, vCutPosition, 1)
                     Loop
@@ -185,7 +187,7 @@ Public Class Category
                     vMyImage = .FileName
                     vCutPosition = Len(vMyImage)
                     vMyChar = Mid(vMyImage, vCutPosition, 1)
-                    Do While Not vMyChar = "\" And 0 < vCutPosition
+                    Do While Not vMyChar = "\" And Not vMyChar = "/" And 0 < vCutPosition
                         vCutPosition = vCutPosition - 1
                         vMyChar = Mid(vMyImage, vCutPosition, 1)
                     Loop
@@ -268,11 +270,11 @@ Public Class Category
             'Save the new image to file.
             'Just to end, dispose all objects in memory.
             If Extension = ".jpg" Then
-                demobmNewSize.Save(DestinationPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                demobmNewSize.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Jpeg)
             ElseIf Extension = ".gif" Then
-                demobmNewSize.Save(DestinationPath, System.Drawing.Imaging.ImageFormat.Gif)
+                demobmNewSize.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Gif)
             ElseIf Extension = ".png" Then
-                demobmNewSize.Save(DestinationPath, System.Drawing.Imaging.ImageFormat.Png)
+                demobmNewSize.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Png)
             End If
 
             bmNewSize.Dispose()
@@ -423,7 +425,7 @@ Public Class Category
             ImagePreview.Show()
             ImagePreview.BringToFront()
             ' A missing or unreadable image file is silently ignored.
-            ImagePreview.PictureBox1.Image = Image.FromFile(vAppPath & "\Images\" & Me.ImageTextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & Me.ImageTextBox.Text)
         Catch
         End Try
     End Sub
@@ -433,7 +435,7 @@ Public Class Category
             ImagePreview.MdiParent = MDIMain
             ImagePreview.Show()
             ImagePreview.BringToFront()
-            ImagePreview.PictureBox1.Image = Image.FromFile(vAppPath & "\Images\" & Me.LImageTextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & Me.LImageTextBox.Text)
         Catch
         End Try
     End Sub
@@ -734,5 +736,14 @@ Public Class Category
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
 
 End Class

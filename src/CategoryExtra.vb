@@ -10,6 +10,8 @@ Public Class CategoryExtra
     End Sub
 
     Private Sub CategoryExtra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        Product.FollowNewRows(CatExtBindingSource)
         Me.CategoryTableAdapter.Fill(Me.DemoStore6DataSet.Category)
         Me.CatExtTableAdapter.Fill(Me.DemoStore6DataSet.CatExt)
         ' Sorting by ID makes MoveLast land on the highest ID. For IDs 3, 7 and 12 the next new
@@ -281,6 +283,15 @@ Public Class CategoryExtra
         ' Restores the per-product view, so the grid never shows other products' links after a
         ' check.
         CatExtBindingSource.Filter = "ProductID=" & Product.IDTextBox.Text
+    End Function
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
     End Function
 
 End Class

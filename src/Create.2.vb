@@ -40,6 +40,10 @@ Partial Public Class Create
         ' FormClosing and the cancel button leave vCancel True, so it is cleared before each run
         ' or the first check would exit at once.
         vCancel = False 'Reset Cancel variable before run
+        ' The sitemap and the stock list are rebuilt on every run, so a second run writes the same files.
+        If vSiteMapHead = "" Then vSiteMapHead = vSiteMap
+        vSiteMap = vSiteMapHead
+        vInvData = ""
         ' The fixed 48 plus the row counts. Categories are counted twice and products three times,
         ' once for each pass that walks them. For example, 3 categories, 10 products, 4
         ' non-hyperlink pages, 2 first-page products and 1 first-page sale item give
@@ -182,7 +186,7 @@ Partial Public Class Create
         CreateSitePages() 'recreate site
         If vCancel = True Then Exit Sub 'Exit process if user click in the cancel button
 
-        CreateBasketPage() 'Create Basket.asp file
+        CreateBasketPage() 'Create basket.html
         OPBarAdd(5)
         If vCancel = True Then Exit Sub 'Exit process if user click in the cancel button
 
@@ -274,10 +278,10 @@ Partial Public Class Create
 
     Private Sub Create_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         vCancel = True
-        ' blank.gif must exist under vAppPath, or FromFile throws FileNotFoundException and the
+        ' blank.gif must exist under vAppPath, or ImageFromFile throws FileNotFoundException and the
         ' close handler fails.
-        PictureBox2.Image = System.Drawing.Image.FromFile(vAppPath & "\blank.gif")
-        PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\blank.gif")
+        PictureBox2.Image = ImageFromFile(vAppPath & "\blank.gif")
+        PictureBox1.Image = ImageFromFile(vAppPath & "\blank.gif")
     End Sub
 
     Private Sub Create_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -334,6 +338,9 @@ Partial Public Class Create
 
         ' This keeps page script errors in the preview from opening dialogs.
         WebBrowser1.ScriptErrorsSuppressed = True
+        ' AuxRichText is the buffer the generated files are saved from; wrapped, Mono would save each
+        ' wrapped piece of a long line as a line of its own.
+        AuxRichText.WordWrap = False
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
 
@@ -371,8 +378,8 @@ Partial Public Class Create
         ' With no Model.html, Source is treated as incomplete. It is emptied first and then
         ' refilled from the default theme archive, so no mixed theme files remain.
         If File.Exists(vAppPath & "\Source\Model.html") = False Then
-            PictureBox2.Image = System.Drawing.Image.FromFile(vAppPath & "\blank.gif")
-            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\blank.gif")
+            PictureBox2.Image = ImageFromFile(vAppPath & "\blank.gif")
+            PictureBox1.Image = ImageFromFile(vAppPath & "\blank.gif")
             Dim ZipHelper1 As ZipHelper = New ZipHelper
             DeleteAllFiles(vAppPath & "\Source\*")
             Application.DoEvents()

@@ -252,7 +252,7 @@ Partial Public Class Create
                 vHTable = 0
                 Try
 
-                    PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Images\" & vImage)
+                    PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & vImage)
                     Application.DoEvents()
                     ' From here on vWImage holds the image height and vHTable holds the width,
                     ' and the later img tags use them that way.
@@ -335,7 +335,7 @@ Partial Public Class Create
 
                         'RESIZE IMAGE 350 PX
                         Try
-                            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Images\" & vLImage)
+                            PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & vLImage)
                             Application.DoEvents()
                             vTempEx1 = PictureBox1.Image.Height
                             vTempEx2 = PictureBox1.Image.Width
@@ -573,7 +573,8 @@ Partial Public Class Create
                     Application.DoEvents()
                     If vCancel Then Exit Function
                 Next
-                vTemPrice = vTemPrice & "</div>" & vbCrLf
+                ' Only the first extra image opens the div.
+                If ExImagesBindingSource.Count > 0 Then vTemPrice = vTemPrice & "</div>" & vbCrLf
                 If System.IO.File.Exists(vAppPath & "\Source\blank.html") Then System.IO.File.Copy(vAppPath & "\Source\blank.html", vAppPath & "\Out\blank.html", True)
             End If
 

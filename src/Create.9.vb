@@ -357,7 +357,7 @@ Partial Public Class Create
         If StyleMenuComboBox.Text = "Pulldown Menu" Then
             StyleMenuJavascrip = StyleMenuJavascrip & vbCrLf & _
             vbTab & "<link rel=""stylesheet"" type=""text/css"" href=""s5menu.css"" />" & vbCrLf & _
-            vbTab & "<script type=""text/javascript"" src=""s5menu.js"">" & vbCrLf
+            vbTab & "<script type=""text/javascript"" src=""s5menu.js""></script>" & vbCrLf
 
             vText = "ul#menu {" & vbCrLf & _
             "  width: " & vMyLength & "px;" & vbCrLf & _
@@ -508,7 +508,10 @@ Partial Public Class Create
         SaveSetting(My.Application.Info.Title, "Settings", "StandardFontSize", StandardFontSize.Text)
 
         SaveSetting(My.Application.Info.Title, "Settings", "languageComboBox", languageComboBox.Text)
+        SaveSetting(My.Application.Info.Title, "Settings", "UploadNewRadioButton", UploadNewRadioButton.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "UploadAllRadioButton", UploadAllRadioButton.Checked)
         SaveSetting(My.Application.Info.Title, "Settings", "PrviewRadioButton", PrviewRadioButton.Checked)
+        SaveSetting(My.Application.Info.Title, "Settings", "CloseProgramRadioButton", CloseProgramRadioButton.Checked)
         SaveSetting(My.Application.Info.Title, "Settings", "DoNothigRadioButton", DoNothigRadioButton.Checked)
     End Sub
 

@@ -37,6 +37,8 @@ Public Class ExtraImages
     End Sub
 
     Private Sub ExtraImages_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        Product.FollowNewRows(ExImagesBindingSource)
 
         Me.ExImagesTableAdapter.Fill(Me.DemoStore6DataSet.ExImages)
 
@@ -197,7 +199,7 @@ Public Class ExtraImages
                 ImagePreview.Show()
                 ImagePreview.BringToFront()
                 ' A missing or unreadable file is ignored by the empty Catch.
-                ImagePreview.PictureBox1.Image = Image.FromFile(vAppPath & "\Images\" & vFileName)
+                ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & vFileName)
 
             End If
 
@@ -225,5 +227,13 @@ Public Class ExtraImages
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
 
 End Class

@@ -101,10 +101,10 @@ Public Class ExtraImagesEditor
                     FFile = .FileName
                     K = Len(FFile)
                     strX = Mid(FFile, K, 1)
-                    ' Scans back from the end to the last backslash so only the bare file name is
-                    ' kept; for "C:\Pics\cat.png" K stops at 8 and FFile becomes "cat.png", cut to
-                    ' at most 100 characters.
-                    Do While strX <> "\" And 0 < K
+                    ' Scans back from the end to the last backslash (or slash, as Mono's dialog
+                    ' gives) so only the bare file name is kept; for "C:\Pics\cat.png" K stops at 8
+                    ' and FFile becomes "cat.png", cut to at most 100 characters.
+                    Do While strX <> "\" And strX <> "/" And 0 < K
 
                         K = K - 1
                         strX = Mid(FFile, K, 1)
@@ -154,7 +154,7 @@ Public Class ExtraImagesEditor
 
             ImagePreview.Show()
             ImagePreview.BringToFront()
-            ImagePreview.PictureBox1.Image = Image.FromFile(vAppPath & "\Images\" & FileNameTextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & FileNameTextBox.Text)
         Catch
 
         End Try

@@ -348,7 +348,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Keeps the Redo menu item and ToolStripButton2 in step with the manager.
     ''' </summary>
-    Private Sub frmUndoRedoManager_CanRedoChanged(ByVal Sender As Object, ByVal CanRedo As Boolean)
+    Private Sub frmUndoRedoManager_CanRedoChanged(ByVal Sender As Object, ByVal CanRedo As Boolean) Handles frmUndoRedoManager.CanRedoChanged
         MDIMain.RedoToolStripMenuItem.Enabled = CanRedo
         MDIMain.ToolStripButton2.Enabled = CanRedo
 
@@ -357,7 +357,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Keeps the Undo menu item and ToolStripButton1 in step with the manager.
     ''' </summary>
-    Private Sub frmUndoRedoManager_CanUndoChanged(ByVal Sender As Object, ByVal CanUndo As Boolean)
+    Private Sub frmUndoRedoManager_CanUndoChanged(ByVal Sender As Object, ByVal CanUndo As Boolean) Handles frmUndoRedoManager.CanUndoChanged
         MDIMain.UndoToolStripMenuItem.Enabled = CanUndo
         MDIMain.ToolStripButton1.Enabled = CanUndo
     End Sub
@@ -365,7 +365,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Shows the current stacks, each starting on a new line.
     ''' </summary>
-    Private Sub frmUndoRedoManager_UndoRedoStacksChanged(ByVal Sender As Object)
+    Private Sub frmUndoRedoManager_UndoRedoStacksChanged(ByVal Sender As Object) Handles frmUndoRedoManager.UndoRedoStacksChanged
 
         txtRedo.Text = vbCrLf & frmUndoRedoManager.GetRedoStack
         txtUndo.Text = vbCrLf & frmUndoRedoManager.GetUndoStack
@@ -376,7 +376,7 @@ Partial Public Class GeneralInformation
     ''' The name and size boxes of each extra order field are enabled and disabled together with
     ''' their checkbox. The same holds for fields 2 to 8 below.
     ''' </summary>
-    Private Sub FieldEnable1CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable1CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable1CheckBox.CheckedChanged
         If FieldEnable1CheckBox.Checked Then
             FieldName1TextBox.Enabled = True
             FieldSize1TextBox.Enabled = True
@@ -385,7 +385,7 @@ Partial Public Class GeneralInformation
             FieldSize1TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable2CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable2CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable2CheckBox.CheckedChanged
         If FieldEnable2CheckBox.Checked Then
             FieldName2TextBox.Enabled = True
             FieldSize2TextBox.Enabled = True
@@ -394,7 +394,7 @@ Partial Public Class GeneralInformation
             FieldSize2TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable3CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable3CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable3CheckBox.CheckedChanged
         If FieldEnable3CheckBox.Checked Then
             FieldName3TextBox.Enabled = True
             FieldSize3TextBox.Enabled = True
@@ -403,7 +403,7 @@ Partial Public Class GeneralInformation
             FieldSize3TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable4CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable4CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable4CheckBox.CheckedChanged
         If FieldEnable4CheckBox.Checked Then
             FieldName4TextBox.Enabled = True
             FieldSize4TextBox.Enabled = True
@@ -412,7 +412,7 @@ Partial Public Class GeneralInformation
             FieldSize4TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable5CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable5CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable5CheckBox.CheckedChanged
         If FieldEnable5CheckBox.Checked Then
             FieldName5TextBox.Enabled = True
             FieldSize5TextBox.Enabled = True
@@ -421,7 +421,7 @@ Partial Public Class GeneralInformation
             FieldSize5TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable6CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable6CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable6CheckBox.CheckedChanged
         If FieldEnable6CheckBox.Checked Then
             FieldName6TextBox.Enabled = True
             FieldSize6TextBox.Enabled = True
@@ -430,7 +430,7 @@ Partial Public Class GeneralInformation
             FieldSize6TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable7CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable7CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable7CheckBox.CheckedChanged
         If FieldEnable7CheckBox.Checked Then
             FieldName7TextBox.Enabled = True
             FieldSize7TextBox.Enabled = True
@@ -439,7 +439,7 @@ Partial Public Class GeneralInformation
             FieldSize7TextBox.Enabled = False
         End If
     End Sub
-    Private Sub FieldEnable8CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldEnable8CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldEnable8CheckBox.CheckedChanged
         If FieldEnable8CheckBox.Checked Then
             FieldName8TextBox.Enabled = True
             FieldSize8TextBox.Enabled = True
@@ -453,49 +453,49 @@ Partial Public Class GeneralInformation
     ''' after it loses focus. For example "  Color " becomes "Color". The same rule holds for fields
     ''' 2 to 8.
     ''' </summary>
-    Private Sub FieldName1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName1TextBox.LostFocus
         FieldName1TextBox.Text = Trim(FieldName1TextBox.Text)
         If FieldName1TextBox.Text = "" Then
             FieldName1TextBox.Text = "Extra 1"
         End If
     End Sub
-    Private Sub FieldName2TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName2TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName2TextBox.LostFocus
         FieldName2TextBox.Text = Trim(FieldName2TextBox.Text)
         If FieldName2TextBox.Text = "" Then
             FieldName2TextBox.Text = "Extra 2"
         End If
     End Sub
-    Private Sub FieldName3TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName3TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName3TextBox.LostFocus
         FieldName3TextBox.Text = Trim(FieldName3TextBox.Text)
         If FieldName3TextBox.Text = "" Then
             FieldName3TextBox.Text = "Extra 3"
         End If
     End Sub
-    Private Sub FieldName4TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName4TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName4TextBox.LostFocus
         FieldName4TextBox.Text = Trim(FieldName4TextBox.Text)
         If FieldName4TextBox.Text = "" Then
             FieldName4TextBox.Text = "Extra 4"
         End If
     End Sub
-    Private Sub FieldName5TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName5TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName5TextBox.LostFocus
         FieldName5TextBox.Text = Trim(FieldName5TextBox.Text)
         If FieldName5TextBox.Text = "" Then
             FieldName5TextBox.Text = "Extra 5"
         End If
     End Sub
-    Private Sub FieldName6TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName6TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName6TextBox.LostFocus
         FieldName6TextBox.Text = Trim(FieldName6TextBox.Text)
         If FieldName6TextBox.Text = "" Then
             FieldName6TextBox.Text = "Extra 6"
         End If
     End Sub
-    Private Sub FieldName7TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName7TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName7TextBox.LostFocus
         FieldName7TextBox.Text = Trim(FieldName7TextBox.Text)
         If FieldName7TextBox.Text = "" Then
             FieldName7TextBox.Text = "Extra 7"
         End If
     End Sub
-    Private Sub FieldName8TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldName8TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldName8TextBox.LostFocus
         FieldName8TextBox.Text = Trim(FieldName8TextBox.Text)
         If FieldName8TextBox.Text = "" Then
             FieldName8TextBox.Text = "Extra 8"
@@ -506,49 +506,49 @@ Partial Public Class GeneralInformation
     ''' other key. Pasted text does not pass through this handler, so the LostFocus check is still
     ''' needed. The same rule holds for sizes 2 to 8.
     ''' </summary>
-    Private Sub FieldSize1TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize1TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize1TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize2TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize2TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize2TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize3TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize3TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize3TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize4TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize4TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize4TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize5TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize5TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize5TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize6TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize6TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize6TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize7TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize7TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize7TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub FieldSize8TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FieldSize8TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FieldSize8TextBox.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> System.Windows.Forms.Keys.Back Then
             e.KeyChar = Chr(0)
@@ -560,42 +560,42 @@ Partial Public Class GeneralInformation
     ''' only the leading digits, so "12abc" counts as 12 and the text is kept as typed. The same
     ''' rule holds for sizes 2 to 8.
     ''' </summary>
-    Private Sub FieldSize1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize1TextBox.LostFocus
         If Val(FieldSize1TextBox.Text) <= 0 Then
             FieldSize1TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize2TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize2TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize2TextBox.LostFocus
         If Val(FieldSize2TextBox.Text) <= 0 Then
             FieldSize2TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize3TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize3TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize3TextBox.LostFocus
         If Val(FieldSize3TextBox.Text) <= 0 Then
             FieldSize3TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize4TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize4TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize4TextBox.LostFocus
         If Val(FieldSize4TextBox.Text) <= 0 Then
             FieldSize4TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize5TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize5TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize5TextBox.LostFocus
         If Val(FieldSize5TextBox.Text) <= 0 Then
             FieldSize5TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize6TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize6TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize6TextBox.LostFocus
         If Val(FieldSize6TextBox.Text) <= 0 Then
             FieldSize6TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize7TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize7TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize7TextBox.LostFocus
         If Val(FieldSize7TextBox.Text) <= 0 Then
             FieldSize7TextBox.Text = 1
         End If
     End Sub
-    Private Sub FieldSize8TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FieldSize8TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FieldSize8TextBox.LostFocus
         If Val(FieldSize8TextBox.Text) <= 0 Then
             FieldSize8TextBox.Text = 1
         End If
@@ -604,7 +604,7 @@ Partial Public Class GeneralInformation
     ''' Product's inventory controls follow this checkbox only while Product is visible. When
     ''' Product is not visible, its controls are left untouched.
     ''' </summary>
-    Private Sub EnableInventoryCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EnableInventoryCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableInventoryCheckBox.CheckedChanged
         If EnableInventoryCheckBox.Checked = True Then
             If Product.Visible = True Then
                 Product.InventoryLabel.Enabled = True

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class GeneralInformation
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim vFn As String = ""
         Try
@@ -49,8 +49,8 @@ Partial Public Class GeneralInformation
                     ' Skips storing when the chosen file already is the copy in Images; the
                     ' comparison ignores case.
                     If LCase(ofd.FileName) <> LCase(vAppPath & "\Images\" & vFn) Then
-                        Dim x As Integer = Me.PictureBox1.Image.Height
-                        Dim y As Integer = Me.PictureBox1.Image.Width
+                        Dim x As Integer = Me.PictureBox5.Image.Height
+                        Dim y As Integer = Me.PictureBox5.Image.Width
                         Dim extn As String = System.IO.Path.GetExtension(ofd.FileName)
                         If y > 600 Then
                             ' Keeps the aspect ratio at a 600 pixel width, e.g. 1200x450 becomes
@@ -90,18 +90,18 @@ Partial Public Class GeneralInformation
         End Try
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             ImagePreview.MdiParent = MDIMain
             ImagePreview.Show()
             ImagePreview.BringToFront()
             ' Any failure here, such as an empty or missing name, is silently ignored.
-            ImagePreview.PictureBox1.Image = Image.FromFile(vAppPath & "\Images\" & Me.GroupName1TextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & Me.GroupName1TextBox.Text)
         Catch
         End Try
     End Sub
 
-    Private Sub GetPageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GetPageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetPageButton1.Click
         GetConfirmationPage.MdiParent = MDIMain
         GetConfirmationPage.Show()
         GetConfirmationPage.BringToFront()
@@ -109,7 +109,7 @@ Partial Public Class GeneralInformation
         GetConfirmationPage.TextBoxType.Text = "PAYPAL_COMPLETE"
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetPageButton2.Click
         GetConfirmationPage.MdiParent = MDIMain
         GetConfirmationPage.Show()
         GetConfirmationPage.BringToFront()

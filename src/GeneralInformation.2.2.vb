@@ -8,7 +8,7 @@ Partial Public Class GeneralInformation
     ''' Opens the carrier site in the in-app browser as an MDI child of MDIMain; the address is
     ''' filled in before Go.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Browser.MdiParent = MDIMain
         Browser.Show()
         Browser.BringToFront()

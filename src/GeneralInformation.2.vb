@@ -106,7 +106,7 @@ Partial Public Class GeneralInformation
         EnablePayPalCheckBox_CheckedChanged(sender, e)
     End Sub
 
-    Private Sub optPayPalCheckout_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optPayPalCheckout_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optPayPalCheckout.CheckedChanged
         Me.BasketTypeTextBox.Text = 3
         EnablePayPalCheckBox_CheckedChanged(sender, e)
     End Sub
@@ -273,8 +273,8 @@ Partial Public Class GeneralInformation
                         ' folder.
                         If LCase(CDOpenImageFile.FileName) <> LCase(vAppPath + "\Images\" + fileChosenImage) Then
 
-                            Dim newImageHeight As Integer = PictureBox1.Image.Height
-                            Dim newImageWidth As Integer = PictureBox1.Image.Width
+                            Dim newImageHeight As Integer = PictureBox5.Image.Height
+                            Dim newImageWidth As Integer = PictureBox5.Image.Width
                             Dim imageExtension As String = Path.GetExtension(CDOpenImageFile.FileName)
 
                             ' Wider images are scaled to 600 pixels wide, keeping the aspect
@@ -324,7 +324,7 @@ Partial Public Class GeneralInformation
     End Sub
     Sub ResizeAndSaveImage(ByVal Extension As String, ByVal DestinationPath As String, ByVal ImageWidth As Integer, ByVal ImageHeight As Integer)
         Try
-            Dim myImageg As New Bitmap(PictureBox1.Image)
+            Dim myImageg As New Bitmap(PictureBox5.Image)
             Dim myImageo As New Bitmap(ImageWidth, ImageHeight)
             Dim myImaged As Graphics = Graphics.FromImage(myImageo)
             myImaged.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
@@ -336,9 +336,9 @@ Partial Public Class GeneralInformation
             ' Only .jpg and .gif are written. The caller passes the extension in lower case so
             ' that ".JPG" matches.
             If Extension = ".jpg" Then
-                myImageo.Save(DestinationPath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                myImageo.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Jpeg)
             ElseIf Extension = ".gif" Then
-                myImageo.Save(DestinationPath, System.Drawing.Imaging.ImageFormat.Gif)
+                myImageo.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Gif)
             End If
             myImageg.Dispose()
             myImageo.Dispose()
@@ -375,7 +375,7 @@ Partial Public Class GeneralInformation
             ImagePreview.Show()
             ImagePreview.BringToFront()
             ' Errors opening the preview image, such as a missing file, are ignored.
-            ImagePreview.PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath + "\Images\" + LogoImageTextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath + "\Images\" + LogoImageTextBox.Text)
         Catch
         End Try
     End Sub
@@ -530,19 +530,19 @@ Partial Public Class GeneralInformation
         ShippingSelection()
     End Sub
 
-    Private Sub Enable2MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Enable2MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable2MethodCheckBox.CheckedChanged
         EnableMethodsCheckBox()
     End Sub
 
-    Private Sub Enable3MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Enable3MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable3MethodCheckBox.CheckedChanged
         EnableMethodsCheckBox()
     End Sub
 
-    Private Sub Enable4MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Enable4MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable4MethodCheckBox.CheckedChanged
         EnableMethodsCheckBox()
     End Sub
 
-    Private Sub Enable5MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Enable5MethodCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable5MethodCheckBox.CheckedChanged
         EnableMethodsCheckBox()
     End Sub
 End Class

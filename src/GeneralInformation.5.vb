@@ -46,7 +46,7 @@ Partial Public Class GeneralInformation
     ''' Name-only view: column 1 fills the grid width and columns 2 to 9 are hidden. Buttons 2, 3, 4
     ''' and 10 open the same view.
     ''' </summary>
-    Private Sub LocationsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LocationsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocationsButton1.Click
         Locations.MdiParent = MDIMain
         Locations.Show()
         Locations.BringToFront()
@@ -61,11 +61,11 @@ Partial Public Class GeneralInformation
         Locations.LocationsDataGridView.Columns(9).Visible = False
     End Sub
 
-    Private Sub LocationsButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LocationsButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocationsButton2.Click
         LocationsButton1_Click(sender, e)
     End Sub
 
-    Private Sub LocationsButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LocationsButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocationsButton3.Click
         LocationsButton1_Click(sender, e)
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class GeneralInformation
         LocationsButton1_Click(sender, e)
     End Sub
 
-    Private Sub LocationsButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LocationsButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocationsButton10.Click
         LocationsButton1_Click(sender, e)
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class GeneralInformation
     ''' Strips $ and % so the field is edited as a bare number. Grouping commas from the earlier
     ''' format stay, e.g. "$1,234.50" becomes "1,234.50".
     ''' </summary>
-    Private Sub Sh0TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh0TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh0TableBoxTextBoxP.GotFocus
         Sh0TableBoxTextBoxP.Text = Replace(Sh0TableBoxTextBoxP.Text, "$", "")
         Sh0TableBoxTextBoxP.Text = Replace(Sh0TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -17,7 +17,7 @@ Partial Public Class GeneralInformation
     ''' Keeps Sh0TableBoxTextBox holding the bare number and shows Sh0TableBoxTextBoxP formatted for
     ''' the current mode.
     ''' </summary>
-    Private Sub Sh0TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh0TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh0TableBoxTextBoxP.LostFocus
         Sh0TableBoxTextBoxP.Text = Replace(Sh0TableBoxTextBoxP.Text, "$", "")
         Sh0TableBoxTextBoxP.Text = Replace(Sh0TableBoxTextBoxP.Text, "%", "")
         ' Copied after stripping but before formatting, so the plain box gets e.g. "1,234.50",
@@ -42,7 +42,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same stripping as Sh0TableBoxTextBoxP_GotFocus.
     ''' </summary>
-    Private Sub Sh1TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh1TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh1TableBoxTextBoxP.GotFocus
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "$", "")
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same as Sh0TableBoxTextBoxP_LostFocus for Sh1, without the DoEvents call.
     ''' </summary>
-    Private Sub Sh1TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh1TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh1TableBoxTextBoxP.LostFocus
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "$", "")
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "%", "")
         Sh1TableBoxTextBox.Text = Sh1TableBoxTextBoxP.Text
@@ -64,7 +64,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same stripping as Sh0TableBoxTextBoxP_GotFocus.
     ''' </summary>
-    Private Sub Sh2TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh2TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh2TableBoxTextBoxP.GotFocus
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "$", "")
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -72,7 +72,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same as Sh0TableBoxTextBoxP_LostFocus for Sh2, without the DoEvents call.
     ''' </summary>
-    Private Sub Sh2TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh2TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh2TableBoxTextBoxP.LostFocus
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "$", "")
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "%", "")
         Sh2TableBoxTextBox.Text = Sh2TableBoxTextBoxP.Text
@@ -86,7 +86,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same stripping as Sh0TableBoxTextBoxP_GotFocus.
     ''' </summary>
-    Private Sub Sh3TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh3TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh3TableBoxTextBoxP.GotFocus
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "$", "")
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -94,7 +94,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same as Sh0TableBoxTextBoxP_LostFocus for Sh3, without the DoEvents call.
     ''' </summary>
-    Private Sub Sh3TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh3TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh3TableBoxTextBoxP.LostFocus
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "$", "")
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "%", "")
         Sh3TableBoxTextBox.Text = Sh3TableBoxTextBoxP.Text
@@ -108,7 +108,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same stripping as Sh0TableBoxTextBoxP_GotFocus.
     ''' </summary>
-    Private Sub Sh4TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh4TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh4TableBoxTextBoxP.GotFocus
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "$", "")
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same as Sh0TableBoxTextBoxP_LostFocus for Sh4, without the DoEvents call.
     ''' </summary>
-    Private Sub Sh4TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh4TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh4TableBoxTextBoxP.LostFocus
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "$", "")
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "%", "")
         Sh4TableBoxTextBox.Text = Sh4TableBoxTextBoxP.Text
@@ -130,7 +130,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same stripping as Sh0TableBoxTextBoxP_GotFocus.
     ''' </summary>
-    Private Sub Sh5TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh5TableBoxTextBoxP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh5TableBoxTextBoxP.GotFocus
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "$", "")
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "%", "")
     End Sub
@@ -138,7 +138,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same as Sh0TableBoxTextBoxP_LostFocus for Sh5, without the DoEvents call.
     ''' </summary>
-    Private Sub Sh5TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Sh5TableBoxTextBoxP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sh5TableBoxTextBoxP.LostFocus
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "$", "")
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "%", "")
         Sh5TableBoxTextBox.Text = Sh5TableBoxTextBoxP.Text
@@ -155,7 +155,7 @@ Partial Public Class GeneralInformation
     ''' mean "not a comma". Keys are checked one at a time, so "1..2" or ",," still get in, and text
     ''' pasted from the context menu raises no KeyPress.
     ''' </summary>
-    Private Sub Min0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Min0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Min0MethodTextBox.KeyPress
         Dim nWrd As Int16
         nWrd = Asc(e.KeyChar)
         If ((nWrd < Asc(",")) Or _
@@ -240,7 +240,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same key filter as Min0MethodTextBox_KeyPress.
     ''' </summary>
-    Private Sub Max0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Max0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Max0MethodTextBox.KeyPress
         Dim nWrd As Int16
         nWrd = Asc(e.KeyChar)
         If ((nWrd < Asc(",")) Or _
@@ -324,7 +324,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same key filter as Min0MethodTextBox_KeyPress.
     ''' </summary>
-    Private Sub Free0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Free0MethodTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Free0MethodTextBox.KeyPress
         Dim nWrd As Int16
         nWrd = Asc(e.KeyChar)
         If ((nWrd < Asc(",")) Or _
@@ -408,7 +408,7 @@ Partial Public Class GeneralInformation
     ''' <summary>
     ''' Same key filter as Min0MethodTextBox_KeyPress.
     ''' </summary>
-    Private Sub HandlingFeeTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandlingFeeTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HandlingFeeTextBox0.KeyPress
         Dim nWrd As Int16
         nWrd = Asc(e.KeyChar)
         If ((nWrd < Asc(",")) Or _

@@ -41,7 +41,7 @@ Partial Public Class GeneralInformation
         End If
     End Sub
 
-    Private Sub ShRangeType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShRangeType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShRangeType.TextChanged
         ' Val gives 0 for empty or non-numeric text, so those mean dollars; any other number,
         ' negative included, means percent.
         If Val(ShRangeType.Text) = 0 Then

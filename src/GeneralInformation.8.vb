@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.String
 
 Imports ICSharpCode.SharpZipLib.Zip
 
@@ -62,37 +61,37 @@ Partial Public Class GeneralInformation
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh0TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh0TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh0TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh1TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh1TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh1TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh2TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh2TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh2TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh3TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh3TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh3TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh4TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh4TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh4TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
         End If
     End Sub
-    Private Sub Sh5TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sh5TableBoxTextBoxP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Sh5TableBoxTextBoxP.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If (KeyAscii < 44 Or KeyAscii > 44) And (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii <> 46 And KeyAscii <> 8 Then
             e.KeyChar = Chr(0)
@@ -235,7 +234,7 @@ Partial Public Class GeneralInformation
             optPayPalCheckout.Enabled = False
         End If
     End Sub
-    Private Sub GroupName1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupName1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupName1TextBox.LostFocus
         ' "https" may appear anywhere in the text, in upper or lower case. An empty box is
         ' accepted.
         If GroupName1TextBox.Text <> "" And InStr(LCase(GroupName1TextBox.Text), ("https")) = 0 Then
@@ -413,7 +412,7 @@ Partial Public Class GeneralInformation
     End Sub
 
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click
         Dim answer As Object, vDiscount As String = ""
         ' A new row that has not been saved, or an empty table, has nothing to delete.
         If TextBoxNew.Text = "True" Or DiscountsBindingSource.Count = 0 Then Exit Sub
@@ -441,7 +440,7 @@ Partial Public Class GeneralInformation
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         ButtonApplyl_Click(sender, e)
     End Sub
     Sub SaveDiscounts()
@@ -470,16 +469,16 @@ Partial Public Class GeneralInformation
         End Try
 
     End Sub
-    Private Sub _Toolbar1_Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _Toolbar1_Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         ' The grid is printed only when no unsaved new row is pending and there is at least one
         ' row.
         If TextBoxNew.Text = "True" Or DiscountsBindingSource.Count = 0 Then Exit Sub
         PrintDataGridView.Print_DataGridView(DiscountsDataGridView)
     End Sub
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripButton.ButtonClick
         NewToolStripButton.ShowDropDown()
     End Sub
-    Private Sub AddNewPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddNewPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewPageToolStripMenuItem.Click
         ' The flag is set to "True" below, so a second click before saving does nothing.
         If TextBoxNew.Text = "True" Then Exit Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class GeneralInformation
     Inherits System.Windows.Forms.Form
 
-    Private Sub AddNewPageToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddNewPageToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewPageToolStripMenuItem1.Click
         ' Prevents a second blank row while one new coupon is still open.
         If TextBoxNew.Text = "True" Then Exit Sub
 
@@ -66,14 +66,14 @@ Partial Public Class GeneralInformation
 
         DiscountsBindingSource.Filter = Ender
     End Sub
-    Private Sub ComboBoxSort_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxSort_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxSort.SelectedValueChanged
         FilterGrid()
         SetGridTemplate()
     End Sub
-    Private Sub TextBoxID_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxID_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxID.TextChanged
         FilterGrid()
     End Sub
-    Private Sub TextBoxName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxName.TextChanged
         FilterGrid()
     End Sub
     Sub SetGridTemplate()
@@ -107,20 +107,20 @@ Partial Public Class GeneralInformation
             End If
         End If
     End Sub
-    Private Sub DiscountTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DiscountTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountTypeTextBox.SelectedIndexChanged
         ' During load the format is set elsewhere, so changes made in code are ignored here.
         If vFormLoaded Then ChangeDiscountType()
     End Sub
-    Private Sub CouponTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CouponTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouponTypeTextBox.SelectedIndexChanged
         If vFormLoaded Then ChangeDiscountType()
     End Sub
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripButton.Click
         ComboBoxSort.Text = "Discounts"
         TextBoxID.Text = ""
         TextBoxName.Text = ""
         FilterGrid()
     End Sub
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         ' Nothing is selected in an empty list, and a blank DiscountID means the current row has
         ' not been saved.
         If DiscountsBindingSource.Count = 0 Then Exit Sub
@@ -173,18 +173,18 @@ Partial Public Class GeneralInformation
             Coupon.Text = "Coupon - " & IDTextBox.Text
         End If
     End Sub
-    Private Sub DiscountsDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DiscountsDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountsDataGridView.DoubleClick
         ToolStripButton5_Click(sender, e)
     End Sub
-    Private Sub DiscountTypeTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DiscountTypeTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DiscountTypeTextBox.KeyPress
         ' Typing is swallowed, so the value can only come from the list. The exact string
         ' comparisons elsewhere depend on this.
         e.KeyChar = ""
     End Sub
-    Private Sub CouponTypeTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub CouponTypeTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CouponTypeTextBox.KeyPress
         e.KeyChar = ""
     End Sub
-    Private Sub ComboBoxSort_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ComboBoxSort_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBoxSort.KeyPress
         e.KeyChar = ""
     End Sub
     Sub LoadGateway()
@@ -204,16 +204,16 @@ Partial Public Class GeneralInformation
         If Val(SendTypeTextBox.Text) = 12 Then txtMerchant.Text = "Pagamento Digital (Brazil)"
         If Val(SendTypeTextBox.Text) = 13 Then txtMerchant.Text = "First Data (YourPay)"
     End Sub
-    Private Sub txtMerchant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMerchant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMerchant.KeyPress
         ' Typing is blocked so the merchant text always matches one of the names compared in
         ' txtMerchant_SelectedIndexChanged.
         e.KeyChar = ""
     End Sub
-    Private Sub BackupEmailTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BackupEmailTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupEmailTextBox.LostFocus
         ' Stored trimmed and in lower case, so the same address always compares equal.
         BackupEmailTextBox.Text = LCase(Trim(BackupEmailTextBox.Text))
     End Sub
-    Private Sub chkOwnCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkOwnCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOwnCode.CheckedChanged
         ' While the form is loading, values set in code must not reset the gateway fields.
         If Not vFormLoaded Then Exit Sub
 
@@ -228,7 +228,7 @@ Partial Public Class GeneralInformation
         SetEnableDisable()
         FieldOrderTextBox.Focus()
     End Sub
-    Private Sub txtMerchant_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtMerchant_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMerchant.SelectedIndexChanged
         ' Selecting a merchant during load would overwrite the saved field names with defaults.
         If Not vFormLoaded Then Exit Sub
 
@@ -388,18 +388,18 @@ Partial Public Class GeneralInformation
 
     End Sub
 
-    Private Sub PassEncryptTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub PassEncryptTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PassEncryptTextBox.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Only digits 0 to 9 (codes 48 to 57) and backspace (code 8) get through. Any other key
         ' becomes Chr(0) and is dropped.
         If (KeyAscii < 48 Or KeyAscii > 57) And Not KeyAscii = 8 Then e.KeyChar = Chr(0)
     End Sub
-    Private Sub PassEncryptTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PassEncryptTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles PassEncryptTextBox.LostFocus
         ' A blank entry is stored as 0, so the field always holds a number.
         If Trim(PassEncryptTextBox.Text) = "" Then PassEncryptTextBox.Text = 0
     End Sub
-    Private Sub LinkTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinkTypeTextBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkTypeTextBox.SelectedIndexChanged
         ' CGIVAL is 0 for a new window and 1 for the same page. Any other choice stores 2.
         If LinkTypeTextBox.Text = "New Window" Or LinkTypeTextBox.Text = "Nova Janela" Then
             GeneralBindingSource.Current("CGIVAL") = 0

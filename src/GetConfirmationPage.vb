@@ -69,7 +69,7 @@ Public Class GetConfirmationPage
         SitePages.PositionTextBox.Text = i
         SitePages.IDTextBox.Text = vID
 
-        SitePages.IconPictureBox.Image = System.Drawing.Image.FromFile(vAppPath & "\Page.bmp")
+        SitePages.IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
 
         SitePages.PageTextTextBox.Text = ""
 

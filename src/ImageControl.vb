@@ -61,7 +61,7 @@ Public Class ImageControl
                 ImagePreview.Show()
                 ImagePreview.BringToFront()
                 ' A missing or unreadable file raises an exception that the empty Catch ignores.
-                ImagePreview.PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Images\" & vFileName)
+                ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & vFileName)
             End If
         Catch
         End Try
@@ -127,5 +127,13 @@ Public Class ImageControl
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing ("not yet implemented"), so values the editors
+    ''' put into this form's bound boxes would never reach the row; every child is validated instead.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return ValidateChildren(ValidationConstraints.None)
+    End Function
 
 End Class

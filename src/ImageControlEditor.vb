@@ -53,7 +53,7 @@ Public Class ImageControlEditor
             ImagePreview.Show()
             ImagePreview.BringToFront()
             ' Any load error is caught and ignored, so the preview stays as it was.
-            ImagePreview.PictureBox1.Image = Global.System.Drawing.Image.FromFile(vAppPath + "\Images\" + FileNameTextBox.Text)
+            ImagePreview.PictureBox1.Image = ImageFromFile(vAppPath + "\Images\" + FileNameTextBox.Text)
 
         Catch
         End Try

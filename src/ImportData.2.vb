@@ -66,6 +66,7 @@ Partial Public Class ImportData
     ''' Category binding sources.
     ''' </summary>
     Private Sub ImportData_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        SitePages.BindIcon(IconPictureBox)
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.ExPagesTableAdapter.Fill(Me.DemoStore6DataSet.ExPages)
         Me.RelatedTableAdapter.Fill(Me.DemoStore6DataSet.Related)

@@ -13,5 +13,23 @@ Partial Public Class MDIMain
     Public WithEvents _Toolbar1_Button24 As System.Windows.Forms.ToolStripButton
 #End Region
 
+    Private Sub MetaTagsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MetaTagsToolStripMenuItem.Click
+        GeneralInformationToolStripMenuItem_Click(sender, e)
+        GeneralInformation.TabControl1.SelectedTab = GeneralInformation.TabPage7
+        GeneralInformation.KeywordsTextBox.Focus()
+    End Sub
+
+    Private Sub EmailReceiptMessageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmailReceiptMessageToolStripMenuItem.Click
+        GeneralInformationToolStripMenuItem_Click(sender, e)
+        GeneralInformation.TabControl1.SelectedTab = GeneralInformation.TabPage7
+        GeneralInformation.ConfirmationEmailTextBox.Focus()
+    End Sub
+
+    Private Sub SendFormConfigCreditCardGatewayToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SendFormConfigCreditCardGatewayToolStripMenuItem.Click
+        GeneralInformationToolStripMenuItem_Click(sender, e)
+        ' Selecting the tab in code raises no Click, so the gateway is loaded here as the tab does.
+        GeneralInformation.TabControl1.SelectedTab = GeneralInformation.TabPage6
+        GeneralInformation.LoadGateway()
+    End Sub
 
 End Class

@@ -171,7 +171,7 @@ Partial Public Class MDIMain
         SitePages.TypeTextBox.Text = vPageName
         SitePages.PositionTextBox.Text = CheckPosition
         SitePages.IDTextBox.Text = CheckID
-        SitePages.IconPictureBox.Image = System.Drawing.Image.FromFile(vAppPath & "\Page.bmp")
+        SitePages.IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
         SitePages.PageTextTextBox.Text = ""
         SitePages.DisableLinkCheckBox.Checked = False
 

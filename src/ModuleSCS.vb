@@ -43,6 +43,14 @@ Public Module ModuleSCS
         Return Text.RegularExpressions.Regex.Replace(vHtml, "(?i)(file:///|[a-z]:\\)[^""'()<>\s]*[/\\]", "")
     End Function
 
+    ''' <summary>
+    ''' The picture in one of the program's files. Image.FromFile hands the path to GDI+, which under Mono does
+    ''' not read the program's "\" paths; System.IO does, so the bytes are read here.
+    ''' </summary>
+    Public Function ImageFromFile(ByVal vFile As String) As Image
+        Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(vFile)))
+    End Function
+
     Public Function RGB2HTMLColor(ByVal vR As Byte, ByVal vG As Byte, ByVal vB As Byte) As String
         Return "#" & vR.ToString("X2") & vG.ToString("X2") & vB.ToString("X2")
     End Function

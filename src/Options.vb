@@ -299,6 +299,8 @@ Public Class Options
     End Sub
 
     Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        Product.FollowNewRows(OptionsBindingSource)
         OptionsTableAdapter.Fill(Me.DemoStore6DataSet.Options)
         OptionsBindingSource.Sort = "ID"
 
@@ -684,5 +686,14 @@ Public Class Options
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
 
 End Class

@@ -180,8 +180,10 @@ Partial Public Class Orders
         Dim vBlock As String = ""
         Dim vColumn As String = ""
         Dim vExtra As Integer = 0
-        Me.OrdersBindingSource.Current("ID") = vLasID + 1
-        Me.OrdersBindingSource.Current("Email Order") = Me.NewTextBox.Text
+        ' The row is kept: once it has its ID it moves to the top of the newest-first list.
+        Dim vOrder As DataRowView = Me.OrdersBindingSource.Current
+        vOrder("ID") = vLasID + 1
+        vOrder("Email Order") = Me.NewTextBox.Text
         For Each vLine As String In Split(Replace(Me.NewTextBox.Text, vbCr, ""), vbLf)
             vLine = Trim(vLine)
             Dim vColon As Integer = InStr(vLine, ":")
@@ -190,10 +192,10 @@ Partial Public Class Orders
                 vColumn = ""
             ElseIf vColon = 0 Then
                 If vColumn = "Description" And vLine <> "" Then
-                    Me.OrdersBindingSource.Current("Description") = Trim(Me.OrdersBindingSource.Current("Description") & vbCrLf & vLine)
+                    vOrder("Description") = Trim(vOrder("Description") & vbCrLf & vLine)
                 End If
             Else
-                Dim vLabel As String = Trim(Left(vLine, vColon - 1))
+                Dim vLabel As String = Trim(Mid(vLine, 1, vColon - 1))
                 Dim vValue As String = Trim(Mid(vLine, vColon + 1))
                 vColumn = vLabel
                 If vBlock <> "" And InStr("|name|company|address|city|state|zip|country|phone|", "|" & LCase(vLabel) & "|") > 0 Then
@@ -206,16 +208,17 @@ Partial Public Class Orders
                 If LCase(vLabel) = "e-mail" Then vColumn = "Email"
                 If vTable.Columns.Contains(vColumn) And Not vColumn.StartsWith("Extra") And vColumn <> "ID" Then
                     Try
-                        Me.OrdersBindingSource.Current(vColumn) = vValue
+                        vOrder(vColumn) = vValue
                     Catch ex As Exception
                     End Try
                 ElseIf vExtra < 8 And vValue <> "" Then
                     vExtra += 1
-                    Me.OrdersBindingSource.Current("Extra" & vExtra & "FieldName") = vLabel
-                    Me.OrdersBindingSource.Current("Extra" & vExtra & "Field") = vValue
+                    vOrder("Extra" & vExtra & "FieldName") = vLabel
+                    vOrder("Extra" & vExtra & "Field") = vValue
                 End If
             End If
         Next
+        vOrder.EndEdit()
     End Sub
 
 End Class

@@ -71,7 +71,7 @@ Partial Public Class PageEditor
     Public Sub ShowImage(ByVal vImageName As String)
         'Show flash image
         Try
-            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Flash\" & vImageName)
+            PictureBox1.Image = ImageFromFile(vAppPath & "\Flash\" & vImageName)
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         Catch ex As Exception
             ' If the image cannot be loaded, for example because the file is missing, the preview

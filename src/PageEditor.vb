@@ -62,6 +62,7 @@ Partial Public Class PageEditor
 
 #Region "FORM LOAD"
     Private Sub PageEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
         Me.AddOnTableAdapter.Fill(Me.DemoStore6DataSet.AddOn)
         Me.ChatsTableAdapter.Fill(Me.DemoStore6DataSet.Chats)
         Me.ChatsTableAdapter.Fill(Me.DemoStore6DataSet.Chats)

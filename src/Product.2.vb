@@ -177,7 +177,7 @@ Partial Public Class Product
         Try
             ' Any failure, such as a missing file or an unreadable image, clears the picture
             ' instead of raising an error.
-            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Images\" & ImageTextBox.Text)
+            PictureBox1.Image = ImageFromFile(vAppPath & "\Images\" & ImageTextBox.Text)
         Catch ex As Exception
             PictureBox1.Image = Nothing
         End Try
@@ -557,11 +557,12 @@ Partial Public Class Product
                     Dim iPos As Integer = 0
                     Dim xPos As String = ""
                     stringName = .FileName
-                    ' Scans back to the last backslash to keep only the file name. For example,
+                    ' Scans back to the last backslash (or slash, as Mono's dialog gives) to keep
+                    ' only the file name. For example,
                     ' "C:\Files\Guide.pdf" gives "Guide.pdf". At most 100 characters are kept.
                     iPos = Len(stringName)
                     xPos = Mid(stringName, iPos, 1)
-                    Do Until xPos = "\" Or iPos <= 0
+                    Do Until xPos = "\" Or xPos = "/" Or iPos <= 0
                         iPos = iPos - 1
                         xPos = Mid(stringName, iPos, 1)
                     Loop

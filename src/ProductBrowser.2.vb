@@ -12,7 +12,7 @@ Partial Public Class ProductBrowser
     ''' editor and are saved there, then the source's option groups, their sub-options and its extra
     ''' images are copied under the new product's ID.
     ''' </summary>
-    Private Sub ButtonDuplicateP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDuplicateP.Click
+    Private Sub ButtonDuplicateP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDuplicateP.Click, DuplicateToolStripButton.Click
         Try
             ' Both tables are refilled so the option and image copies, and the next-ID values
             ' taken from their last rows, come from the current database contents.
@@ -196,9 +196,9 @@ Partial Public Class ProductBrowser
             If vArraySize > 0 Then
                 OptionsBindingSource.Sort = "ID"
                 OptionsBindingSource.MoveLast()
-                ' New option IDs start one past the highest ID in the filtered view, which holds
-                ' only the source product's options.
-                vOptionID = OptionsBindingSource.Current("ID") + 1
+                ' New option IDs start one past the highest ID in the whole table, so they cannot
+                ' clash with another product's options.
+                vOptionID = Val(Me.DemoStore6DataSet.Options.Compute("Max(ID)", "").ToString) + 1
                 OptionsBindingSource.MoveFirst()
                 ' Every source option is copied into strArray before any row is added, because
                 ' AddNewItem adds rows and moves Current, so walking the binding source while

@@ -65,7 +65,7 @@ Partial Public Class ProductBrowser
     End Sub
 
 
-    Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+    Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click, SaveToolStripButton.Click
         GoSave()
         ' The sound plays only if GoSave returns without throwing.
         Sound.PlayWaveFile(vAppPath & "\Sounds\Save.wav")

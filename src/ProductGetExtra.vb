@@ -5,8 +5,11 @@ Partial Public Class Product
 
     Private WithEvents frmUndoRedoManager As UndoRedoManager
 
-    Private Sub ButtonGetImageS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetImageS.Click
+    Private Sub ButtonGetImageS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetImageS.Click, ButtonGetImageB.Click
         Dim VFileName As String = ""
+        ' ButtonGetImageB picks the large image, which may be up to 550 pixels wide (as in Category).
+        Dim vMaxWidth As Integer = 190
+        If sender Is ButtonGetImageB Then vMaxWidth = 550
         Try
             Dim fileDialog As New OpenFileDialog
             fileDialog.Filter = "Images (*.PNG;*.JPG;*.GIF)|*.PNG;*.JPG;*.GIF|All files (*.*)|*.*"
@@ -24,9 +27,9 @@ Partial Public Class Product
                     VFileName = .FileName
                     pos = Len(VFileName)
                     sChar = Mid(VFileName, pos, 1)
-                    ' Walks back from the last character to the last backslash, so pos + 1 is
-                    ' where the bare file name starts.
-                    While sChar <> "\" And 0 < pos
+                    ' Walks back from the last character to the last backslash (or slash, as
+                    ' Mono's dialog gives), so pos + 1 is where the bare file name starts.
+                    While sChar <> "\" And sChar <> "/" And 0 < pos
                         pos = pos - 1
                         sChar = Mid(VFileName, pos, 1)
                     End While
@@ -54,11 +57,11 @@ Partial Public Class Product
                         w = Me.PictureBox1.Image.Width
                         Dim ext As String = System.IO.Path.GetExtension(.FileName)
 
-                        ' Wider images are scaled to 190 pixels wide, keeping the aspect ratio;
-                        ' for example, 380x240 becomes 190x120.
-                        If w > 190 Then
-                            h = CInt(Val(FormatNumber(((190 * h) / w), 0)))
-                            w = 190
+                        ' Wider images are scaled to vMaxWidth pixels wide, keeping the aspect
+                        ' ratio; for example, 380x240 becomes 190x120 for the small image.
+                        If w > vMaxWidth Then
+                            h = CInt(Val(FormatNumber(((vMaxWidth * h) / w), 0)))
+                            w = vMaxWidth
                             ' An image already in the Images folder under this name is never
                             ' overwritten, whether resized or copied.
                             If Not IO.File.Exists(vAppPath & "\Images\" & VFileName) Then ResizeAndSaveImage(LCase(ext), vAppPath & "\Images\" & VFileName, CInt(Val(w)), CInt(Val(h)))
@@ -78,7 +81,7 @@ Partial Public Class Product
 
                     ' Only the bare file name is stored, so the image is looked up in the Images
                     ' folder.
-                    ImageTextBox.Text = VFileName
+                    If sender Is ButtonGetImageB Then LImageTextBox.Text = VFileName Else ImageTextBox.Text = VFileName
                     ' Stretch mode is only switched on here, never back off.
                     If CheckBoxStretchImage.Checked Then Me.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
                     ShowImage()

@@ -56,6 +56,11 @@ Public Class SitePages
     End Sub
 
     Private Sub SitePages_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        BindIcon(IconPictureBox)
+        ' Under Mono a row just added takes its place in the Position order at once, and one without
+        ' a position would come first and slip away from the bound boxes being filled; new rows go last.
+        Me.DemoStore6DataSet.ExPages.Columns("Position").DefaultValue = Integer.MaxValue
         ' Sorting by ID first makes the last row the highest ID, so the next new entry gets one
         ' more. For example, IDs 1, 4, 7 give vNumberID 8. The list is then shown in Position
         ' order.
@@ -191,7 +196,7 @@ Public Class SitePages
 
             ' "False" tells the editor it is changing an existing row, not a new one.
             TextBoxNew.Text = "False"
-            IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+            IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
 
             Hyperlink.LinkTypeTextBox.Text = LinkTypeTextBox.Text
             Hyperlink.URLTextBox.Text = URLTextBox.Text
@@ -206,7 +211,7 @@ Public Class SitePages
             PageEditor.BringToFront()
 
             TextBoxNew.Text = "False"
-            IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+            IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
 
             PageEditor.TextBoxNew.Text = TextBoxNew.Text
             PageEditor.NameTextBox.Text = Trim(NameTextBox.Text)
@@ -335,17 +340,17 @@ Public Class SitePages
                 ' HyperlinkCheckBox follows whichever row is current, so the icon is chosen again
                 ' after each move.
                 If HyperlinkCheckBox.Checked = True Then
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
                 Else
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
                 End If
 
                 Me.ExPagesBindingSource.Position = Me.ExPagesBindingSource.Find("ID", vNextID)
                 Me.ExPagesBindingSource.Position = Me.ExPagesBindingSource.Find("ID", vNextID)
                 If HyperlinkCheckBox.Checked = True Then
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
                 Else
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
                 End If
 
                 ' Ends on the moved entry so repeated clicks keep moving the same row.
@@ -389,18 +394,18 @@ Public Class SitePages
 
                 Me.ExPagesBindingSource.Current("Position") = vNextPos
                 If HyperlinkCheckBox.Checked = True Then
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
                 Else
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
                 End If
 
                 Me.ExPagesBindingSource.Position = Me.ExPagesBindingSource.Find("ID", vNextID)
                 Me.ExPagesBindingSource.Position = Me.ExPagesBindingSource.Find("ID", vNextID)
 
                 If HyperlinkCheckBox.Checked = True Then
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
                 Else
-                    IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+                    IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
                 End If
 
                 Me.ExPagesBindingSource.Position = Me.ExPagesBindingSource.Find("ID", vCurID)
@@ -560,7 +565,7 @@ Public Class SitePages
         URLTextBox.Text = "page" & vNumberID & ".html"
         IDTextBox.Text = vNumberID
 
-        IconPictureBox.Image = Image.FromFile(vAppPath & "\Page.bmp")
+        IconPictureBox.Image = ImageFromFile(vAppPath & "\Page.bmp")
 
         PageEditor.TextBoxNew.Text = TextBoxNew.Text
         PageEditor.AxHTMLed1.DocumentHTML = PageTextTextBox.Text
@@ -614,7 +619,7 @@ Public Class SitePages
 
         HyperlinkCheckBox.Checked = True
         IDTextBox.Text = vNumberID
-        IconPictureBox.Image = Image.FromFile(vAppPath & "\Hyperlink.bmp")
+        IconPictureBox.Image = ImageFromFile(vAppPath & "\Hyperlink.bmp")
 
         Hyperlink.TextBoxNew.Text = TextBoxNew.Text
         Hyperlink.DisableLinkCheckBox.Checked = DisableLinkCheckBox.Checked
@@ -630,4 +635,55 @@ Public Class SitePages
         NewButtonMenuStrip.Show(NewSplitButton, 0, 23)
 
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing ("not yet implemented"), so values the editors
+    ''' put into this form's bound boxes would never reach the row; every child is validated instead.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return ValidateChildren(ValidationConstraints.None)
+    End Function
+
+    ''' <summary>
+    ''' Mono's binding and grid turn a stored icon (bytes, or none) into no picture and back; these
+    ''' do it, as .NET's image converter does. A page without a readable icon shows an empty one.
+    ''' </summary>
+    Private Shared ReadOnly vNoIcon As New Bitmap(1, 1)
+
+    Friend Shared Sub BindIcon(ByVal vPicture As PictureBox)
+        AddHandler vPicture.DataBindings(0).Format, AddressOf IconFormat
+        AddHandler vPicture.DataBindings(0).Parse, AddressOf IconParse
+    End Sub
+
+    Private Shared Function IconImage(ByVal vValue As Object) As Image
+        Try
+            If TypeOf vValue Is Byte() Then Return Image.FromStream(New IO.MemoryStream(CType(vValue, Byte())))
+        Catch ex As Exception
+        End Try
+        Return Nothing
+    End Function
+
+    Private Shared Sub IconFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = IconImage(e.Value)
+        If e.Value Is Nothing Then e.Value = vNoIcon
+    End Sub
+
+    Private Shared Sub IconParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is Nothing OrElse e.Value Is vNoIcon Then
+            e.Value = DBNull.Value
+        Else
+            Dim vStream As New IO.MemoryStream
+            CType(e.Value, Image).Save(vStream, Imaging.ImageFormat.Png)
+            e.Value = vStream.ToArray()
+        End If
+    End Sub
+
+    Private Sub ExPagesDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles ExPagesDataGridView.CellFormatting
+        If ExPagesDataGridView.Columns(e.ColumnIndex) Is IconDataGridViewImageColumn Then
+            e.Value = IconImage(e.Value)
+            If e.Value Is Nothing Then e.Value = IconDataGridViewImageColumn.Image
+            e.FormattingApplied = True
+        End If
+    End Sub
+
 End Class

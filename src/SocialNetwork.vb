@@ -12,6 +12,8 @@ Public Class SocialNetwork
     ''' when the table is empty.
     ''' </summary>
     Private Sub SocialNetwork_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The check boxes bind CheckState, which Mono cannot convert from a yes/no column alone.
+        Product.BindCheckStates(Me)
         'Carrega as Redes Sociais
         Me.SocialNetworkTableAdapter.Fill(Me.DemoStore6DataSet.SocialNetwork)
         'Se não existir nada, incluir um valor padrão

@@ -191,7 +191,7 @@ Public Class TemplateEditor
 
             g.CopyFromScreen(New Point(0, 0), New Point(0, 0), myImage)
 
-            bmpScreen.Save(vDestination)
+            bmpScreen.Save(Replace(vDestination, "\", "/"))
 
         Catch ex As Exception
 
@@ -287,7 +287,7 @@ Public Class TemplateEditor
                 Application.DoEvents()
             End If
 
-            Templates.PictureBox1.Image = Image.FromFile(vAppPath + "\blank.gif")
+            Templates.PictureBox1.Image = ImageFromFile(vAppPath + "\blank.gif")
             Application.DoEvents()
 
             ButtonSave.Enabled = False
@@ -345,7 +345,7 @@ Public Class TemplateEditor
 
 
             If System.IO.File.Exists(vAppPath + "\Model\" + Templates.FolderComboBox.Text + "\" + NameTextBox.Text + ".jpg") = True Then
-                Templates.PictureBox1.Image = Image.FromFile(vAppPath + "\Model\" + Templates.FolderComboBox.Text + "\" + NameTextBox.Text + ".jpg")
+                Templates.PictureBox1.Image = ImageFromFile(vAppPath + "\Model\" + Templates.FolderComboBox.Text + "\" + NameTextBox.Text + ".jpg")
                 Templates.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             Else
                 Templates.PictureBox1.Image = Nothing

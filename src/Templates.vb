@@ -41,7 +41,7 @@ Public Class Templates
         ' The last installed template's preview is looked for in the Model root, not in a theme
         ' folder.
         If File.Exists(vAppPath & "\Model\" & LastTempl & ".jpg") = True Then
-            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Model\" & LastTempl & ".jpg")
+            PictureBox1.Image = ImageFromFile(vAppPath & "\Model\" & LastTempl & ".jpg")
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         End If
         ' The Model path is stripped, so only bare folder names are listed and later appended back
@@ -141,7 +141,7 @@ Public Class Templates
             ' "blue.jpg". Windows file lookups ignore case, so the preview is still found.
             pic = Replace(LCase(pic), ".zip", ".jpg")
             If File.Exists(vAppPath & "\Model\" & FolderComboBox.Text & "\" & pic) = True Then
-                PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\Model\" & FolderComboBox.Text & "\" & pic)
+                PictureBox1.Image = ImageFromFile(vAppPath & "\Model\" & FolderComboBox.Text & "\" & pic)
                 PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             Else
                 PictureBox1.Image = Nothing
@@ -369,7 +369,7 @@ Public Class Templates
 
             ' The preview box is switched to a neutral picture while the template's own files are
             ' being renamed.
-            PictureBox1.Image = System.Drawing.Image.FromFile(vAppPath & "\blank.gif")
+            PictureBox1.Image = ImageFromFile(vAppPath & "\blank.gif")
             System.Windows.Forms.Application.DoEvents()
             Dim NewTemplateName As String = ""
             If vLanguage = "Portuguese" Then

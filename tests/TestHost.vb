@@ -12,6 +12,7 @@ Public Module TestHost
     Private vUi As Control
     Private vUiThread As Thread
     Private ReadOnly vHandled As New HashSet(Of Form)
+    Private ReadOnly vSeen As New Dictionary(Of Form, Date)
 
     Private Sub StartUi()
         ' Application.Exit (an expired trial) ends the loop: a new one is started then.
@@ -48,6 +49,13 @@ Public Module TestHost
         If vError IsNot Nothing Then Throw New Exception(vError.Message, vError)
     End Sub
 
+    ''' <summary>True while the UI thread's message loop runs; Application.Exit (the program ending) stops it.</summary>
+    Public ReadOnly Property UiRunning As Boolean
+        Get
+            Return vUiThread IsNot Nothing AndAlso vUiThread.Join(5000) = False
+        End Get
+    End Property
+
     ''' <summary>Lets the message loop run for a while (timers, posted events, modal answers).</summary>
     Public Sub Pump(ByVal vMilliseconds As Integer)
         OnUi(Sub()
@@ -60,6 +68,8 @@ Public Module TestHost
     End Sub
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog shown again later is answered again.
+        vHandled.RemoveWhere(Function(f) Not f.Visible)
         For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not vForm.Visible OrElse Not vForm.Modal OrElse vHandled.Contains(vForm) Then Continue For
             If vForm.GetType().Name = "MessageBoxForm" Then
@@ -73,17 +83,48 @@ Public Module TestHost
                 vButton.PerformClick()
             ElseIf DialogHandler IsNot Nothing AndAlso DialogHandler(vForm) Then
                 vHandled.Add(vForm)
+            ElseIf Not vSeen.ContainsKey(vForm) Then
+                vSeen(vForm) = Now
+            ElseIf Now > vSeen(vForm).AddSeconds(20) Then
+                ' A dialog no test answers would hang the run: it is cancelled, and that is recorded.
+                vHandled.Add(vForm)
+                Messages.Add("(unanswered " & vForm.Name & ")")
+                vForm.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
 
-    ''' <summary>Answers the next open or save file dialog with this file.</summary>
-    Public Sub AnswerFileDialog(ByVal vFile As String)
+    ''' <summary>Opens the main window as the program starts it: the trial dialog (30 days left) is passed with "continue free".</summary>
+    Public Function OpenMain() As MDIMain
+        Dim vTitle As String = VALVOFEN.My.MyProject.Application.Info.Title
+        SaveSetting(vTitle, "Settings", "StartDate", Now.ToString())
+        SaveSetting(vTitle, "Settings", "LastStart", Now.AddDays(-1).ToString())
+        SaveSetting(vTitle, "Settings", "TimeLeft", "30")
         DialogHandler = Function(f)
-                            Dim vOwner = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                            If Not TypeOf f Is ProgramRegistration Then Return False
+                            CType(f, ProgramRegistration).ContinueFreeButton.PerformClick()
+                            Return True
+                        End Function
+        Dim vMain As MDIMain = Nothing
+        OnUi(Sub()
+                 vMain = VALVOFEN.My.MyProject.Forms.MDIMain
+                 vMain.Show()
+             End Sub)
+        DialogHandler = Nothing
+        Return vMain
+    End Function
+
+    ''' <summary>Answers the next open or save file dialogs with these files, one each (typed into the dialog's name box); a dialog after them is cancelled.</summary>
+    Public Sub AnswerFileDialog(ByVal ParamArray vFiles() As String)
+        Dim vQueue As New Queue(Of String)(vFiles)
+        Dim vFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        DialogHandler = Function(f)
+                            Dim vOwner = f.GetType().GetField("owner", vFlags)
                             If vOwner Is Nothing OrElse Not TypeOf vOwner.GetValue(f) Is FileDialog Then Return False
-                            CType(vOwner.GetValue(f), FileDialog).FileName = vFile
-                            f.DialogResult = DialogResult.OK
+                            If vQueue.Count = 0 Then f.DialogResult = DialogResult.Cancel : Return True
+                            Dim vDialog As Object = vOwner.GetValue(f)
+                            CType(GetType(FileDialog).GetField("fileNameComboBox", vFlags).GetValue(vDialog), ComboBox).Text = vQueue.Dequeue()
+                            CType(GetType(FileDialog).GetField("openSaveButton", vFlags).GetValue(vDialog), Button).PerformClick()
                             Return True
                         End Function
     End Sub
@@ -95,10 +136,10 @@ Public Module TestHost
         Return vForm.Text
     End Function
 
-    ''' <summary>The folder the program runs from in tests (beside the test assembly).</summary>
+    ''' <summary>The built program's folder (src/bin), whose run-time files each test copies.</summary>
     Public ReadOnly Property ProgramFolder As String
         Get
-            Return Path.GetDirectoryName(GetType(ModuleSCS).Assembly.Location)
+            Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(TestHost).Assembly.Location), "..", "..", "src", "bin"))
         End Get
     End Property
 
@@ -107,12 +148,7 @@ Public Module TestHost
     ''' globals and its connection string point at it. Forms left open by an earlier test are closed first.
     ''' </summary>
     Public Function NewAppFolder() As String
-        OnUi(Sub()
-                 For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                     vForm.Dispose()
-                 Next
-                 Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.GetCultureInfo("en-US")
-             End Sub)
+        CloseAllForms()
         ModuleSCS.vLanguage = "English"
         Messages.Clear()
         Answers.Clear()
@@ -127,6 +163,25 @@ Public Module TestHost
         SetConnection(vData)
         Return vFolder
     End Function
+
+    ''' <summary>Closes every form of the program, as a restart does; the next use of a form makes a new one.</summary>
+    Public Sub CloseAllForms()
+        OnUi(Sub()
+                 For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                     vForm.Dispose()
+                 Next
+                 ' Hidden default instances (dialogs shown before) are dropped too.
+                 Dim vForms As Object = VALVOFEN.My.MyProject.Forms
+                 For Each vField In vForms.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                     If GetType(Form).IsAssignableFrom(vField.FieldType) AndAlso vField.GetValue(vForms) IsNot Nothing Then
+                         CType(vField.GetValue(vForms), Form).Dispose()
+                         vField.SetValue(vForms, Nothing)
+                     End If
+                 Next
+                 Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+             End Sub)
+        Messages.Clear()
+    End Sub
 
     ''' <summary>Points the program's connection string at a database, as File > Open does in the program's configuration.</summary>
     Public Sub SetConnection(ByVal vData As String)

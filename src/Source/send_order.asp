@@ -1,0 +1,30 @@
+<%
+' Order relay of the shop: refuses an order for more than the stock listed in InvData.txt
+' ("ID|stock" lines), otherwise posts the order on to the payment address in its Action field.
+Dim vStock, vFile, vLine, vItem, vField
+Set vStock = CreateObject("Scripting.Dictionary")
+Set vFile = CreateObject("Scripting.FileSystemObject").OpenTextFile(Server.MapPath("VARI=Subfolders"), 1)
+Do While Not vFile.AtEndOfStream
+  vLine = Split(vFile.ReadLine, "|")
+  If UBound(vLine) >= 1 Then vStock(vLine(0)) = CLng(vLine(1))
+Loop
+vFile.Close
+For Each vItem In Split(Request.Form("Inv"), ",")
+  vLine = Split(vItem, ":")
+  If UBound(vLine) >= 1 Then
+    If vStock.Exists(vLine(0)) Then
+      If CLng(vLine(1)) > vStock(vLine(0)) Then
+        Response.Write "Sorry, we have only " & vStock(vLine(0)) & " of an item you ordered."
+        Response.End
+      End If
+    End If
+  End If
+Next
+%>
+<html><body onload="document.forms[0].submit()">
+<form method="post" action="<%= Server.HTMLEncode(Request.Form("Action")) %>">
+<% For Each vField In Request.Form
+  If vField <> "Action" And vField <> "Inv" Then Response.Write "<input type=""hidden"" name=""" & Server.HTMLEncode(vField) & """ value=""" & Server.HTMLEncode(Request.Form(vField)) & """>" & vbCrLf
+Next %>
+</form>
+</body></html>

@@ -1,0 +1,235 @@
+''' <summary>Orders, backup and restore, the import from older versions, undo/redo and the rest of the main window's entries.</summary>
+Public Class OrdersTests
+
+    Private Shared ReadOnly Property Main As MDIMain
+        Get
+            Return PagesTests.Main
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Orders As Orders
+        Get
+            Return VALVOFEN.My.MyProject.Forms.Orders
+        End Get
+    End Property
+
+    ''' <summary>A new program folder holding three orders, with the main window shown.</summary>
+    Private Shared Function ThreeOrders() As String
+        Dim vFolder As String = NewAppFolder()
+        PagesTests.Exec("INSERT INTO Orders (ID, [Order Number], [Name Billing], [Phone Billing], Description, Amount) VALUES " &
+                        "(1, 1001, 'Ann Smith', '555-0101', '1 x Hammer', '10.00'), (2, 1002, 'Bob Jones', '555-0102', '1 x Spade', '12.00'), (3, 1003, 'Cid Moore', '555-0103', '1 x Rake', '8.00')")
+        PagesTests.ShowMain()
+        Return vFolder
+    End Function
+
+    <Fact>
+    Public Sub OrdersAreFoundEditedDeletedAndStepped()
+        ThreeOrders()
+        Dim vFound As New List(Of String)
+        OnUi(Sub()
+                 Main.RestoreToolStripMenuItem.PerformClick()
+                 Orders.OrderNTextBox.Text = "1002"
+                 vFound.Add(Orders.OrdersBindingSource.Count & " " & Orders.OrdersBindingSource.Current("Name Billing"))
+                 Orders.OrderNTextBox.Text = ""
+                 Orders.NameTextBox.Text = "Ann"
+                 vFound.Add(Orders.OrdersBindingSource.Count & " " & Orders.OrdersBindingSource.Current("Name Billing"))
+                 Orders.Name_BillingTextBox.Text = "Ann Taylor"
+                 Orders.ValidateChildren()
+                 Orders.SaveToolStripButton.PerformClick()
+                 Orders.NameTextBox.Text = "Bob"
+                 Orders.DeleteToolStripButton.PerformClick()
+                 Orders.NameTextBox.Text = ""
+                 ' Newest first: 1003, then 1001; stepping stops at either end.
+                 Orders.OrdersBindingSource.MoveFirst()
+                 For Each vButton As ToolStripButton In {Orders.NextToolStripButton, Orders.NextToolStripButton, Orders.PreviousToolStripButton, Orders.PreviousToolStripButton}
+                     vButton.PerformClick()
+                     vFound.Add(Orders.OrdersBindingSource.Current("Order Number"))
+                 Next
+             End Sub)
+        Assert.Equal({"1 Bob Jones", "1 Ann Smith", "1001", "1001", "1003", "1003"}, vFound.ToArray())
+        Assert.Contains("Are you sure you want to delete the order (1002) ?", Messages)
+        Assert.Equal({"Cid Moore", "Ann Taylor"}, Query("SELECT [Name Billing] FROM Orders ORDER BY ID DESC").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AnOrderIsEnteredFromTheDecryptedEmail()
+        ThreeOrders()
+        Dim vEmail As String = Join({"New order from Demo Store", "Order Number: 1004", "Date: 05/01/2024", "Email: dee@example.com",
+            "Billing Address", "Name: Dee Park", "Company: Park & Co", "Address: 1 Main St", "City: Springfield", "State: IL", "Zip: 62701", "Country: USA", "Phone: 555-0104",
+            "Shipping Address", "Name: Eve Park", "Address: 2 Side St", "City: Shelbyville", "State: IL", "Zip: 62565", "Country: USA", "Phone: 555-0105",
+            "Items:", "2 x Hammer  19.00", "1 x Spade  12.00",
+            "SubTotal: 31.00", "Freight: 4.00", "Method: Ground", "Tax: 1.00", "Amount: 36.00",
+            "Type of Payment: Visa", "Name on Card: Dee Park", "Card Number: KJKIL5138889UJLK2777778IUOIU8", "Issuing Bank: First Bank", "Expiration Date: 12/27",
+            "Gift Note: Happy birthday"}, vbCrLf)
+        OnUi(Sub()
+                 Main.EncryptedEmailToolStripMenuItem.PerformClick()
+                 Orders.NewTextBox.Text = vEmail
+                 Orders.ButtonSave.PerformClick()
+             End Sub)
+        Dim vOrder As DataRow = Query("SELECT * FROM Orders WHERE ID = 4").Rows(0)
+        Dim vExpected As New Dictionary(Of String, String) From {{"Order Number", "1004"}, {"Email", "dee@example.com"}, {"Name Billing", "Dee Park"},
+            {"Company Billing", "Park & Co"}, {"Zip Billing", "62701"}, {"Name Shipping", "Eve Park"}, {"City Shipping", "Shelbyville"},
+            {"Phone Shipping", "555-0105"}, {"Description", "2 x Hammer  19.00" & vbCrLf & "1 x Spade  12.00"}, {"SubTotal", "31.00"}, {"Amount", "36.00"},
+            {"Method", "Ground"}, {"Card Number", "4111111211111112"}, {"Issuing Bank", "First Bank"}, {"Extra1FieldName", "Gift Note"}, {"Extra1Field", "Happy birthday"}}
+        For Each vPair In vExpected
+            Assert.Equal(vPair.Key & "=" & vPair.Value, vPair.Key & "=" & CStr(vOrder(vPair.Key)))
+        Next
+        Assert.Contains("Billing Address", CStr(vOrder("Email Order")))
+    End Sub
+
+    <Fact>
+    Public Sub OrdersAreExportedToCsvAndQuickBooks()
+        Dim vFolder As String = ThreeOrders()
+        Dim vOut As String = Directory.CreateDirectory(Path.Combine(vFolder, "export")).FullName
+        OnUi(Sub()
+                 Main.RestoreToolStripMenuItem.PerformClick()
+                 Orders.ExportToolStripButton.PerformClick()
+                 Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
+                 vExport.FromOrderTextBox.Text = "1001"
+                 vExport.ToOrderTextBox.Text = "1002"
+                 vExport.ExporLocationtTextBox.Text = vOut
+                 vExport.ToCSV.Checked = True
+                 vExport.ExportButton.PerformClick()
+                 vExport.ToQB.Checked = True
+                 vExport.QB_InvoiceN_TextBox.Text = "500"
+                 vExport.ExportButton.PerformClick()
+             End Sub)
+        Dim vCsv As String = File.ReadAllText(Directory.GetFiles(vOut, "CSV-*").Single())
+        Dim vIif As String = File.ReadAllText(Directory.GetFiles(vOut, "QB-*").Single())
+        For Each vText As String In {vCsv, vIif}
+            Assert.Contains("Ann Smith", vText)
+            Assert.Contains("Bob Jones", vText)
+            Assert.DoesNotContain("Cid Moore", vText)
+        Next
+        Assert.StartsWith("Order Number,Date,Email", vCsv)
+        Assert.StartsWith("!TRNS", vIif)
+    End Sub
+
+    <Fact>
+    Public Sub TheDatabaseIsBackedUpAndRestored()
+        Dim vFolder As String = ThreeOrders()
+        Dim vBackups As String = Directory.CreateDirectory(Path.Combine(vFolder, "backups")).FullName
+        OnUi(Sub()
+                 Main.PrintPreviewToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.Backup.FolderTextBox.Text = vBackups
+                 VALVOFEN.My.MyProject.Forms.Backup.ButtonBackup.PerformClick()
+             End Sub)
+        Dim vArchive As String = Directory.GetFiles(vBackups, "DemoStore6_*.scs").Single()
+        Assert.Equal(vBackups, GetSetting(VALVOFEN.My.MyProject.Application.Info.Title, "Settings", "BackUpLocation", ""))
+        ' The restore puts the copy beside the open database; "No" keeps the program on the open one.
+        AnswerFileDialog(vArchive)
+        Answers.Enqueue(MsgBoxResult.No)
+        OnUi(Sub() Main.PrintSetupToolStripMenuItem.PerformClick())
+        Dim vCopy As String = Path.Combine(vFolder, "Data", "Copy_DemoStore6.mdb")
+        Assert.Contains("***  Restore Completed Successfully!  ***." & vbCrLf & "Would you like to open the restored database?", Messages)
+        ' Opened by the program, the copy shows the same orders.
+        SetConnection(vCopy)
+        vDataPath = vCopy
+        Dim vNames As String = ""
+        OnUi(Sub()
+                 Main.RestoreToolStripMenuItem.PerformClick()
+                 vNames = String.Join(",", Orders.DemoStore6DataSet.Tables("Orders").Rows.Cast(Of DataRow).Select(Function(r) r("Name Billing")))
+             End Sub)
+        Assert.Equal("Ann Smith,Bob Jones,Cid Moore", vNames)
+    End Sub
+
+    <Fact>
+    Public Sub AnOlderDatabaseIsImportedIntoAnEmptyOne()
+        Dim vFolder As String = NewAppFolder()
+        Directory.CreateDirectory(Path.Combine(vFolder, "old", "Data"))
+        Directory.CreateDirectory(Path.Combine(vFolder, "old", "Images"))
+        File.WriteAllText(Path.Combine(vFolder, "old", "Images", "hammer.gif"), "GIF")
+        Dim vOld As String = Path.Combine(vFolder, "old", "Data", "shop.mdb")
+        PagesTests.Exec(File.ReadAllText(Path.Combine(ProgramFolder, "..", "OldDatabase.sql")), vOld)
+        PagesTests.ShowMain()
+        AnswerFileDialog(Replace(vOld, "/", "\"))
+        OnUi(Sub()
+                 Main.ImportFromV3xOrV4xToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.ImportData.ButtonChange.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.ImportData.ImportButton.PerformClick()
+             End Sub)
+        Assert.Contains("The import process has finished succesfully!", Messages)
+        Dim vCount = Function(vTable As String) CInt(Query("SELECT COUNT(*) FROM " & vTable).Rows(0)(0))
+        Assert.Equal({2, 2, 2, 1, 1, 1, 1, 1}, {vCount("Category"), vCount("Products"), vCount("Options"), vCount("CatExt"), vCount("Related"), vCount("ExPages"), vCount("Orders"), vCount("Images")})
+        Assert.Equal("Bob´s Garden", Query("SELECT Category FROM Category WHERE CatCtrl = 2").Rows(0)(0))
+        Assert.Equal("<p style='color:red'>Old story</p>", Query("SELECT PageText FROM ExPages").Rows(0)(0))
+        Assert.Equal("10", CStr(Query("SELECT KeyName FROM Options WHERE ID = 11").Rows(0)(0)))
+        Assert.Equal("Old Shop", Query("SELECT CompanyName FROM General").Rows(0)(0))
+        Assert.Equal("Illinois", Query("SELECT Location FROM Locations").Rows(0)(0))
+        Assert.Equal("Ann Smith", Query("SELECT [Name Billing] FROM Orders").Rows(0)(0))
+        Assert.True(File.Exists(Path.Combine(vFolder, "Images", "hammer.gif")))
+    End Sub
+
+    <Fact>
+    Public Sub UndoAndRedoActOnTheActiveWindow()
+        NewAppFolder()
+        PagesTests.ShowMain()
+        Dim vSeen As New List(Of String)
+        OnUi(Sub()
+                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.SitePages.HyperlinkToolStripMenuItem1.PerformClick()
+                 Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
+                 vLink.Activate()
+                 vLink.NameTextBox.Text = "Partner"
+                 Main.ToolStripButton1.PerformClick()
+                 vSeen.Add(vLink.NameTextBox.Text)
+                 Main.RedoToolStripMenuItem.PerformClick()
+                 vSeen.Add(vLink.NameTextBox.Text)
+                 Main.UndoToolStripMenuItem.PerformClick()
+                 vSeen.Add(vLink.NameTextBox.Text)
+                 Main.ToolStripButton2.PerformClick()
+                 vSeen.Add(vLink.NameTextBox.Text)
+             End Sub)
+        Assert.Equal({"", "Partner", "", "Partner"}, vSeen.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersionAndTheHelpEntriesFollowTheCode()
+        NewAppFolder()
+        PagesTests.ShowMain()
+        Dim vVersion As String = "", vHelp As String = ""
+        OnUi(Sub()
+                 Main.AboutToolStripMenuItem.PerformClick()
+                 vVersion = VALVOFEN.My.MyProject.Forms.About.LabelVersion.Text
+                 ' Help contents is also the last toolbar button; there is no .chm viewer here.
+                 Main._Toolbar1_Button24.PerformClick()
+                 vHelp = Main.HelpProvider1.HelpNamespace
+                 Main.IndexToolStripMenuItem.PerformClick()
+                 ' The preview button next to Create needs a site built first.
+                 Main._Toolbar1_Button23.PerformClick()
+             End Sub)
+        Assert.Equal("Version 6.0.0.0", vVersion)
+        Assert.Equal(vAppPath & "\Scs.chm", vHelp)
+        Assert.Contains("Sorry! file not found. You must create your site first.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub MistakesTheCodeChecksGiveItsMessages()
+        ThreeOrders()
+        Dim vEnabled As Boolean = True
+        OnUi(Sub()
+                 Main.RestoreToolStripMenuItem.PerformClick()
+                 Orders.ExportToolStripButton.PerformClick()
+                 Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
+                 vExport.ExporLocationtTextBox.Text = vAppPath
+                 vExport.ToCSV.Checked = True
+                 vExport.FromOrderTextBox.Text = ""
+                 vExport.ExportButton.PerformClick()
+                 vExport.FromOrderTextBox.Text = "2000"
+                 vExport.ToOrderTextBox.Text = "1001"
+                 vExport.ExportButton.PerformClick()
+                 ' The reversed range was turned into 2000 to 2000.
+                 Assert.Equal("2000", vExport.ToOrderTextBox.Text)
+             End Sub)
+        PagesTests.Exec("INSERT INTO Products (ID, Name) VALUES (1, 'Hammer')")
+        OnUi(Sub()
+                 Main.ImportFromV3xOrV4xToolStripMenuItem.PerformClick()
+                 vEnabled = VALVOFEN.My.MyProject.Forms.ImportData.ImportButton.Enabled
+             End Sub)
+        Assert.Contains("Please enter an order number to export.", Messages)
+        Assert.Contains("No Order Found ", Messages)
+        Assert.False(vEnabled)
+        Assert.StartsWith("Warning: This is not an empty database", Messages.Last())
+    End Sub
+
+End Class

@@ -1,0 +1,286 @@
+''' <summary>The site's pages: the File menu's standard pages, the page manager, the editor's add-ons, confirmation pages, links, images and themes.</summary>
+Public Class PagesTests
+
+    Friend Shared ReadOnly Property Main As MDIMain
+        Get
+            Return VALVOFEN.My.MyProject.Forms.MDIMain
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Editor As PageEditor
+        Get
+            Return VALVOFEN.My.MyProject.Forms.PageEditor
+        End Get
+    End Property
+
+    Private Shared Function Page(ByVal vType As String) As DataRow
+        Return Query("SELECT * FROM ExPages WHERE Type = '" & vType & "'").Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub EachStandardPageOpensFromItsMenuItemAndIsSaved()
+        NewAppFolder()
+        ShowMain()
+        Dim vTypes() As String = {"STARTUP", "CONTACT", "CHECK", "ABOUT", "PRODUCTS", "CONDITIONS", "STATUS"}
+        Dim vTabs As New List(Of String)
+        OnUi(Sub()
+                 Dim vItems() As ToolStripMenuItem = {Main.StoreFirstPageToolStripMenuItem, Main.ContactUsPageToolStripMenuItem, Main.CheckOutPageToolStripMenuItem,
+                     Main.AboutUsPageToolStripMenuItem, Main.PriceListPageToolStripMenuItem, Main.ConditionsPageToolStripMenuItem, Main.OrderStatusPageToolStripMenuItem}
+                 For i As Integer = 0 To vItems.Length - 1
+                     vItems(i).PerformClick()
+                     vTabs.Add(Editor.AddOnTab.TabPages.Count & If(Editor.AddOnTab.Visible, "shown", "hidden"))
+                     Editor.AxHTMLed1.DocumentHTML = "<p>" & vTypes(i) & " text</p>"
+                     Editor.ButtonApply.PerformClick()
+                 Next
+             End Sub)
+        For Each vType As String In vTypes
+            Assert.Equal("<p>" & vType & " text</p>", Page(vType)("PageText"))
+        Next
+        Assert.Equal("about us", LCase(Page("ABOUT")("Name")))
+        Assert.Equal("status.html", Page("STATUS")("URL"))
+        ' First page: flash and web form; contact: web form and chat; about: web form only; the rest none.
+        Assert.Equal({"2shown", "2shown", "3hidden", "1shown", "3shown", "3hidden", "3hidden"}, vTabs.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PageManagerAddsReordersEditsAndDeletesPagesAndLinks()
+        NewAppFolder()
+        ShowMain()
+        OnUi(Sub()
+                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
+                 vPages.PageToolStripMenuItem1.PerformClick()
+                 Editor.NameTextBox.Text = "Our Story"
+                 Editor.AxHTMLed1.DocumentHTML = "<p>story</p>"
+                 Editor.ButtonOK.PerformClick()
+                 vPages.HyperlinkToolStripMenuItem1.PerformClick()
+                 Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
+                 vLink.LinkTypeTextBox.Text = "_blank"
+                 vLink.NameTextBox.Text = "Partner"
+                 vLink.URLTextBox.Text = "http://127.0.0.1/partner"
+                 vLink.ButtonOK.PerformClick()
+                 ' The link moves above the page.
+                 vPages.ExPagesBindingSource.Position = vPages.ExPagesBindingSource.Find("Name", "Partner")
+                 vPages.UpToolStripButton.PerformClick()
+                 vPages.SaveToolStripButton.PerformClick()
+                 vPages.ExPagesBindingSource.Position = vPages.ExPagesBindingSource.Find("Name", "Our Story")
+                 vPages.ButtonEdit.PerformClick()
+                 Editor.NameTextBox.Text = "Our History"
+                 Editor.ButtonOK.PerformClick()
+             End Sub)
+        Assert.Equal(1, Page("HYPERLINK2")("Position"))
+        Assert.Equal("http://127.0.0.1/partner", Page("HYPERLINK2")("URL"))
+        Assert.Equal(2, Page("EXTRA1")("Position"))
+        Assert.Equal("Our History", Page("EXTRA1")("Name"))
+        Assert.Equal("page1.html", Page("EXTRA1")("URL"))
+        OnUi(Sub()
+                 Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
+                 vPages.ExPagesBindingSource.Position = vPages.ExPagesBindingSource.Find("Name", "Partner")
+                 vPages.ButtonDelete.PerformClick()
+             End Sub)
+        Assert.Contains("Are you sure you want to delete (Partner) ?", Messages)
+        Assert.Equal(0, Query("SELECT * FROM ExPages WHERE Type = 'HYPERLINK2'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PageAddOnsAreSavedWithThePage()
+        NewAppFolder()
+        ShowMain()
+        OnUi(Sub()
+                 Main.StoreFirstPageToolStripMenuItem.PerformClick()
+                 Editor.FlashEnableSizeCheckBox.Checked = True
+                 Editor.FlashWidthTextBox.Text = "400"
+                 Editor.FlashHeightTextBox.Text = "300"
+                 Editor.FlashEnableBgColorCheckBox.Checked = True
+                 Editor.FlashBgColorTextBox.Text = "#FF0000"
+                 Editor.NewFormButton.PerformClick()
+                 Editor.EmailTextBox.Text = "shop@example.com"
+                 Editor.SubjectTextBox.Text = "Question"
+                 Editor.ConfirmationTextBox.Text = "thanks.html"
+                 Editor.ValidateChildren()
+                 Editor.ButtonApply.PerformClick()
+                 Main.ContactUsPageToolStripMenuItem.PerformClick()
+                 Assert.False(Editor.MsnIDTextBox.Enabled)
+                 Editor.MsnEnableCheckBox.Checked = True
+                 Assert.True(Editor.MsnIDTextBox.Enabled)
+                 Editor.MsnIDTextBox.Text = "shop@messenger"
+                 Editor.Msn2ChatCheckBox.Checked = True
+                 Editor.ValidateChildren()
+                 Editor.ButtonApply.PerformClick()
+             End Sub)
+        Dim vAddOn As DataRow = Query("SELECT * FROM AddOn").Rows(0)
+        Assert.Equal({"True", "400", "300", "True", "#FF0000"}, {vAddOn("FlashEnableSize"), vAddOn("FlashWidth"), vAddOn("FlashHeight"), vAddOn("FlashEnableBgColor"), vAddOn("FlashBgColor")}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Contains("<!--WEB-START-FORM-SCS-->", CStr(Page("STARTUP")("PageText")))
+        Assert.Contains("name=email", CStr(Page("STARTUP")("PageText")))
+        Assert.Equal("shop@example.com", Page("STARTUP")("Email"))
+        Assert.Equal("thanks.html", Page("STARTUP")("ConfURL"))
+        Dim vChats As DataRow = Query("SELECT * FROM Chats").Rows(0)
+        Assert.Equal({"True", "shop@messenger", "True"}, {CStr(vChats("MsnEnable")), CStr(vChats("MsnID")), CStr(vChats("Msn2Chat"))})
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmationPagesArePickedOrCreated()
+        NewAppFolder()
+        ShowMain()
+        Dim vCreated As String = "", vPicked As String = "", vPayPal As String = ""
+        OnUi(Sub()
+                 Main.ContactUsPageToolStripMenuItem.PerformClick()
+                 Editor.GetPageButton.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.GetConfirmationPage.CreateButton.PerformClick()
+                 vCreated = Editor.ConfirmationTextBox.Text
+                 Editor.GetPageButton.PerformClick()
+                 Dim vPicker = VALVOFEN.My.MyProject.Forms.GetConfirmationPage
+                 If vPicker.SelectOK.Text <> "Insert" Then vPicker.SelectOK.PerformClick()
+                 vPicker.ExPagesBindingSource.Position = vPicker.ExPagesBindingSource.Find("URL", "contact.html")
+                 vPicker.SelectOK.PerformClick()
+                 vPicked = Editor.ConfirmationTextBox.Text
+                 ' The PayPal return page, as General Information asks for it.
+                 vPicker = VALVOFEN.My.MyProject.Forms.GetConfirmationPage
+                 vPicker.MdiParent = Main
+                 vPicker.Show()
+                 vPicker.TextBoxType.Text = "PAYPAL_COMPLETE"
+                 vPicker.CreateButton.PerformClick()
+                 vPayPal = VALVOFEN.My.MyProject.Forms.GeneralInformation.GroupName2TextBox.Text
+             End Sub)
+        Assert.Equal("page1.html", vCreated)
+        Assert.Equal("Confirmation", Page("EXTRA1")("Name"))
+        Assert.Equal("True", CStr(Page("EXTRA1")("DisableLink")))
+        Assert.Equal("contact.html", vPicked)
+        Assert.Equal("page2.html", vPayPal)
+        Assert.Equal("Payment Confirmation", Page("EXTRA2")("Name"))
+    End Sub
+
+    <Fact>
+    Public Sub LinksAndTheImageListAreEditedAndSaved()
+        NewAppFolder()
+        ShowMain()
+        Exec("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
+        OnUi(Sub()
+                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.SitePages.ButtonEdit.PerformClick()
+                 Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
+                 vLink.URLTextBox.Text = "http://127.0.0.1/b"
+                 vLink.TopLinkCheckBox.Checked = True
+                 vLink.ButtonOK.PerformClick()
+                 Main.ImageControlListToolStripMenuItem.PerformClick()
+                 Dim vList = VALVOFEN.My.MyProject.Forms.ImageControl
+                 vList.NewToolbarButton.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner.gif"
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
+                 vList.EditToolbarButton.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner2.gif"
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
+             End Sub)
+        Assert.Equal("http://127.0.0.1/b", Page("HYPERLINK1")("URL"))
+        Assert.Equal("True", CStr(Page("HYPERLINK1")("TopLink")))
+        Dim vImage As DataRow = Query("SELECT * FROM Images").Rows(0)
+        Assert.Equal({"banner2.gif", "EXTRA"}, {vImage("Name"), vImage("Location")})
+    End Sub
+
+    <Fact>
+    Public Sub ImagesOfAPageJoinTheImageList()
+        NewAppFolder()
+        ShowMain()
+        OnUi(Sub()
+                 Main.AboutUsPageToolStripMenuItem.PerformClick()
+                 Editor.AxHTMLed1.DocumentHTML = "<img src=""file:///" & Replace(vAppPath, "\", "/") & "/Images/team.jpg""><img src='http://127.0.0.1/far.png'>"
+                 Editor.ButtonApply.PerformClick()
+             End Sub)
+        Assert.Equal("<img src=""team.jpg""><img src='http://127.0.0.1/far.png'>", Page("ABOUT")("PageText"))
+        Assert.Equal({"team.jpg"}, Query("SELECT Name FROM Images").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ThemesAreInstalledEditedSavedRenamedAndDeleted()
+        Dim vFolder As String = NewAppFolder()
+        ShowMain()
+        Dim vTheme As String = Directory.CreateDirectory(Path.Combine(vFolder, "theme")).FullName
+        File.WriteAllText(Path.Combine(vTheme, "Model.html"), "<html><body>Blue</body></html>")
+        Directory.CreateDirectory(Path.Combine(vFolder, "Model", "ScSv6 Themes"))
+        Call New ZipHelper().AddFilesToZip(Path.Combine(vFolder, "Model", "ScSv6 Themes", "Blue.zip"), vTheme, "Model.html", False, "")
+        Answers.Enqueue(MsgBoxResult.No)
+        ' The rename asks for the new name.
+        DialogHandler = Function(f)
+                            Dim vBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                            If vBox Is Nothing Then Return False
+                            vBox.Text = "Crimson"
+                            f.AcceptButton.PerformClick()
+                            Return True
+                        End Function
+        Dim vCostume As String = Path.Combine(vFolder, "Model", "Costume Themes")
+        Dim vAfterSave As String = ""
+        OnUi(Sub()
+                 Main.TemplatesToolStripMenuItem.PerformClick()
+                 Dim vThemes = VALVOFEN.My.MyProject.Forms.Templates
+                 vThemes.ListBox1.SelectedItem = "Blue.zip"
+                 vThemes.ButtonInstall.PerformClick()
+                 vThemes.ButtonEdit.PerformClick()
+                 Dim vEditor = VALVOFEN.My.MyProject.Forms.TemplateEditor
+                 vEditor.AxHTMLed1.DocumentHTML = "<html><body>Red</body></html>"
+                 vEditor.NameTextBox.Text = "Red"
+                 vEditor.ButtonSave.PerformClick()
+                 vAfterSave = File.ReadAllText(Path.Combine(vFolder, "Source", "Model.html"))
+                 vThemes.ListBox1.SelectedItem = "Red.zip"
+                 vThemes.ButtonRename.PerformClick()
+             End Sub)
+        Assert.Contains("Red", vAfterSave)
+        Assert.Contains("Template successfully installed.", Messages(0))
+        Assert.True(File.Exists(Path.Combine(vCostume, "Crimson.zip")))
+        Assert.False(File.Exists(Path.Combine(vCostume, "Red.zip")))
+        Dim vUnpacked As String = Path.Combine(vFolder, "unpacked")
+        Call New ZipHelper().ExtractFilesFromZip(Path.Combine(vCostume, "Crimson.zip"), vUnpacked, "")
+        Assert.Contains("Red", File.ReadAllText(Path.Combine(vUnpacked, "Model.html")))
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.Templates.ListBox1.SelectedItem = "Crimson.zip"
+                 VALVOFEN.My.MyProject.Forms.Templates.ButtonDelete.PerformClick()
+             End Sub)
+        Assert.False(File.Exists(Path.Combine(vCostume, "Crimson.zip")))
+    End Sub
+
+    <Fact>
+    Public Sub APageWithoutANameAndLettersInTheFlashSizeAreRefused()
+        NewAppFolder()
+        ShowMain()
+        Dim vLetter As New KeyPressEventArgs("a"c), vDigit As New KeyPressEventArgs("5"c)
+        OnUi(Sub()
+                 Main.StoreFirstPageToolStripMenuItem.PerformClick()
+                 Editor.NameTextBox.Text = ""
+                 Editor.AxHTMLed1.DocumentHTML = "<p>unnamed</p>"
+                 Editor.ButtonApply.PerformClick()
+                 Dim vOnKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                 vOnKeyPress.Invoke(Editor.FlashWidthTextBox, {vLetter})
+                 vOnKeyPress.Invoke(Editor.FlashHeightTextBox, {vDigit})
+             End Sub)
+        Assert.Contains("The link must have a name.", Messages)
+        Assert.Equal("First Page", Page("STARTUP")("Name"))
+        Assert.True(IsDBNull(Page("STARTUP")("PageText")) OrElse CStr(Page("STARTUP")("PageText")) = "")
+        Assert.True(vLetter.Handled)
+        Assert.False(vDigit.Handled)
+    End Sub
+
+    ''' <summary>Shows the main window as the program starts it, going on free in a 30-day trial.</summary>
+    Friend Shared Sub ShowMain()
+        Dim vTitle As String = VALVOFEN.My.MyProject.Application.Info.Title
+        SaveSetting(vTitle, "Settings", "StartDate", Now.ToString())
+        SaveSetting(vTitle, "Settings", "LastStart", Now.AddDays(-1).ToString())
+        SaveSetting(vTitle, "Settings", "TimeLeft", "30")
+        DialogHandler = Function(f)
+                            If Not TypeOf f Is ProgramRegistration Then Return False
+                            CType(f, ProgramRegistration).ContinueFreeButton.PerformClick()
+                            Return True
+                        End Function
+        OnUi(Sub() Main.Show())
+        DialogHandler = Nothing
+    End Sub
+
+    ''' <summary>Runs one SQL statement on the test's database, as another program would.</summary>
+    Friend Shared Sub Exec(ByVal vSql As String, Optional ByVal vData As String = Nothing)
+        Using vConnection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & If(vData, vDataPath))
+            vConnection.Open()
+            Using vCommand As New Mono.Data.Sqlite.SqliteCommand(vSql, vConnection)
+                vCommand.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+End Class
