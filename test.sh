@@ -16,7 +16,11 @@ if [ -n "$missing" ]; then
 fi
 
 dotnet build tests/VALVOFEN.Tests.vbproj -nologo -v q
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+# The runner gets a copy of its own: the tests write the program's configuration (the open database)
+# into the configuration file of the running executable, as File > Open does.
+mkdir -p tests/bin/runner
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* tests/bin/runner/
+runner=tests/bin/runner/xunit.console.exe
 status=0
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/VALVOFEN.Tests.dll -parallel none -noshadow -verbose -xml tests/bin/results.xml || status=$?
 python3 - <<'PY'

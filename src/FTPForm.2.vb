@@ -77,8 +77,10 @@ Partial Public Class FTPForm
             cmboDrive.Text = Mid(vAppPath, 1, 3)
             CurrentLocalDirectory = vAppPath & "\Out"
             loadLocalDirectory(String.Empty)
-            txtHost.Text = GetReg("KellermanSoftware", "Kellerman FTP", "Host")
-            txtLogin.Text = GetReg("KellermanSoftware", "Kellerman FTP", "Login")
+            ' The host and login saved in General (FtpLogin) come first; the registry keeps the last
+            ' ones used here (saved on closing) for when General has none.
+            If txtHost.Text = "" Then txtHost.Text = GetReg("KellermanSoftware", "Kellerman FTP", "Host")
+            If txtLogin.Text = "" Then txtLogin.Text = GetReg("KellermanSoftware", "Kellerman FTP", "Login")
             ProgressTransfer.Value = 0
         Catch ex As Exception
             ' A failure at any step skips the rest of the block, so later fields such as host and

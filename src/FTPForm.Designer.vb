@@ -797,7 +797,8 @@ Partial Class FTPForm
         'ProgressTransfer
         '
         resources.ApplyResources(Me.ProgressTransfer, "ProgressTransfer")
-        Me.ProgressTransfer.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.GeneralBindingSource, "PathFTP", True))
+        ' Not bound to General's text column PathFTP (often ""): under Mono a value the bar cannot take
+        ' as its Value stops every General field of the form from showing. The code sets the bar itself.
         Me.ProgressTransfer.Name = "ProgressTransfer"
         '
         'GeneralTableAdapter

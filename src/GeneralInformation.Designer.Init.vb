@@ -1865,6 +1865,7 @@ Partial Class GeneralInformation
         'FieldName1TextBox
         '
         Me.FieldName1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName1", True))
+        Me.FieldName1TextBox.Enabled = False
         Me.FieldName1TextBox.Location = New System.Drawing.Point(90, 26)
         Me.FieldName1TextBox.Name = "FieldName1TextBox"
         Me.FieldName1TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1872,6 +1873,7 @@ Partial Class GeneralInformation
         'FieldSize1TextBox
         '
         Me.FieldSize1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize1", True))
+        Me.FieldSize1TextBox.Enabled = False
         Me.FieldSize1TextBox.Location = New System.Drawing.Point(310, 26)
         Me.FieldSize1TextBox.Name = "FieldSize1TextBox"
         Me.FieldSize1TextBox.Size = New System.Drawing.Size(50, 20)
@@ -1889,6 +1891,7 @@ Partial Class GeneralInformation
         'FieldName2TextBox
         '
         Me.FieldName2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName2", True))
+        Me.FieldName2TextBox.Enabled = False
         Me.FieldName2TextBox.Location = New System.Drawing.Point(90, 48)
         Me.FieldName2TextBox.Name = "FieldName2TextBox"
         Me.FieldName2TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1896,6 +1899,7 @@ Partial Class GeneralInformation
         'FieldSize2TextBox
         '
         Me.FieldSize2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize2", True))
+        Me.FieldSize2TextBox.Enabled = False
         Me.FieldSize2TextBox.Location = New System.Drawing.Point(310, 48)
         Me.FieldSize2TextBox.Name = "FieldSize2TextBox"
         Me.FieldSize2TextBox.Size = New System.Drawing.Size(50, 20)
@@ -1913,6 +1917,7 @@ Partial Class GeneralInformation
         'FieldName3TextBox
         '
         Me.FieldName3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName3", True))
+        Me.FieldName3TextBox.Enabled = False
         Me.FieldName3TextBox.Location = New System.Drawing.Point(90, 70)
         Me.FieldName3TextBox.Name = "FieldName3TextBox"
         Me.FieldName3TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1920,6 +1925,7 @@ Partial Class GeneralInformation
         'FieldSize3TextBox
         '
         Me.FieldSize3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize3", True))
+        Me.FieldSize3TextBox.Enabled = False
         Me.FieldSize3TextBox.Location = New System.Drawing.Point(310, 70)
         Me.FieldSize3TextBox.Name = "FieldSize3TextBox"
         Me.FieldSize3TextBox.Size = New System.Drawing.Size(50, 20)
@@ -1937,6 +1943,7 @@ Partial Class GeneralInformation
         'FieldName4TextBox
         '
         Me.FieldName4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName4", True))
+        Me.FieldName4TextBox.Enabled = False
         Me.FieldName4TextBox.Location = New System.Drawing.Point(90, 92)
         Me.FieldName4TextBox.Name = "FieldName4TextBox"
         Me.FieldName4TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1944,6 +1951,7 @@ Partial Class GeneralInformation
         'FieldSize4TextBox
         '
         Me.FieldSize4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize4", True))
+        Me.FieldSize4TextBox.Enabled = False
         Me.FieldSize4TextBox.Location = New System.Drawing.Point(310, 92)
         Me.FieldSize4TextBox.Name = "FieldSize4TextBox"
         Me.FieldSize4TextBox.Size = New System.Drawing.Size(50, 20)
@@ -1961,6 +1969,7 @@ Partial Class GeneralInformation
         'FieldName5TextBox
         '
         Me.FieldName5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName5", True))
+        Me.FieldName5TextBox.Enabled = False
         Me.FieldName5TextBox.Location = New System.Drawing.Point(90, 114)
         Me.FieldName5TextBox.Name = "FieldName5TextBox"
         Me.FieldName5TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1968,6 +1977,7 @@ Partial Class GeneralInformation
         'FieldSize5TextBox
         '
         Me.FieldSize5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize5", True))
+        Me.FieldSize5TextBox.Enabled = False
         Me.FieldSize5TextBox.Location = New System.Drawing.Point(310, 114)
         Me.FieldSize5TextBox.Name = "FieldSize5TextBox"
         Me.FieldSize5TextBox.Size = New System.Drawing.Size(50, 20)
@@ -1985,6 +1995,7 @@ Partial Class GeneralInformation
         'FieldName6TextBox
         '
         Me.FieldName6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName6", True))
+        Me.FieldName6TextBox.Enabled = False
         Me.FieldName6TextBox.Location = New System.Drawing.Point(90, 136)
         Me.FieldName6TextBox.Name = "FieldName6TextBox"
         Me.FieldName6TextBox.Size = New System.Drawing.Size(210, 20)
@@ -1992,6 +2003,7 @@ Partial Class GeneralInformation
         'FieldSize6TextBox
         '
         Me.FieldSize6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize6", True))
+        Me.FieldSize6TextBox.Enabled = False
         Me.FieldSize6TextBox.Location = New System.Drawing.Point(310, 136)
         Me.FieldSize6TextBox.Name = "FieldSize6TextBox"
         Me.FieldSize6TextBox.Size = New System.Drawing.Size(50, 20)
@@ -2009,6 +2021,7 @@ Partial Class GeneralInformation
         'FieldName7TextBox
         '
         Me.FieldName7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName7", True))
+        Me.FieldName7TextBox.Enabled = False
         Me.FieldName7TextBox.Location = New System.Drawing.Point(90, 158)
         Me.FieldName7TextBox.Name = "FieldName7TextBox"
         Me.FieldName7TextBox.Size = New System.Drawing.Size(210, 20)
@@ -2016,6 +2029,7 @@ Partial Class GeneralInformation
         'FieldSize7TextBox
         '
         Me.FieldSize7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize7", True))
+        Me.FieldSize7TextBox.Enabled = False
         Me.FieldSize7TextBox.Location = New System.Drawing.Point(310, 158)
         Me.FieldSize7TextBox.Name = "FieldSize7TextBox"
         Me.FieldSize7TextBox.Size = New System.Drawing.Size(50, 20)
@@ -2033,6 +2047,7 @@ Partial Class GeneralInformation
         'FieldName8TextBox
         '
         Me.FieldName8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldName8", True))
+        Me.FieldName8TextBox.Enabled = False
         Me.FieldName8TextBox.Location = New System.Drawing.Point(90, 180)
         Me.FieldName8TextBox.Name = "FieldName8TextBox"
         Me.FieldName8TextBox.Size = New System.Drawing.Size(210, 20)
@@ -2040,6 +2055,7 @@ Partial Class GeneralInformation
         'FieldSize8TextBox
         '
         Me.FieldSize8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormFieldsBindingSource, "FieldSize8", True))
+        Me.FieldSize8TextBox.Enabled = False
         Me.FieldSize8TextBox.Location = New System.Drawing.Point(310, 180)
         Me.FieldSize8TextBox.Name = "FieldSize8TextBox"
         Me.FieldSize8TextBox.Size = New System.Drawing.Size(50, 20)

@@ -89,6 +89,14 @@ Partial Public Class MDIMain
     End Sub
 
 
+#Region "Upload (FTP Transfer)"
+    Private Sub UploadFTPTransferToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UploadFTPTransferToolStripMenuItem.Click
+        FTPForm.MdiParent = Me
+        FTPForm.Show()
+        FTPForm.BringToFront()
+    End Sub
+#End Region
+
 #Region "Sites Remoto"
     Private Sub RemoteSupporteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoteSupporteToolStripMenuItem.Click
         Browser.MdiParent = Me

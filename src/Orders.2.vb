@@ -192,7 +192,8 @@ Partial Public Class Orders
                 vColumn = ""
             ElseIf vColon = 0 Then
                 If vColumn = "Description" And vLine <> "" Then
-                    vOrder("Description") = Trim(vOrder("Description") & vbCrLf & vLine)
+                    If Not IsDBNull(vOrder("Description")) AndAlso vOrder("Description") <> "" Then vLine = vOrder("Description") & vbCrLf & vLine
+                    vOrder("Description") = vLine
                 End If
             Else
                 Dim vLabel As String = Trim(Mid(vLine, 1, vColon - 1))
@@ -219,6 +220,16 @@ Partial Public Class Orders
             End If
         Next
         vOrder.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew leaves the position where it was, where .NET moves it to the new
+    ''' row that the code then fills through the bound boxes; this moves it there.
+    ''' </summary>
+    Private Sub OrdersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrdersBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < OrdersBindingSource.Count Then
+            If CType(OrdersBindingSource.List(e.NewIndex), DataRowView).IsNew Then OrdersBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
 End Class

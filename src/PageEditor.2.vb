@@ -105,6 +105,11 @@ Partial Public Class PageEditor
             ExtraButton.ImageIndex = 1
         Else
             AddOnTab.Visible = True
+            ' Mono leaves the selected page hidden when the tab before it was removed; selecting it
+            ' again shows it.
+            Dim vTab As Integer = AddOnTab.SelectedIndex
+            AddOnTab.SelectedIndex = -1
+            AddOnTab.SelectedIndex = vTab
             PagePanel.Height = AddOnTab.Top - PagePanel.Top
             ExtraButton.ImageIndex = 0
         End If

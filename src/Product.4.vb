@@ -177,6 +177,7 @@ Partial Public Class Product
     ''' Mono's stand-in fixes for the bound forms, called from their Load before any Fill. The designers
     ''' bind check boxes' CheckState to Boolean columns, a conversion Mono's Binding cannot make (it
     ''' throws on the first row): True/False become Checked/Unchecked, DBNull Indeterminate, and back.
+    ''' Nor can it put DBNull into a number property (a NumericUpDown's Value): it shows 0 instead.
     ''' What every binding puts into its box is also kept, for WriteBoundValues.
     ''' </summary>
     Friend Shared Sub BindCheckStates(ByVal vParent As Control)
@@ -186,6 +187,7 @@ Partial Public Class Product
                     AddHandler vBinding.Format, AddressOf FormatCheckState
                     AddHandler vBinding.Parse, AddressOf ParseCheckState
                 End If
+                AddHandler vBinding.Format, AddressOf FormatNull
                 AddHandler vBinding.Format, AddressOf RememberShown
             Next
             BindCheckStates(vControl)
@@ -194,6 +196,10 @@ Partial Public Class Product
 
     Private Shared Sub FormatCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is Boolean Then e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked) Else e.Value = CheckState.Indeterminate
+    End Sub
+
+    Private Shared Sub FormatNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) AndAlso e.DesiredType.IsValueType Then e.Value = Activator.CreateInstance(e.DesiredType)
     End Sub
 
     Private Shared Sub ParseCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)

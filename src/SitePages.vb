@@ -686,4 +686,14 @@ Public Class SitePages
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew leaves the position where it was, where .NET moves it to the new
+    ''' row that the code then fills through the bound boxes; this moves it there.
+    ''' </summary>
+    Private Sub ExPagesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ExPagesBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < ExPagesBindingSource.Count Then
+            If CType(ExPagesBindingSource.List(e.NewIndex), DataRowView).IsNew Then ExPagesBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
 End Class

@@ -44,10 +44,10 @@ Public Class Templates
             PictureBox1.Image = ImageFromFile(vAppPath & "\Model\" & LastTempl & ".jpg")
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         End If
-        ' The Model path is stripped, so only bare folder names are listed and later appended back
-        ' onto the path.
+        ' Only bare folder names are listed and later appended back onto the path (the path's own
+        ' separators may be "/" here, so the name is taken rather than the Model path stripped).
         For Each foundFolder As String In My.Computer.FileSystem.GetDirectories(vAppPath & "\Model\")
-            FolderComboBox.Items.Add(Replace(foundFolder, vAppPath & "\Model\", ""))
+            FolderComboBox.Items.Add(IO.Path.GetFileName(foundFolder))
         Next
 
         ' If no folder was ever saved, the default theme folder is used.

@@ -108,16 +108,22 @@ Public Class CreateTests
         Dim vStyles() As String = {"Standard Menu", "Drop-Down Menu", "Tree View Menu", "Rollover Menu"}
         Dim vMarks() As String = {"class=""stdmenu""", "<option value=""cat1.html"">", "d.add(2,1,'Hand Tools','cat2.html');", "<ul class=""glossymenu"">"}
         For i As Integer = 0 To vStyles.Length - 1
-            Dim vGroups As New List(Of Boolean)
             OnUi(Sub()
-                     Create.TabControl1.SelectTab(Create.TabPage2)
                      Create.StyleMenuComboBox.Text = vStyles(i)
-                     vGroups.AddRange({Create.StyleGroup1.Visible, Create.StyleGroup2.Visible, Create.StyleGroup3.Visible, Create.StyleGroup4.Visible})
                      Create.ButtonStart.PerformClick()
                  End Sub)
-            Assert.Equal(Enumerable.Range(0, 4).Select(Function(n) n = i).ToArray(), vGroups.ToArray())
             Assert.Contains(vMarks(i), Out(vFolder, "cat2.html"))
         Next
+        ' Each style shows its own settings group.
+        Dim vGroups As New List(Of String)
+        OnUi(Sub()
+                 Create.TabControl1.SelectTab(Create.TabPage2)
+                 For Each vStyle As String In vStyles
+                     Create.StyleMenuComboBox.Text = vStyle
+                     vGroups.Add(String.Concat({Create.StyleGroup1, Create.StyleGroup2, Create.StyleGroup3, Create.StyleGroup4}.Select(Function(g) If(g.Visible, "1", "0"))))
+                 Next
+             End Sub)
+        Assert.Equal({"1000", "0100", "0010", "0001"}, vGroups.ToArray())
     End Sub
 
     <Fact>

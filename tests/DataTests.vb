@@ -85,7 +85,8 @@ Assert.True(Query("SELECT * FROM Category").Columns.Contains("Layout"))
             ' The exit disposes the main window under the click.
         End Try
         Assert.Empty(Messages)
-        Assert.False(UiRunning)
+        ' Application.Exit has closed the program's windows.
+        Assert.False(vMain.Visible)
         Dim vRepair As Process = Nothing
         For vTry As Integer = 1 To 50
             vRepair = Process.GetProcesses().FirstOrDefault(Function(p) CommandLine(p).Contains(vFolder & "/Repair.exe") OrElse CommandLine(p).Contains(vFolder & "\Repair.exe"))

@@ -290,6 +290,7 @@ Public Class GeneralInformationTests
         OnUi(Sub()
                  Main.ToolStripMenuItem3.PerformClick()
                  Dim vSocial = VALVOFEN.My.MyProject.Forms.SocialNetwork
+                 vSocial.TabControl1.SelectedTab = vSocial.TabPage2
                  vSocial.TW_viaTextBox.Text = "acmetools"
                  vSocial.FB_EnableCheckBox.Checked = False
                  vSocial.ValidateChildren()

@@ -33,8 +33,9 @@ Public Class OrdersTests
                  Orders.OrderNTextBox.Text = ""
                  Orders.NameTextBox.Text = "Ann"
                  vFound.Add(Orders.OrdersBindingSource.Count & " " & Orders.OrdersBindingSource.Current("Name Billing"))
+                 Orders.EditToolStripButton.PerformClick()
                  Orders.Name_BillingTextBox.Text = "Ann Taylor"
-                 Orders.ValidateChildren()
+                 Orders.ValidateChildren(ValidationConstraints.None)
                  Orders.SaveToolStripButton.PerformClick()
                  Orders.NameTextBox.Text = "Bob"
                  Orders.DeleteToolStripButton.PerformClick()
@@ -140,7 +141,7 @@ Public Class OrdersTests
         Directory.CreateDirectory(Path.Combine(vFolder, "old", "Images"))
         File.WriteAllText(Path.Combine(vFolder, "old", "Images", "hammer.gif"), "GIF")
         Dim vOld As String = Path.Combine(vFolder, "old", "Data", "shop.mdb")
-        PagesTests.Exec(File.ReadAllText(Path.Combine(ProgramFolder, "..", "OldDatabase.sql")), vOld)
+        PagesTests.Exec(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(OrdersTests).Assembly.Location), "..", "OldDatabase.sql")), vOld)
         PagesTests.ShowMain()
         AnswerFileDialog(Replace(vOld, "/", "\"))
         OnUi(Sub()

@@ -97,15 +97,17 @@ Public Class PagesTests
                  Editor.EmailTextBox.Text = "shop@example.com"
                  Editor.SubjectTextBox.Text = "Question"
                  Editor.ConfirmationTextBox.Text = "thanks.html"
-                 Editor.ValidateChildren()
+                 Editor.SmtpFormTextBox.Text = "127.0.0.1"
+                 Editor.ValidateChildren(ValidationConstraints.None)
                  Editor.ButtonApply.PerformClick()
                  Main.ContactUsPageToolStripMenuItem.PerformClick()
+                 Editor.AddOnTab.SelectedTab = Editor.TabPage10
                  Assert.False(Editor.MsnIDTextBox.Enabled)
                  Editor.MsnEnableCheckBox.Checked = True
                  Assert.True(Editor.MsnIDTextBox.Enabled)
                  Editor.MsnIDTextBox.Text = "shop@messenger"
                  Editor.Msn2ChatCheckBox.Checked = True
-                 Editor.ValidateChildren()
+                 Editor.ValidateChildren(ValidationConstraints.None)
                  Editor.ButtonApply.PerformClick()
              End Sub)
         Dim vAddOn As DataRow = Query("SELECT * FROM AddOn").Rows(0)
@@ -194,10 +196,8 @@ Public Class PagesTests
     Public Sub ThemesAreInstalledEditedSavedRenamedAndDeleted()
         Dim vFolder As String = NewAppFolder()
         ShowMain()
-        Dim vTheme As String = Directory.CreateDirectory(Path.Combine(vFolder, "theme")).FullName
-        File.WriteAllText(Path.Combine(vTheme, "Model.html"), "<html><body>Blue</body></html>")
-        Directory.CreateDirectory(Path.Combine(vFolder, "Model", "ScSv6 Themes"))
-        Call New ZipHelper().AddFilesToZip(Path.Combine(vFolder, "Model", "ScSv6 Themes", "Blue.zip"), vTheme, "Model.html", False, "")
+        ' The program's folder holds its theme in Model\ScSv6 Themes, and the folder for the user's own themes.
+        Directory.CreateDirectory(Path.Combine(vFolder, "Model", "Costume Themes"))
         Answers.Enqueue(MsgBoxResult.No)
         ' The rename asks for the new name.
         DialogHandler = Function(f)
@@ -212,7 +212,7 @@ Public Class PagesTests
         OnUi(Sub()
                  Main.TemplatesToolStripMenuItem.PerformClick()
                  Dim vThemes = VALVOFEN.My.MyProject.Forms.Templates
-                 vThemes.ListBox1.SelectedItem = "Blue.zip"
+                 vThemes.ListBox1.SelectedItem = "001 ScSv6 Theme.zip"
                  vThemes.ButtonInstall.PerformClick()
                  vThemes.ButtonEdit.PerformClick()
                  Dim vEditor = VALVOFEN.My.MyProject.Forms.TemplateEditor

@@ -1,0 +1,233 @@
+''' <summary>FTP: the upload window, the login settings, the inventory upload and the online update, against a local FTP server.</summary>
+Public Class FtpTests
+    Implements IClassFixture(Of FtpTests.Server)
+
+    ''' <summary>Debian's pyftpdlib on 127.0.0.1, on a free port and on port 21 (the port Inventory fixes), serving a temp folder to "shop"/"secret".</summary>
+    Public Class Server
+        Implements IDisposable
+        Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "valvofen-ftp", Guid.NewGuid().ToString("N"))
+        Public ReadOnly Port As Integer
+        Private ReadOnly vProcess As Process
+
+        Public Sub New()
+            Directory.CreateDirectory(Root)
+            Dim vFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            vFree.Start()
+            Port = CType(vFree.LocalEndpoint, Net.IPEndPoint).Port
+            vFree.Stop()
+            Dim vScript As String = Root & ".py"
+            ' The server ends with the test run: when its input closes.
+            File.WriteAllLines(vScript, {"import sys, os, logging, threading",
+                "from pyftpdlib.authorizers import DummyAuthorizer", "from pyftpdlib.handlers import FTPHandler", "from pyftpdlib.servers import FTPServer",
+                "logging.basicConfig(level=logging.ERROR)",
+                "a = DummyAuthorizer()", "a.add_user('shop', 'secret', sys.argv[1], perm='elradfmwMT')", "FTPHandler.authorizer = a", "FTPHandler.auth_failed_timeout = 0",
+                "s = FTPServer(('127.0.0.1', int(sys.argv[2])), FTPHandler)",
+                "try:", "    FTPServer(('127.0.0.1', 21), FTPHandler)", "except OSError:", "    pass",
+                "threading.Thread(target=lambda: (sys.stdin.read(), os._exit(0)), daemon=True).start()",
+                "s.serve_forever()"})
+            vProcess = Process.Start(New ProcessStartInfo("/usr/bin/python3", vScript & " " & Root & " " & Port) With {.UseShellExecute = False, .RedirectStandardInput = True})
+            For i As Integer = 1 To 100
+                Try
+                    Using vClient As New Net.Sockets.TcpClient("127.0.0.1", Port)
+                    End Using
+                    Exit For
+                Catch ex As Net.Sockets.SocketException
+                    Thread.Sleep(100)
+                End Try
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            vProcess.StandardInput.Close()
+            vProcess.WaitForExit()
+        End Sub
+    End Class
+
+    Private ReadOnly vServer As Server
+
+    Public Sub New(ByVal vFixture As Server)
+        vServer = vFixture
+        For Each vEntry As String In Directory.GetFileSystemEntries(vServer.Root)
+            If Directory.Exists(vEntry) Then Directory.Delete(vEntry, True) Else File.Delete(vEntry)
+        Next
+    End Sub
+
+    Private Shared ReadOnly Property Forms As VALVOFEN.My.MyProject.MyForms
+        Get
+            Return VALVOFEN.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>A control of a form by its name (the FTP window keeps its controls private).</summary>
+    Private Shared Function Ctl(ByVal vForm As Form, ByVal vName As String) As Object
+        Return vForm.Controls.Find(vName, True)(0)
+    End Function
+
+    ''' <summary>A new program folder with a small site in Out\, the login saved through FtpLogin, and the main window shown.</summary>
+    Private Function NewSite(ByVal vPassword As String) As String
+        Dim vFolder As String = NewAppFolder()
+        File.WriteAllText(Path.Combine(vFolder, "Out", "index.html"), "<html>shop</html>")
+        File.WriteAllText(Path.Combine(vFolder, "Out", "style.css"), "body {}")
+        Directory.CreateDirectory(Path.Combine(vFolder, "Out", "images"))
+        File.WriteAllBytes(Path.Combine(vFolder, "Out", "images", "logo.gif"), New Byte(999) {})
+        Dim vMain As MDIMain = OpenMain()
+        OnUi(Sub()
+                 Dim vLogin As FtpLogin = Forms.FtpLogin
+                 vLogin.MdiParent = vMain
+                 vLogin.Show()
+                 vLogin.SiteFTPTextBox.Text = "127.0.0.1"
+                 vLogin.UserFTPTextBox.Text = "shop"
+                 vLogin.PasswordTextBox.Text = vPassword
+                 vLogin.ValidateChildren()
+                 vLogin.ButtonSave.PerformClick()
+             End Sub)
+        Assert.Equal("127.0.0.1 shop " & vPassword, String.Join(" ", Query("SELECT SiteFTP, UserFTP, Password FROM General").Rows(0).ItemArray))
+        Return vFolder
+    End Function
+
+    ''' <summary>Opens Tools > Upload and connects to the test server (its port typed in the window).</summary>
+    Private Function Connect() As FTPForm
+        Dim vForm As FTPForm = Nothing
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.MDIMain.UploadFTPTransferToolStripMenuItem.PerformClick()
+                 vForm = Forms.FTPForm
+                 Ctl(vForm, "txtPort").Text = vServer.Port.ToString()
+                 vForm.GoConnect(Nothing, EventArgs.Empty)
+             End Sub)
+        Return vForm
+    End Function
+
+    Private Shared Function Names(ByVal vList As Object) As String
+        Return String.Join(",", CType(vList, ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t, StringComparer.Ordinal))
+    End Function
+
+    <Fact>
+    Public Sub UploadConnectsWithTheSavedLoginAndUploadsTheWholeSite()
+        Dim vFolder As String = NewSite("secret")
+        Dim vForm As FTPForm = Connect()
+        Dim vRemote As String = ""
+        OnUi(Sub()
+                 vRemote = Names(Ctl(vForm, "listRemote"))
+                 vForm.GoAllFiles(Nothing, EventArgs.Empty)
+             End Sub)
+        Assert.Equal("..", vRemote)
+        Assert.Equal({"*** FTP program has transferred all your files. ***"}, Messages.ToArray())
+        Assert.Equal("<html>shop</html>", File.ReadAllText(Path.Combine(vServer.Root, "index.html")))
+        Assert.Equal(1000, New FileInfo(Path.Combine(vServer.Root, "images", "logo.gif")).Length)
+        Assert.Equal("..,images,index.html,style.css", Names(Ctl(vForm, "listRemote")))
+    End Sub
+
+    <Fact>
+    Public Sub OnlyChangedFilesAreUploaded()
+        NewSite("secret")
+        File.WriteAllText(Path.Combine(vServer.Root, "index.html"), "<html>SHOP</html>")
+        File.WriteAllText(Path.Combine(vServer.Root, "style.css"), "old")
+        Dim vForm As FTPForm = Connect()
+        OnUi(Sub() vForm.GoModifyFiles(Nothing, EventArgs.Empty))
+        Assert.Equal({"*** FTP program has transferred all your files. ***"}, Messages.ToArray())
+        ' Same name and size: left as it is; folders are not compared.
+        Assert.Equal("<html>SHOP</html>", File.ReadAllText(Path.Combine(vServer.Root, "index.html")))
+        Assert.Equal("body {}", File.ReadAllText(Path.Combine(vServer.Root, "style.css")))
+        Assert.False(Directory.Exists(Path.Combine(vServer.Root, "images")))
+    End Sub
+
+    ''' <summary>Ends a label edit of a list item as the list view does when the user has typed the new name.</summary>
+    Private Shared Sub EditLabel(ByVal vList As ListView, ByVal vItem As ListViewItem, ByVal vLabel As String)
+        GetType(ListView).GetMethod("OnAfterLabelEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(vList, {New LabelEditEventArgs(vItem.Index, vLabel)})
+    End Sub
+
+    Private Shared Sub SelectOnly(ByVal vList As ListView, ByVal ParamArray vNames() As String)
+        For Each vItem As ListViewItem In vList.Items
+            vItem.Selected = vNames.Contains(vItem.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RemoteFilesAreDownloadedCreatedRenamedAndDeleted()
+        Dim vFolder As String = NewSite("secret")
+        File.WriteAllText(Path.Combine(vServer.Root, "page.html"), "remote page")
+        Directory.CreateDirectory(Path.Combine(vServer.Root, "docs"))
+        File.WriteAllText(Path.Combine(vServer.Root, "docs", "a.txt"), "remote a")
+        Dim vForm As FTPForm = Connect()
+        OnUi(Sub()
+                 Dim vList As ListView = Ctl(vForm, "listRemote")
+                 SelectOnly(vList, "page.html", "docs")
+                 Ctl(vForm, "btnDownload").PerformClick()
+                 Ctl(vForm, "btnRemoteNewFolder").PerformClick()
+                 EditLabel(vList, vList.Items(vList.Items.Count - 1), "made")
+                 SelectOnly(vList, "made")
+                 Ctl(vForm, "btnRemoteRename").PerformClick()
+                 EditLabel(vList, vList.SelectedItems(0), "renamed")
+                 SelectOnly(vList, "page.html")
+                 Ctl(vForm, "btnRemoteRename").PerformClick()
+                 EditLabel(vList, vList.SelectedItems(0), "home.html")
+                 Assert.Equal("..,docs,home.html,renamed", Names(vList))
+                 Assert.True(Directory.Exists(Path.Combine(vServer.Root, "renamed")))
+                 SelectOnly(vList, "renamed", "home.html")
+                 Ctl(vForm, "btnRemoteDelete").PerformClick()
+                 Ctl(vForm, "btnCustomCmd").PerformClick()
+             End Sub)
+        Assert.Equal("remote page", File.ReadAllText(Path.Combine(vFolder, "Out", "page.html")))
+        Assert.Equal("remote a", File.ReadAllText(Path.Combine(vFolder, "Out", "docs", "a.txt")))
+        Assert.Equal({"docs"}, Directory.GetFileSystemEntries(vServer.Root).Select(Function(f) Path.GetFileName(f)).ToArray())
+        Assert.Equal({"You have selected a total of 2 file(s)." & vbCrLf & " Are you sure you want to delete all files?",
+                      "*** FTP program has deleted all your files selected. ***", "215 UNIX Type: L8"}, Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordIsReportedAndLeavesTheWindowDisconnected()
+        NewSite("wrong")
+        Dim vForm As FTPForm = Connect()
+        Assert.Equal({"FTP cannot connect to the internet"}, Messages.ToArray())
+        OnUi(Sub() Assert.True(Ctl(vForm, "groupLogin").Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub InventoryUploadAsksForTheLoginThenSendsInvData()
+        Dim vFolder As String = NewSite("wrong")
+        PagesTests.Exec("UPDATE General SET EnableInventory = 1, DomainName = 'http://127.0.0.1:9/'")
+        PagesTests.Exec("INSERT INTO Products (ID, Name, Inventory) VALUES (1, 'Hammer', 5), (2, 'Saw', 0)")
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.MDIMain.InventoryControlToolStripMenuItem.PerformClick()
+                 Forms.Inventory.ButtonUpload.PerformClick()
+                 ' The refused login opens FtpLogin; saving there refreshes Inventory's login.
+                 Forms.FtpLogin.PasswordTextBox.Text = "secret"
+                 Forms.FtpLogin.ValidateChildren()
+                 Forms.FtpLogin.ButtonSave.PerformClick()
+                 Forms.Inventory.ButtonUpload.PerformClick()
+             End Sub)
+        Assert.Equal("Your ""Password"" or ""Username"" is not correct." & vbNewLine & "Fix the problem then try again.", Messages(1))
+        Assert.Equal("Website inventory has been updated successfully.", Messages.Last())
+        Assert.StartsWith("Inv1=5; Inv2=0", File.ReadAllText(Path.Combine(vServer.Root, "InvData.txt")))
+        Assert.Equal(File.ReadAllText(Path.Combine(vFolder, "InvData.txt")), File.ReadAllText(Path.Combine(vServer.Root, "InvData.txt")))
+    End Sub
+
+    ''' <summary>The update check names its own server, so it is not run here: the download it offers runs
+    ''' with the window's FTP object pointed at the test server.</summary>
+    <Fact>
+    Public Sub OnlineUpdateDownloadsTheNewSetup()
+        Dim vFolder As String = NewAppFolder()
+        Directory.CreateDirectory(Path.Combine(vFolder, "Update"))
+        File.WriteAllBytes(Path.Combine(vServer.Root, "ScSp6.exe"), Enumerable.Range(0, 300000).Select(Function(i) CByte(i Mod 251)).ToArray())
+        Dim vMain As MDIMain = OpenMain()
+        Dim vUpdate As OnLineUpdate = Nothing
+        OnUi(Sub()
+                 vMain.OnlineUpdateToolStripMenuItem.PerformClick()
+                 vUpdate = Forms.OnLineUpdate
+                 Dim vFtp As Object = GetType(OnLineUpdate).GetField("_ftp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(vUpdate)
+                 vFtp.HostAddress = "127.0.0.1"
+                 vFtp.Port = vServer.Port
+                 vFtp.UserName = "shop"
+                 vFtp.Password = "secret"
+                 ' As the check leaves it when the server holds a newer date.
+                 vUpdate.InstallButton.Text = "Download"
+                 vUpdate.InstallButton.Enabled = True
+                 vUpdate.InstallButton.PerformClick()
+             End Sub)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(vServer.Root, "ScSp6.exe")), File.ReadAllBytes(Path.Combine(vFolder, "Update", "ScSp6.exe")))
+        Assert.Equal("Download Completed", vUpdate.lblStatus.Text)
+        Assert.Equal("Install", vUpdate.InstallButton.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+End Class
