@@ -78,7 +78,8 @@ Public Class ExportOrder
             Dim Counter As Integer
             OrdersBindingSource.MoveFirst()
             OrdersBindingSource.Filter = "[Order Number] > " & Val(FromOrderTextBox.Text) - 1 & " And [Order Number] < " & Val(ToOrderTextBox.Text) + 1
-            OrdersBindingSource.Sort = "[Order Number]"
+            ' Sorted on the list itself: Mono's BindingSource cannot sort on a name holding a space.
+            CType(OrdersBindingSource.List, DataView).Sort = "[Order Number]"
             OverallProgressBar.Value = 0
             If OrdersBindingSource.Count > 0 Then
                 OverallProgressBar.Maximum = OrdersBindingSource.Count - 1

@@ -16,8 +16,9 @@ Public Class ExtraImages
     Private Sub ExtraImages_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         Try
-            ' The editor is closed each time this form becomes active again.
-            ExtraImagesEditor.Close()
+            ' The editor is closed each time this form becomes active again, unless this comes from
+            ' the editor's own closing: closing it again from there makes Mono hide another window.
+            If ExtraImagesEditor.Visible Then ExtraImagesEditor.Close()
 
         Catch ex As Exception
 

@@ -14,6 +14,7 @@ Public Class ImageControl
     End Sub
 
     Private Sub ImageControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler ImagesBindingSource.ListChanged, AddressOf SitePages.FollowNewRow
         Me.ImagesTableAdapter.Fill(Me.DemoStore6DataSet.Images)
         If ImagesBindingSource.Count > 0 Then
             ImagesBindingSource.RemoveFilter()
@@ -135,15 +136,5 @@ Public Class ImageControl
     Public Shadows Function Validate() As Boolean
         Return ValidateChildren(ValidationConstraints.None)
     End Function
-
-    ''' <summary>
-    ''' Mono's BindingSource.AddNew leaves the position where it was, where .NET moves it to the new
-    ''' row that the code then fills through the bound boxes; this moves it there.
-    ''' </summary>
-    Private Sub ImagesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ImagesBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < ImagesBindingSource.Count Then
-            If CType(ImagesBindingSource.List(e.NewIndex), DataRowView).IsNew Then ImagesBindingSource.Position = e.NewIndex
-        End If
-    End Sub
 
 End Class

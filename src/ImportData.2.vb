@@ -67,6 +67,9 @@ Partial Public Class ImportData
     ''' </summary>
     Private Sub ImportData_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         SitePages.BindIcon(IconPictureBox)
+        For Each vSource As BindingSource In {OptionsBindingSource, CatExtBindingSource, LocationsBindingSource}
+            AddHandler vSource.ListChanged, AddressOf SitePages.FollowNewRow
+        Next
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.ExPagesTableAdapter.Fill(Me.DemoStore6DataSet.ExPages)
         Me.RelatedTableAdapter.Fill(Me.DemoStore6DataSet.Related)

@@ -15,6 +15,7 @@ Partial Public Class Orders
     End Sub
 
     Private Sub Orders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler OrdersBindingSource.ListChanged, AddressOf SitePages.FollowNewRow
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.OrdersBindingSource.Sort = "ID DESC"
         Me.TotalNumberToolStrip.Text = " Display Total: " & Me.OrdersBindingSource.Count
@@ -171,9 +172,10 @@ Partial Public Class Orders
     ''' "Label: value"; the label names the order's column (Order Number, Date, Email, Type of Payment,
     ''' Card Number, SubTotal, Freight, Method, Tax, Amount, Comment, ...). After a "Billing Address"
     ''' or "Shipping Address" line, Name, Company, Address, City, State, Zip, Country and Phone belong
-    ''' to that address. "Items" (or "Description") starts the item list: the lines after it without a
-    ''' label are added to the description. Any other label is one of the checkout's extra fields and
-    ''' takes the next free Extra field. The whole e-mail is kept in Email Order.
+    ''' to that address. The items ("Item:1 - Qty:2, Hammer, Price:$9.50", the form the QuickBooks
+    ''' export reads) and the lines without a label after "Items" or "Description" make up the
+    ''' description. Any other label is one of the checkout's extra fields and takes the next free
+    ''' Extra field. The whole e-mail is kept in Email Order.
     ''' </summary>
     Private Sub ImportData()
         Dim vTable As DataTable = Me.DemoStore6DataSet.Orders
@@ -190,7 +192,8 @@ Partial Public Class Orders
             If LCase(vLine).StartsWith("billing address") Or LCase(vLine).StartsWith("shipping address") Then
                 vBlock = " " & StrConv(Split(vLine, " ")(0), VbStrConv.ProperCase)
                 vColumn = ""
-            ElseIf vColon = 0 Then
+            ElseIf vColon = 0 Or LCase(vLine).StartsWith("item:") Then
+                If LCase(vLine).StartsWith("item:") Then vColumn = "Description"
                 If vColumn = "Description" And vLine <> "" Then
                     If Not IsDBNull(vOrder("Description")) AndAlso vOrder("Description") <> "" Then vLine = vOrder("Description") & vbCrLf & vLine
                     vOrder("Description") = vLine
@@ -220,16 +223,6 @@ Partial Public Class Orders
             End If
         Next
         vOrder.EndEdit()
-    End Sub
-
-    ''' <summary>
-    ''' Mono's BindingSource.AddNew leaves the position where it was, where .NET moves it to the new
-    ''' row that the code then fills through the bound boxes; this moves it there.
-    ''' </summary>
-    Private Sub OrdersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrdersBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < OrdersBindingSource.Count Then
-            If CType(OrdersBindingSource.List(e.NewIndex), DataRowView).IsNew Then OrdersBindingSource.Position = e.NewIndex
-        End If
     End Sub
 
 End Class

@@ -222,10 +222,19 @@ Partial Public Class Product
         For Each vControl As Control In vParent.Controls
             For Each vBinding As Binding In vControl.DataBindings
                 Dim vValue As Object = ""
+                Dim vNow As Object = CallByName(vControl, vBinding.PropertyName, CallType.Get)
                 vShown.TryGetValue(vBinding, vValue)
-                If CStr(CallByName(vControl, vBinding.PropertyName, CallType.Get) & "") <> CStr(vValue & "") Then
+                If CStr(vNow & "") <> CStr(vValue & "") Then
                     Try
-                        vBinding.WriteValue()
+                        If vBinding.IsBinding Then
+                            vBinding.WriteValue()
+                        ElseIf vBinding.BindingManagerBase IsNot Nothing AndAlso vBinding.BindingManagerBase.Count > 0 Then
+                            ' Mono fills a box that was never shown but does not read it back, so
+                            ' its value is put into the row directly.
+                            If TypeOf vNow Is CheckState Then vNow = IIf(vNow = CheckState.Indeterminate, "", vNow = CheckState.Checked)
+                            If CStr(vNow & "") = "" Then vNow = DBNull.Value
+                            vBinding.BindingManagerBase.Current(vBinding.BindingMemberInfo.BindingField) = vNow
+                        End If
                     Catch ex As ArgumentException
                     End Try
                 End If

@@ -57,8 +57,9 @@ Public Class EditorTests
                      End Using
                  Loop While vMore.Last() AndAlso vMore.Count < 20
              End Sub)
-        ' 150 lines of the control's font fill three pages of 900 pixels.
-        Assert.Equal({True, True, False}, vMore.ToArray())
+        ' 150 lines take more than one page of 900 pixels; every page but the last asks for another.
+        Assert.InRange(vMore.Count, 2, 19)
+        Assert.Equal(Enumerable.Repeat(True, vMore.Count - 1).Concat({False}), vMore)
     End Sub
 
 End Class

@@ -36,7 +36,8 @@ Public Class GeneralInformationTests
     End Sub
 
     Private Shared Function Values(ByVal vSql As String) As String()
-        Return Query(vSql).Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray()
+        ' Yes/no columns as 1/0, however the database hands them back.
+        Return Query(vSql).Rows(0).ItemArray.Select(Function(v) If(TypeOf v Is Boolean, CStr(-CInt(v)), CStr(v))).ToArray()
     End Function
 
     <Fact>
@@ -80,7 +81,7 @@ Public Class GeneralInformationTests
                  Settings.ButtonOK.PerformClick()
              End Sub)
         Assert.Equal("Cash,Check|True", vList)
-        Assert.Equal({"3", "True", "pay@acme.example", "Euros", "Cash^Check^", "https://acme.example/logo.gif"},
+        Assert.Equal({"3", "1", "pay@acme.example", "Euros", "Cash^Check^", "https://acme.example/logo.gif"},
                      Values("SELECT BasketType, EnablePayPal, PayPal, PayPalCurrency, Payment, GroupName1 FROM General"))
     End Sub
 
@@ -101,7 +102,7 @@ Public Class GeneralInformationTests
              End Sub)
         Assert.Equal("TabPage6 True Login ID: False", vShown)
         Dim vRow As String() = Values("SELECT SendType, FieldOrder, FieldConfirmation, Encrypted, FieldSendInfo FROM General")
-        Assert.Equal({"6", "login-id", "tx-key", "True"}, vRow.Take(4).ToArray())
+        Assert.Equal({"6", "login-id", "tx-key", "1"}, vRow.Take(4).ToArray())
         Assert.Contains("name='xloginid'", vRow(4))
     End Sub
 
@@ -115,7 +116,7 @@ Public Class GeneralInformationTests
                  Settings.TaxName2TextBox.Text = "PST"
                  Settings.ButtonOK.PerformClick()
              End Sub)
-        Assert.Equal({"GST", "PST", "True", "False"}, Values("SELECT TaxName1, TaxName2, Tax1Shipping, Tax2Shipping FROM General"))
+        Assert.Equal({"GST", "PST", "1", "0"}, Values("SELECT TaxName1, TaxName2, Tax1Shipping, Tax2Shipping FROM General"))
     End Sub
 
     <Fact>
@@ -151,7 +152,7 @@ Public Class GeneralInformationTests
              End Sub)
         Assert.Equal({"0C", "3R", "1W", "2W", "True False"}, vModes.ToArray())
         Assert.Equal("$50.01 $51.00 $7.00", vRanges)
-        Assert.Equal({"3", "True", "Express", "5", "100", "2.5", "50", "51", "7"},
+        Assert.Equal({"3", "1", "Express", "5", "100", "2.5", "50", "51", "7"},
                      Values("SELECT TypeShipping, Enable2Method, Method2Name, Min1Method, Free1Method, HandlingFee, Sh6TableBox, Sh7TableBox, Sh0TableBox FROM Shipping"))
     End Sub
 
@@ -170,7 +171,7 @@ Public Class GeneralInformationTests
                  Settings.ButtonOK.PerformClick()
              End Sub)
         Assert.Equal("False True", vEnabled)
-        Assert.Equal({"True", "Gift note", "40"}, Values("SELECT FieldEnable3, FieldName3, FieldSize3 FROM FormFields"))
+        Assert.Equal({"1", "Gift note", "40"}, Values("SELECT FieldEnable3, FieldName3, FieldSize3 FROM FormFields"))
     End Sub
 
     <Fact>
@@ -278,7 +279,7 @@ Public Class GeneralInformationTests
                  Settings.DeleteToolStripButton.PerformClick()
              End Sub)
         Assert.Equal(4, vCount)
-        Assert.Equal({"8", "Coupon", "Five off", "5", "SAVE6", "True"}, Values("SELECT DiscountID, Type, Name, Discount, Code, CheckOut FROM Discounts WHERE ID = 'C4'"))
+        Assert.Equal({"8", "Coupon", "Five off", "5", "SAVE6", "1"}, Values("SELECT DiscountID, Type, Name, Discount, Code, CheckOut FROM Discounts WHERE ID = 'C4'"))
         Assert.Equal(0, Query("SELECT * FROM Discounts WHERE ID = 'C1'").Rows.Count)
     End Sub
 
@@ -300,7 +301,7 @@ Public Class GeneralInformationTests
                  vShown = VALVOFEN.My.MyProject.Forms.SocialNetwork.TW_viaTextBox.Text
              End Sub)
         Assert.Equal("acmetools", vShown)
-        Assert.Equal({"1", "False", "acmetools", "Horizontal Count"}, Values("SELECT SocialNetworkID, FB_Enable, TW_via, TW_count FROM SocialNetwork"))
+        Assert.Equal({"1", "0", "acmetools", "Horizontal Count"}, Values("SELECT SocialNetworkID, FB_Enable, TW_via, TW_count FROM SocialNetwork"))
     End Sub
 
     <Fact>

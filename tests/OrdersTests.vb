@@ -16,8 +16,10 @@ Public Class OrdersTests
     ''' <summary>A new program folder holding three orders, with the main window shown.</summary>
     Private Shared Function ThreeOrders() As String
         Dim vFolder As String = NewAppFolder()
-        PagesTests.Exec("INSERT INTO Orders (ID, [Order Number], [Name Billing], [Phone Billing], Description, Amount) VALUES " &
-                        "(1, 1001, 'Ann Smith', '555-0101', '1 x Hammer', '10.00'), (2, 1002, 'Bob Jones', '555-0102', '1 x Spade', '12.00'), (3, 1003, 'Cid Moore', '555-0103', '1 x Rake', '8.00')")
+        PagesTests.Exec("INSERT INTO Orders (ID, [Order Number], Date, [Name Billing], [Phone Billing], Description, Amount) VALUES " &
+                        "(1, 1001, '05/01/2024', 'Ann Smith', '555-0101', 'Item:1 - Qty:1, Hammer, Price:$9.50', '9.50'), " &
+                        "(2, 1002, '05/02/2024', 'Bob Jones', '555-0102', 'Item:1 - Qty:1, Spade, Price:$12.00', '12.00'), " &
+                        "(3, 1003, '05/03/2024', 'Cid Moore', '555-0103', 'Item:1 - Qty:2, Rake, Price:$4.00', '8.00')")
         PagesTests.ShowMain()
         Return vFolder
     End Function
@@ -35,7 +37,7 @@ Public Class OrdersTests
                  vFound.Add(Orders.OrdersBindingSource.Count & " " & Orders.OrdersBindingSource.Current("Name Billing"))
                  Orders.EditToolStripButton.PerformClick()
                  Orders.Name_BillingTextBox.Text = "Ann Taylor"
-                 Orders.ValidateChildren(ValidationConstraints.None)
+                 Orders.Name_BillingTextBox.DataBindings(0).WriteValue()
                  Orders.SaveToolStripButton.PerformClick()
                  Orders.NameTextBox.Text = "Bob"
                  Orders.DeleteToolStripButton.PerformClick()
@@ -58,7 +60,7 @@ Public Class OrdersTests
         Dim vEmail As String = Join({"New order from Demo Store", "Order Number: 1004", "Date: 05/01/2024", "Email: dee@example.com",
             "Billing Address", "Name: Dee Park", "Company: Park & Co", "Address: 1 Main St", "City: Springfield", "State: IL", "Zip: 62701", "Country: USA", "Phone: 555-0104",
             "Shipping Address", "Name: Eve Park", "Address: 2 Side St", "City: Shelbyville", "State: IL", "Zip: 62565", "Country: USA", "Phone: 555-0105",
-            "Items:", "2 x Hammer  19.00", "1 x Spade  12.00",
+            "Item:1 - Qty:2, Hammer, Price:$9.50", "Item:2 - Qty:1, Spade, Price:$12.00",
             "SubTotal: 31.00", "Freight: 4.00", "Method: Ground", "Tax: 1.00", "Amount: 36.00",
             "Type of Payment: Visa", "Name on Card: Dee Park", "Card Number: KJKIL5138889UJLK2777778IUOIU8", "Issuing Bank: First Bank", "Expiration Date: 12/27",
             "Gift Note: Happy birthday"}, vbCrLf)
@@ -70,7 +72,7 @@ Public Class OrdersTests
         Dim vOrder As DataRow = Query("SELECT * FROM Orders WHERE ID = 4").Rows(0)
         Dim vExpected As New Dictionary(Of String, String) From {{"Order Number", "1004"}, {"Email", "dee@example.com"}, {"Name Billing", "Dee Park"},
             {"Company Billing", "Park & Co"}, {"Zip Billing", "62701"}, {"Name Shipping", "Eve Park"}, {"City Shipping", "Shelbyville"},
-            {"Phone Shipping", "555-0105"}, {"Description", "2 x Hammer  19.00" & vbCrLf & "1 x Spade  12.00"}, {"SubTotal", "31.00"}, {"Amount", "36.00"},
+            {"Phone Shipping", "555-0105"}, {"Description", "Item:1 - Qty:2, Hammer, Price:$9.50" & vbCrLf & "Item:2 - Qty:1, Spade, Price:$12.00"}, {"SubTotal", "31.00"}, {"Amount", "36.00"},
             {"Method", "Ground"}, {"Card Number", "4111111211111112"}, {"Issuing Bank", "First Bank"}, {"Extra1FieldName", "Gift Note"}, {"Extra1Field", "Happy birthday"}}
         For Each vPair In vExpected
             Assert.Equal(vPair.Key & "=" & vPair.Value, vPair.Key & "=" & CStr(vOrder(vPair.Key)))
@@ -82,6 +84,8 @@ Public Class OrdersTests
     Public Sub OrdersAreExportedToCsvAndQuickBooks()
         Dim vFolder As String = ThreeOrders()
         Dim vOut As String = Directory.CreateDirectory(Path.Combine(vFolder, "export")).FullName
+        ' The QuickBooks export names the shop by its domain.
+        PagesTests.Exec("UPDATE General SET DomainName = 'http://127.0.0.1/shop/'")
         OnUi(Sub()
                  Main.RestoreToolStripMenuItem.PerformClick()
                  Orders.ExportToolStripButton.PerformClick()
@@ -89,9 +93,9 @@ Public Class OrdersTests
                  vExport.FromOrderTextBox.Text = "1001"
                  vExport.ToOrderTextBox.Text = "1002"
                  vExport.ExporLocationtTextBox.Text = vOut
-                 vExport.ToCSV.Checked = True
+                 vExport.ToCSV.PerformClick()
                  vExport.ExportButton.PerformClick()
-                 vExport.ToQB.Checked = True
+                 vExport.ToQB.PerformClick()
                  vExport.QB_InvoiceN_TextBox.Text = "500"
                  vExport.ExportButton.PerformClick()
              End Sub)
@@ -104,6 +108,7 @@ Public Class OrdersTests
         Next
         Assert.StartsWith("Order Number,Date,Email", vCsv)
         Assert.StartsWith("!TRNS", vIif)
+        Assert.Contains("Spade", vIif)
     End Sub
 
     <Fact>

@@ -22,6 +22,9 @@ Public Module TestHost
             Sub()
                 vUi = New Control()
                 vUi.CreateControl()
+                ' Mono's WindowsFormsSynchronizationContext posts through one control made on the first UI thread:
+                ' after a restart of the loop, posts (the FTP stand-in's events) must reach this thread instead.
+                GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, vUi)
                 Dim vTimer As New Windows.Forms.Timer With {.Interval = 50}
                 AddHandler vTimer.Tick, AddressOf AnswerDialogs
                 vTimer.Start()
@@ -179,6 +182,7 @@ Public Module TestHost
                      End If
                  Next
                  Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+                 Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
              End Sub)
         Messages.Clear()
     End Sub
