@@ -468,19 +468,19 @@ Partial Public Class MDIMain
     End Sub
 
     ''' <summary>
-    ''' Button23 stands right after Create in the site-building group: it previews the site just
-    ''' built, as Tools > Web Site Preview > Local Drive does.
+    ''' Button23 stands right after Create in the site-building group: it publishes the site just
+    ''' built, as Tools > Upload FTP Transfer does (its caption and tooltip say Upload).
     ''' </summary>
     Private Sub _Toolbar1_Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button23.Click
-        LocalDriveToolStripMenuItem_Click(sender, e)
+        UploadFTPTransferToolStripMenuItem.PerformClick()
     End Sub
 
     ''' <summary>
-    ''' Button22 shares the last group but one with Orders, the entries that deal with the site on
-    ''' the Internet: it publishes the site, as Tools > Upload FTP Transfer does.
+    ''' Button22 follows Orders in the group after the site-building one: it previews the site on the
+    ''' local drive, as Tools > Web Site Preview > Local Drive does (its caption says Preview).
     ''' </summary>
     Private Sub _Toolbar1_Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button22.Click
-        UploadFTPTransferToolStripMenuItem.PerformClick()
+        LocalDriveToolStripMenuItem_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -488,6 +488,18 @@ Partial Public Class MDIMain
     ''' </summary>
     Private Sub _Toolbar1_Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button24.Click
         ContentsToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The page buttons before Prices (Home, Contact, Checkout, About, Conditions) open the same pages
+    ''' as the File menu's page items.
+    ''' </summary>
+    Private Sub PageButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button10.Click, _Toolbar1_Button11.Click, _Toolbar1_Button12.Click, _Toolbar1_Button13.Click, _Toolbar1_Button14.Click
+        If sender Is _Toolbar1_Button10 Then StoreFirstPageToolStripMenuItem_Click(sender, e)
+        If sender Is _Toolbar1_Button11 Then ContactUsPageToolStripMenuItem_Click(sender, e)
+        If sender Is _Toolbar1_Button12 Then CheckOutPageToolStripMenuItem_Click(sender, e)
+        If sender Is _Toolbar1_Button13 Then AboutUsPageToolStripMenuItem_Click(sender, e)
+        If sender Is _Toolbar1_Button14 Then ConditionsPageToolStripMenuItem_Click(sender, e)
     End Sub
 
 End Class

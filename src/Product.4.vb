@@ -228,12 +228,12 @@ Partial Public Class Product
                     Try
                         If vBinding.IsBinding Then
                             vBinding.WriteValue()
-                        ElseIf vBinding.BindingManagerBase IsNot Nothing AndAlso vBinding.BindingManagerBase.Count > 0 Then
-                            ' Mono fills a box that was never shown but does not read it back, so
-                            ' its value is put into the row directly.
+                        ElseIf TypeOf vBinding.DataSource Is BindingSource AndAlso CType(vBinding.DataSource, BindingSource).Count > 0 Then
+                            ' Mono fills a box that was never shown (or bound while its list was
+                            ' empty) but does not read it back: the value is put into the row.
                             If TypeOf vNow Is CheckState Then vNow = IIf(vNow = CheckState.Indeterminate, "", vNow = CheckState.Checked)
                             If CStr(vNow & "") = "" Then vNow = DBNull.Value
-                            vBinding.BindingManagerBase.Current(vBinding.BindingMemberInfo.BindingField) = vNow
+                            vBinding.DataSource.Current(vBinding.BindingMemberInfo.BindingField) = vNow
                         End If
                     Catch ex As ArgumentException
                     End Try

@@ -201,8 +201,8 @@ Public Class OrdersTests
                  Main._Toolbar1_Button24.PerformClick()
                  vHelp = Main.HelpProvider1.HelpNamespace
                  Main.IndexToolStripMenuItem.PerformClick()
-                 ' The preview button next to Create needs a site built first.
-                 Main._Toolbar1_Button23.PerformClick()
+                 ' The preview button needs a site built first.
+                 Main._Toolbar1_Button22.PerformClick()
              End Sub)
         Assert.Equal("Version 6.0.0.0", vVersion)
         Assert.Equal(vAppPath & "\Scs.chm", vHelp)

@@ -78,12 +78,13 @@ Public Module TestHost
             If vForm.GetType().Name = "MessageBoxForm" Then
                 vHandled.Add(vForm)
                 Messages.Add(MessageText(vForm))
-                Dim vButtons = vForm.Controls.OfType(Of Button)().ToList()
-                Dim vWanted As DialogResult = If(Answers.Count > 0, CType(Answers.Dequeue(), DialogResult), DialogResult.None)
-                Dim vButton As Button = vButtons.FirstOrDefault(Function(b) b.DialogResult = vWanted)
-                If vButton Is Nothing Then vButton = vButtons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes Or b.DialogResult = DialogResult.OK)
-                If vButton Is Nothing Then vButton = vButtons.First()
-                vButton.PerformClick()
+                ' Mono's message box buttons carry no DialogResult: a queued answer is set on the box itself,
+                ' otherwise its first button (Yes or OK) is clicked.
+                If Answers.Count > 0 Then
+                    vForm.DialogResult = CType(Answers.Dequeue(), DialogResult)
+                Else
+                    vForm.Controls.OfType(Of Button)().First().PerformClick()
+                End If
             ElseIf DialogHandler IsNot Nothing AndAlso DialogHandler(vForm) Then
                 vHandled.Add(vForm)
             ElseIf Not vSeen.ContainsKey(vForm) Then
