@@ -22,14 +22,17 @@ dotnet build tests/VALVOFEN.Tests.vbproj -nologo -v q
 mkdir -p tests/bin/runner
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* tests/bin/runner/
 runner=tests/bin/runner/xunit.console.exe
+rm -f tests/bin/results.xml
+# The runner's own exit code is not used: Mono now and then aborts in a finalizer as the process ends, after
+# the results are written. The results file decides.
+MONO_IOMAP=all timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/VALVOFEN.Tests.dll -parallel none -noshadow -verbose -xml tests/bin/results.xml || true
 status=0
-# The program was made for US and Brazilian Windows: numbers and money are written and read in en-US here.
-export LANG=en_US.UTF-8
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/VALVOFEN.Tests.dll -parallel none -noshadow -verbose -xml tests/bin/results.xml || status=$?
-python3 - <<'PY'
-import xml.etree.ElementTree as ET
+python3 - <<'PY' || status=1
+import sys, xml.etree.ElementTree as ET
 a = ET.parse("tests/bin/results.xml").getroot().find("assembly")
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+passed, failed = int(a.get("passed")), int(a.get("failed")) + int(a.get("errors", 0))
+print(f"{passed} passed, {failed} failed, {int(a.get('skipped'))} skipped")
+sys.exit(1 if failed or not passed else 0)
 PY
 [ -x ../shared/limits ] && ../shared/limits
 exit $status

@@ -14,20 +14,20 @@ Public Class CreateTests
     ''' </summary>
     Private Shared Function SampleShop() As String
         Dim vFolder As String = NewAppFolder()
-        PagesTests.Exec("UPDATE General SET CompanyName = 'Demo Shop', Email = 'shop@example.com', DomainName = 'http://127.0.0.1/shop/', CurrencyType = '$', " &
+        Query("UPDATE General SET CompanyName = 'Demo Shop', Email = 'shop@example.com', DomainName = 'http://127.0.0.1/shop/', CurrencyType = '$', " &
                         "ItemsRow = 2, ItemsPerScreen = 10, BasketType = '1', EnablePayOptions = 1, EnablePayPal = 0, Payment = 'VISA^CHECK^', " &
                         "FieldSendInfo = '<form name=""Send"" method=""post"" action=""send_order.asp"" onsubmit=""return CheckField();"">'")
-        PagesTests.Exec("UPDATE Shipping SET TypeShipping = 1, Method1Name = 'Ground', Method2Name = 'Express', Enable2Method = 1")
-        PagesTests.Exec("INSERT INTO Category (CatCtrl, TreeID, Category, Position, Layout) VALUES (1, 0, 'Tools', 1, '3 columns'), (2, 1, 'Hand_Tools', 2, '1 column')")
-        PagesTests.Exec("INSERT INTO Products (ID, ItemN, CatCtrl, Name, Description, [Special Price], [Sales Price], Weigth, Image, ShowFirstPage, MinQty, MaxQty, SteQty, " &
+        Query("UPDATE Shipping SET TypeShipping = 1, Method1Name = 'Ground', Method2Name = 'Express', Enable2Method = 1")
+        Query("INSERT INTO Category (CatCtrl, TreeID, Category, Position, Layout) VALUES (1, 0, 'Tools', 1, '3 columns'), (2, 1, 'Hand_Tools', 2, '1 column')")
+        Query("INSERT INTO Products (ID, ItemN, CatCtrl, Name, Description, [Special Price], [Sales Price], Weigth, Image, ShowFirstPage, MinQty, MaxQty, SteQty, " &
                         "OnSaleFirst, chkSaleCat, EnableRegular, DisplayProduct, txtSales, txtRegular, DisplayOptType, OptionTitle, NoTax, Brand, Position, Inventory) VALUES " &
                         "(1, 'H1', 1, 'Hammer', 'A steel hammer', 12.5, 15, 1.5, '', 0, 1, 10, 1, 1, 1, 1, 0, 'Sale:', 'Regular:', '1', 1, 0, 'Acme', 1, 5), " &
                         "(2, 'S1', 2, 'Spade', 'A garden spade', 20, 0, 3, '', 1, 1, 10, 1, 0, 0, 0, 0, 'Price:', '', '1', 1, 0, 'Acme', 2, 7), " &
                         "(3, 'W1', 2, 'Wrench', 'An adjustable wrench', 8, 0, 0.5, '', 0, 1, 10, 1, 0, 0, 0, 0, 'Price:', '', '1', 1, 0, 'Bolt', 3, 9)")
-        PagesTests.Exec("INSERT INTO Options (ID, ProductID, KeyName, Position, OptName, Price) VALUES (1, 3, '0', 1, 'Size', ''), (2, 3, '1', 1, 'Small', '0'), (3, 3, '1', 2, 'Large', '2.50')")
-        PagesTests.Exec("INSERT INTO Related (RelatedID, RelKey, ProKey) VALUES (1, 3, 1)")
-        PagesTests.Exec("INSERT INTO Locations (ID, Location, [Met 1], [Met 2], [Met 3], [Met 4], [Met 5], [Tax 1], [Tax 2], [Tax 3], Position) VALUES (1, 'Texas', 5, 10, 0, 0, 0, 8.25, 0, 0, 1)")
-        PagesTests.ShowMain()
+        Query("INSERT INTO Options (ID, ProductID, KeyName, Position, OptName, Price) VALUES (1, 3, '0', 1, 'Size', ''), (2, 3, '1', 1, 'Small', '0'), (3, 3, '1', 2, 'Large', '2.50')")
+        Query("INSERT INTO Related (RelatedID, RelKey, ProKey) VALUES (1, 3, 1)")
+        Query("INSERT INTO Locations (ID, Location, [Met 1], [Met 2], [Met 3], [Met 4], [Met 5], [Tax 1], [Tax 2], [Tax 3], Position) VALUES (1, 'Texas', 5, 10, 0, 0, 0, 8.25, 0, 0, 1)")
+        OpenMain()
         OnUi(Sub()
                  PagesTests.Main.CreatingShoppingCartToolStripMenuItem.PerformClick()
                  Create.StyleMenuComboBox.Text = "Tree View Menu"

@@ -41,7 +41,7 @@ Public Class EditorTests
     Public Sub AnOrdersEmailIsPrintedPageByPage()
         NewAppFolder()
         Dim vEmail As String = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(i) "Line " & i & " of the order e-mail"))
-        PagesTests.Exec("INSERT INTO Orders (ID, [Order Number], [Name Billing], [Email Order]) VALUES (1, 1001, 'Ann Smith', '" & vEmail & "')")
+        Query("INSERT INTO Orders (ID, [Order Number], [Name Billing], [Email Order]) VALUES (1, 1001, 'Ann Smith', '" & vEmail & "')")
         Dim vMain As MDIMain = OpenMain()
         Dim vMore As New List(Of Boolean)
         OnUi(Sub()

@@ -185,8 +185,8 @@ Public Class FtpTests
     <Fact>
     Public Sub InventoryUploadAsksForTheLoginThenSendsInvData()
         Dim vFolder As String = NewSite("wrong")
-        PagesTests.Exec("UPDATE General SET EnableInventory = 1, DomainName = 'http://127.0.0.1:9/'")
-        PagesTests.Exec("INSERT INTO Products (ID, Name, Inventory) VALUES (1, 'Hammer', 5), (2, 'Saw', 0)")
+        Query("UPDATE General SET EnableInventory = 1, DomainName = 'http://127.0.0.1:9/'")
+        Query("INSERT INTO Products (ID, Name, Inventory) VALUES (1, 'Hammer', 5), (2, 'Saw', 0)")
         OnUi(Sub()
                  VALVOFEN.My.MyProject.Forms.MDIMain.InventoryControlToolStripMenuItem.PerformClick()
                  Forms.Inventory.ButtonUpload.PerformClick()

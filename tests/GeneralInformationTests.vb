@@ -16,7 +16,7 @@ Public Class GeneralInformationTests
     ''' <summary>A new program folder, the main window shown and the settings opened from Tools with the store details they require.</summary>
     Private Shared Sub OpenSettings()
         NewAppFolder()
-        PagesTests.ShowMain()
+        OpenMain()
         OnUi(Sub()
                  Main.GeneralInformationToolStripMenuItem.PerformClick()
                  Settings.CompanyNameTextBox.Text = "Acme Tools"
@@ -286,7 +286,7 @@ Public Class GeneralInformationTests
     <Fact>
     Public Sub SocialNetworkSettingsAreSavedAndReadBack()
         NewAppFolder()
-        PagesTests.ShowMain()
+        OpenMain()
         Dim vShown As String = ""
         OnUi(Sub()
                  Main.ToolStripMenuItem3.PerformClick()

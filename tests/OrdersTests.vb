@@ -16,11 +16,11 @@ Public Class OrdersTests
     ''' <summary>A new program folder holding three orders, with the main window shown.</summary>
     Private Shared Function ThreeOrders() As String
         Dim vFolder As String = NewAppFolder()
-        PagesTests.Exec("INSERT INTO Orders (ID, [Order Number], Date, [Name Billing], [Phone Billing], Description, Amount) VALUES " &
+        Query("INSERT INTO Orders (ID, [Order Number], Date, [Name Billing], [Phone Billing], Description, Amount) VALUES " &
                         "(1, 1001, '05/01/2024', 'Ann Smith', '555-0101', 'Item:1 - Qty:1, Hammer, Price:$9.50', '9.50'), " &
                         "(2, 1002, '05/02/2024', 'Bob Jones', '555-0102', 'Item:1 - Qty:1, Spade, Price:$12.00', '12.00'), " &
                         "(3, 1003, '05/03/2024', 'Cid Moore', '555-0103', 'Item:1 - Qty:2, Rake, Price:$4.00', '8.00')")
-        PagesTests.ShowMain()
+        OpenMain()
         Return vFolder
     End Function
 
@@ -85,7 +85,7 @@ Public Class OrdersTests
         Dim vFolder As String = ThreeOrders()
         Dim vOut As String = Directory.CreateDirectory(Path.Combine(vFolder, "export")).FullName
         ' The QuickBooks export names the shop by its domain.
-        PagesTests.Exec("UPDATE General SET DomainName = 'http://127.0.0.1/shop/'")
+        Query("UPDATE General SET DomainName = 'http://127.0.0.1/shop/'")
         OnUi(Sub()
                  Main.RestoreToolStripMenuItem.PerformClick()
                  Orders.ExportToolStripButton.PerformClick()
@@ -146,8 +146,8 @@ Public Class OrdersTests
         Directory.CreateDirectory(Path.Combine(vFolder, "old", "Images"))
         File.WriteAllText(Path.Combine(vFolder, "old", "Images", "hammer.gif"), "GIF")
         Dim vOld As String = Path.Combine(vFolder, "old", "Data", "shop.mdb")
-        PagesTests.Exec(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(OrdersTests).Assembly.Location), "..", "OldDatabase.sql")), vOld)
-        PagesTests.ShowMain()
+        Query(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(OrdersTests).Assembly.Location), "..", "OldDatabase.sql")), vOld)
+        OpenMain()
         AnswerFileDialog(Replace(vOld, "/", "\"))
         OnUi(Sub()
                  Main.ImportFromV3xOrV4xToolStripMenuItem.PerformClick()
@@ -169,7 +169,7 @@ Public Class OrdersTests
     <Fact>
     Public Sub UndoAndRedoActOnTheActiveWindow()
         NewAppFolder()
-        PagesTests.ShowMain()
+        OpenMain()
         Dim vSeen As New List(Of String)
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
@@ -192,7 +192,7 @@ Public Class OrdersTests
     <Fact>
     Public Sub AboutShowsTheVersionAndTheHelpEntriesFollowTheCode()
         NewAppFolder()
-        PagesTests.ShowMain()
+        OpenMain()
         Dim vVersion As String = "", vHelp As String = ""
         OnUi(Sub()
                  Main.AboutToolStripMenuItem.PerformClick()
@@ -227,7 +227,7 @@ Public Class OrdersTests
                  ' The reversed range was turned into 2000 to 2000.
                  Assert.Equal("2000", vExport.ToOrderTextBox.Text)
              End Sub)
-        PagesTests.Exec("INSERT INTO Products (ID, Name) VALUES (1, 'Hammer')")
+        Query("INSERT INTO Products (ID, Name) VALUES (1, 'Hammer')")
         OnUi(Sub()
                  Main.ImportFromV3xOrV4xToolStripMenuItem.PerformClick()
                  vEnabled = VALVOFEN.My.MyProject.Forms.ImportData.ImportButton.Enabled

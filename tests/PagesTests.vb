@@ -20,7 +20,7 @@ Public Class PagesTests
     <Fact>
     Public Sub EachStandardPageOpensFromItsMenuItemAndIsSaved()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         Dim vTypes() As String = {"STARTUP", "CONTACT", "CHECK", "ABOUT", "PRODUCTS", "CONDITIONS", "STATUS"}
         Dim vTabs As New List(Of String)
         OnUi(Sub()
@@ -45,7 +45,7 @@ Public Class PagesTests
     <Fact>
     Public Sub PageManagerAddsReordersEditsAndDeletesPagesAndLinks()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
                  Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
@@ -85,7 +85,7 @@ Public Class PagesTests
     <Fact>
     Public Sub PageAddOnsAreSavedWithThePage()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         OnUi(Sub()
                  Main.StoreFirstPageToolStripMenuItem.PerformClick()
                  Editor.FlashEnableSizeCheckBox.Checked = True
@@ -123,7 +123,7 @@ Public Class PagesTests
     <Fact>
     Public Sub ConfirmationPagesArePickedOrCreated()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         Dim vCreated As String = "", vPicked As String = "", vPayPal As String = ""
         OnUi(Sub()
                  Main.ContactUsPageToolStripMenuItem.PerformClick()
@@ -155,8 +155,8 @@ Public Class PagesTests
     <Fact>
     Public Sub LinksAndTheImageListAreEditedAndSaved()
         NewAppFolder()
-        ShowMain()
-        Exec("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
+        OpenMain()
+        Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
                  VALVOFEN.My.MyProject.Forms.SitePages.ButtonEdit.PerformClick()
@@ -182,7 +182,7 @@ Public Class PagesTests
     <Fact>
     Public Sub ImagesOfAPageJoinTheImageList()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         OnUi(Sub()
                  Main.AboutUsPageToolStripMenuItem.PerformClick()
                  Editor.AxHTMLed1.DocumentHTML = "<img src=""file:///" & Replace(vAppPath, "\", "/") & "/Images/team.jpg""><img src='http://127.0.0.1/far.png'>"
@@ -195,7 +195,7 @@ Public Class PagesTests
     <Fact>
     Public Sub ThemesAreInstalledEditedSavedRenamedAndDeleted()
         Dim vFolder As String = NewAppFolder()
-        ShowMain()
+        OpenMain()
         ' The program's folder holds its theme in Model\ScSv6 Themes, and the folder for the user's own themes.
         Directory.CreateDirectory(Path.Combine(vFolder, "Model", "Costume Themes"))
         Answers.Enqueue(MsgBoxResult.No)
@@ -240,7 +240,7 @@ Public Class PagesTests
     <Fact>
     Public Sub APageWithoutANameAndLettersInTheFlashSizeAreRefused()
         NewAppFolder()
-        ShowMain()
+        OpenMain()
         Dim vLetter As New KeyPressEventArgs("a"c), vDigit As New KeyPressEventArgs("5"c)
         OnUi(Sub()
                  Main.StoreFirstPageToolStripMenuItem.PerformClick()
@@ -259,28 +259,4 @@ Public Class PagesTests
     End Sub
 
     ''' <summary>Shows the main window as the program starts it, going on free in a 30-day trial.</summary>
-    Friend Shared Sub ShowMain()
-        Dim vTitle As String = VALVOFEN.My.MyProject.Application.Info.Title
-        SaveSetting(vTitle, "Settings", "StartDate", Now.ToString())
-        SaveSetting(vTitle, "Settings", "LastStart", Now.AddDays(-1).ToString())
-        SaveSetting(vTitle, "Settings", "TimeLeft", "30")
-        DialogHandler = Function(f)
-                            If Not TypeOf f Is ProgramRegistration Then Return False
-                            CType(f, ProgramRegistration).ContinueFreeButton.PerformClick()
-                            Return True
-                        End Function
-        OnUi(Sub() Main.Show())
-        DialogHandler = Nothing
-    End Sub
-
-    ''' <summary>Runs one SQL statement on the test's database, as another program would.</summary>
-    Friend Shared Sub Exec(ByVal vSql As String, Optional ByVal vData As String = Nothing)
-        Using vConnection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & If(vData, vDataPath))
-            vConnection.Open()
-            Using vCommand As New Mono.Data.Sqlite.SqliteCommand(vSql, vConnection)
-                vCommand.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
 End Class

@@ -41,7 +41,7 @@ Public Module TestHost
     Public Sub OnUi(ByVal vAction As Action)
         StartUi()
         Dim vError As Exception = Nothing
-        vUi.Invoke(New MethodInvoker(
+        Dim vCall As IAsyncResult = vUi.BeginInvoke(New MethodInvoker(
             Sub()
                 Try
                     vAction()
@@ -49,6 +49,11 @@ Public Module TestHost
                     vError = ex
                 End Try
             End Sub))
+        ' A UI thread that does not come back is left behind, and the next call starts a new one.
+        If Not vCall.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3)) Then
+            vUiThread = Nothing
+            Throw New TimeoutException("The UI thread did not return within 3 minutes.")
+        End If
         If vError IsNot Nothing Then Throw New Exception(vError.Message, vError)
     End Sub
 
