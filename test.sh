@@ -25,7 +25,7 @@ runner=tests/bin/runner/xunit.console.exe
 rm -f tests/bin/results.xml
 # The runner's own exit code is not used: Mono now and then aborts in a finalizer as the process ends, after
 # the results are written. The results file decides.
-MONO_IOMAP=all timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/VALVOFEN.Tests.dll -parallel none -noshadow -verbose -xml tests/bin/results.xml || true
+MONO_IOMAP=all timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/VALVOFEN.Tests.dll -parallel none -noshadow -noappdomain -verbose -xml tests/bin/results.xml || true
 status=0
 python3 - <<'PY' || status=1
 import sys, xml.etree.ElementTree as ET

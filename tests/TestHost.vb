@@ -22,9 +22,6 @@ Public Module TestHost
             Sub()
                 vUi = New Control()
                 vUi.CreateControl()
-                ' Mono's WindowsFormsSynchronizationContext posts through one control made on the first UI thread:
-                ' after a restart of the loop, posts (the FTP stand-in's events) must reach this thread instead.
-                GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, vUi)
                 Dim vTimer As New Windows.Forms.Timer With {.Interval = 50}
                 AddHandler vTimer.Tick, AddressOf AnswerDialogs
                 vTimer.Start()
@@ -187,6 +184,11 @@ Public Module TestHost
                          vField.SetValue(vForms, Nothing)
                      End If
                  Next
+                 ' Mono's WindowsFormsSynchronizationContext posts through one control made on the first UI thread, and
+                 ' a modal loop can leave the thread without the context: each test starts with both on this thread
+                 ' (the FTP stand-in raises its events through them).
+                 GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, vUi)
+                 SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                  Thread.CurrentThread.CurrentUICulture = Globalization.CultureInfo.GetCultureInfo("en-US")
                  Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
              End Sub)
