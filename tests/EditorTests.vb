@@ -1,12 +1,6 @@
 ''' <summary>The HTML editor stand-in in the template editor, and an order's e-mail printed page by page.</summary>
 Public Class EditorTests
 
-    Private Shared ReadOnly Property Forms As VALVOFEN.My.MyProject.MyForms
-        Get
-            Return VALVOFEN.My.MyProject.Forms
-        End Get
-    End Property
-
     <Fact>
     Public Sub TheTemplateIsEditedWithTheEditMenuAndSaved()
         Dim vFolder As String = NewAppFolder()

@@ -52,12 +52,6 @@ Public Class FtpTests
         Next
     End Sub
 
-    Private Shared ReadOnly Property Forms As VALVOFEN.My.MyProject.MyForms
-        Get
-            Return VALVOFEN.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>A control of a form by its name (the FTP window keeps its controls private).</summary>
     Private Shared Function Ctl(ByVal vForm As Form, ByVal vName As String) As Object
         Return vForm.Controls.Find(vName, True)(0)

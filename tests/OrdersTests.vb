@@ -204,7 +204,8 @@ Public Class OrdersTests
                  ' The preview button needs a site built first.
                  Main._Toolbar1_Button22.PerformClick()
              End Sub)
-        Assert.Equal("Version 6.0.0.0", vVersion)
+        ' My.Application.Info describes the running program: VALVOFEN.exe (6.0.0.0) when started, the test runner here.
+        Assert.Equal("Version " & VALVOFEN.My.MyProject.Application.Info.Version.ToString(), vVersion)
         Assert.Equal(vAppPath & "\Scs.chm", vHelp)
         Assert.Contains("Sorry! file not found. You must create your site first.", Messages)
     End Sub

@@ -142,6 +142,13 @@ Public Module TestHost
         Return vForm.Text
     End Function
 
+    ''' <summary>The program's default form instances (My.Forms); read them on the UI thread.</summary>
+    Friend ReadOnly Property Forms As VALVOFEN.My.MyProject.MyForms
+        Get
+            Return VALVOFEN.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>The built program's folder (src/bin), whose run-time files each test copies.</summary>
     Public ReadOnly Property ProgramFolder As String
         Get
