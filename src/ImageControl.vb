@@ -14,7 +14,7 @@ Public Class ImageControl
     End Sub
 
     Private Sub ImageControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler ImagesBindingSource.ListChanged, AddressOf SitePages.FollowNewRow
+        Product.FollowNewRows(ImagesBindingSource)
         Me.ImagesTableAdapter.Fill(Me.DemoStore6DataSet.Images)
         If ImagesBindingSource.Count > 0 Then
             ImagesBindingSource.RemoveFilter()

@@ -68,7 +68,7 @@ Partial Public Class ImportData
     Private Sub ImportData_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         SitePages.BindIcon(IconPictureBox)
         For Each vSource As BindingSource In {OptionsBindingSource, CatExtBindingSource, LocationsBindingSource}
-            AddHandler vSource.ListChanged, AddressOf SitePages.FollowNewRow
+            Product.FollowNewRows(vSource)
         Next
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.ExPagesTableAdapter.Fill(Me.DemoStore6DataSet.ExPages)

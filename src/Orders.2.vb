@@ -15,7 +15,7 @@ Partial Public Class Orders
     End Sub
 
     Private Sub Orders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddHandler OrdersBindingSource.ListChanged, AddressOf SitePages.FollowNewRow
+        Product.FollowNewRows(OrdersBindingSource)
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.OrdersBindingSource.Sort = "ID DESC"
         Me.TotalNumberToolStrip.Text = " Display Total: " & Me.OrdersBindingSource.Count

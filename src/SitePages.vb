@@ -58,7 +58,7 @@ Public Class SitePages
     Private Sub SitePages_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Product.BindCheckStates(Me)
         BindIcon(IconPictureBox)
-        AddHandler ExPagesBindingSource.ListChanged, AddressOf FollowNewRow
+        Product.FollowNewRows(ExPagesBindingSource)
         ' Under Mono a row just added takes its place in the Position order at once, and one without
         ' a position would come first and slip away from the bound boxes being filled; new rows go last.
         Me.DemoStore6DataSet.ExPages.Columns("Position").DefaultValue = Integer.MaxValue
@@ -684,18 +684,6 @@ Public Class SitePages
             e.Value = IconImage(e.Value)
             If e.Value Is Nothing Then e.Value = IconDataGridViewImageColumn.Image
             e.FormattingApplied = True
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Mono's BindingSource.AddNew leaves the position where it was, where .NET moves it to the new
-    ''' row that the code then fills through Current or the bound boxes; this moves it there. Forms
-    ''' that add rows so hand it their binding source's ListChanged.
-    ''' </summary>
-    Friend Shared Sub FollowNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        Dim vSource As BindingSource = sender
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < vSource.Count Then
-            If CType(vSource.List(e.NewIndex), DataRowView).IsNew Then vSource.Position = e.NewIndex
         End If
     End Sub
 
