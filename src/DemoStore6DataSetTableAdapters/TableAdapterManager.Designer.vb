@@ -378,66 +378,6 @@ Namespace DemoStore6DataSetTableAdapters
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property TableAdapterInstanceCount() As Integer
-            Get
-                Dim count As Integer = 0
-                If (Not (Me._addOnTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._categoryTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._catExtTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._chatsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._discountsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._exImagesTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._exPagesTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._formFieldsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._generalTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._imagesTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._locationsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._optionsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._ordersTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._productsTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._relatedTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._shippingTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._socialNetworkTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                Return count
-            End Get
-        End Property
-        
         '''<summary>
         '''Update rows in top-down order.
         '''</summary>
