@@ -461,7 +461,7 @@ Public Class ExportOrder
                 Dim vprice As String ' price amount
                 Dim vPosition1 As Long ' holds start position
                 Dim vPosition2 As Long 'holds end position
-                Dim vOrderTotal As Long
+                Dim vOrderTotal As Double
                 vOrderTotal = 0
                 vInstrCount = InstrCount(vDescription, "Item:")
                 Dim vInstrCountStr As String

@@ -292,9 +292,9 @@ Partial Public Class ImportData
                 Dim Q_Met3 As Long
                 Dim Q_Met4 As Long
                 Dim Q_Met5 As Long
-                Dim Q_Tax1 As Long
-                Dim Q_Tax2 As Long
-                Dim Q_Tax3 As Long
+                Dim Q_Tax1 As Double
+                Dim Q_Tax2 As Double
+                Dim Q_Tax3 As Double
                 Dim Q_Position As Long
 
                 If Not IsDBNull(Q_BindingSource.Current("ID")) Then

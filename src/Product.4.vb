@@ -244,6 +244,20 @@ Partial Public Class Product
     End Sub
 
     ''' <summary>
+    ''' Reads again from the current rows the boxes that still show what their binding put there, as
+    ''' .NET refreshes them when a row is changed directly; boxes set by the code or typed are left.
+    ''' </summary>
+    Friend Shared Sub ReadUnchangedValues(ByVal vParent As Control)
+        For Each vControl As Control In vParent.Controls
+            For Each vBinding As Binding In vControl.DataBindings
+                Dim vValue As Object = Nothing, vNow As Object = CallByName(vControl, vBinding.PropertyName, CallType.Get)
+                If vShown.TryGetValue(vBinding, vValue) AndAlso TypeOf vNow Is String AndAlso vNow = CStr(vValue & "") Then vBinding.ReadValue()
+            Next
+            ReadUnchangedValues(vControl)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Mono's Add New leaves the binding source on the row it was on, where .NET moves to the new
     ''' row the code then fills; and when a saved row moves in a sorted list, Mono stays at the old
     ''' index. These sources follow the new or moved row instead.

@@ -169,7 +169,7 @@ Public Class SitePages
             ' "AND" and leaves a trailing space. For example, "Name Like 'a%' AND " becomes "Name
             ' Like 'a%' ".
             SQLStr = SQLStrName & SQLStrURL & SQLStrType
-            SQLStr = Mid(SQLStr, 1, Len(SQLStr) - 4)
+            SQLStr = Mid(SQLStr, 1, Math.Max(0, Len(SQLStr) - 4))
 
             Me.ExPagesBindingSource.Filter = SQLStr
 
@@ -429,9 +429,9 @@ Public Class SitePages
         Try
             Me.ExPagesBindingSource.MoveFirst()
 
-            ' vLastPosition - 2 is the last row index. For example, 5 rows give vLastPosition 6
+            ' Count - 1 is the last row index. For example, 5 rows give Count 5
             ' and indices 0..4.
-            For i = 0 To vLastPosition - 2
+            For i = 0 To Me.ExPagesBindingSource.Count - 1
 
                 ' Column 0 of the grid is the ID column.
                 vIDtoChange = Me.ExPagesDataGridView.Item(0, i).Value
@@ -640,8 +640,11 @@ Public Class SitePages
     ''' <summary>
     ''' Mono's ContainerControl.Validate does nothing ("not yet implemented"), so values the editors
     ''' put into this form's bound boxes would never reach the row; every child is validated instead.
+    ''' Mono does not refresh a box when its row is set directly (FixPosition), so such boxes are read
+    ''' again first, lest their old value be written back.
     ''' </summary>
     Public Shadows Function Validate() As Boolean
+        Product.ReadUnchangedValues(Me)
         Return ValidateChildren(ValidationConstraints.None)
     End Function
 

@@ -298,7 +298,7 @@ Public Class Templates
                 TemplMid = Mid(TemplateToDelete, 4, TemplInt - 7)
                 ' In VB, And binds tighter than Or, so each name pattern is checked only together
                 ' with its own length.
-                If TemplMid = "-ScS-Template" And TemplInt = 20 Or TemplMid = " ScSv6 Theme." And TemplInt = 19 Then
+                If TemplMid = "-ScS-Template" And TemplInt = 20 Or TemplMid = " ScSv6 Theme" And TemplInt = 19 Then
                     If vLanguage = "Portuguese" Then
                         MsgBox("Desculpe, você não pode excluir um modelo SCS original", MsgBoxStyle.Exclamation, )
                     Else

@@ -73,13 +73,23 @@ Public Class PagesTests
         Assert.Equal(2, Page("EXTRA1")("Position"))
         Assert.Equal("Our History", Page("EXTRA1")("Name"))
         Assert.Equal("page1.html", Page("EXTRA1")("URL"))
+        Dim vAll As Integer
         OnUi(Sub()
                  Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
+                 vPages.ComboBoxType.SelectedItem = "All"
+                 vAll = vPages.ExPagesBindingSource.Count
                  vPages.ExPagesBindingSource.Position = vPages.ExPagesBindingSource.Find("Name", "Partner")
                  vPages.ButtonDelete.PerformClick()
+                 vPages.PageToolStripMenuItem1.PerformClick()
+                 Editor.NameTextBox.Text = "Shipping"
+                 Editor.ButtonOK.PerformClick()
+                 vPages.ButtonCancel.PerformClick()
              End Sub)
         Assert.Contains("Are you sure you want to delete (Partner) ?", Messages)
         Assert.Equal(0, Query("SELECT * FROM ExPages WHERE Type = 'HYPERLINK2'").Rows.Count)
+        Assert.Equal(2, vAll)
+        ' Closing renumbers the pages 1..n.
+        Assert.Equal({1, 2}, Query("SELECT Position FROM ExPages ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
     End Sub
 
     <Fact>
@@ -214,6 +224,7 @@ Public Class PagesTests
                  Dim vThemes = VALVOFEN.My.MyProject.Forms.Templates
                  vThemes.ListBox1.SelectedItem = "001 ScSv6 Theme.zip"
                  vThemes.ButtonInstall.PerformClick()
+                 vThemes.ButtonDelete.PerformClick()
                  vThemes.ButtonEdit.PerformClick()
                  Dim vEditor = VALVOFEN.My.MyProject.Forms.TemplateEditor
                  vEditor.AxHTMLed1.DocumentHTML = "<html><body>Red</body></html>"
@@ -225,6 +236,7 @@ Public Class PagesTests
              End Sub)
         Assert.Contains("Red", vAfterSave)
         Assert.Contains("Template successfully installed.", Messages(0))
+        Assert.Contains("Sorry, you cannot delete an original SCS template", Messages)
         Assert.True(File.Exists(Path.Combine(vCostume, "Crimson.zip")))
         Assert.False(File.Exists(Path.Combine(vCostume, "Red.zip")))
         Dim vUnpacked As String = Path.Combine(vFolder, "unpacked")
