@@ -287,11 +287,11 @@ Partial Public Class ImportData
                 ' because Dim without an initialiser is not reset per pass.
                 Dim Q_ID As Long
                 Dim Q_Location As String = ""
-                Dim Q_Met1 As Long
-                Dim Q_Met2 As Long
-                Dim Q_Met3 As Long
-                Dim Q_Met4 As Long
-                Dim Q_Met5 As Long
+                Dim Q_Met1 As Double
+                Dim Q_Met2 As Double
+                Dim Q_Met3 As Double
+                Dim Q_Met4 As Double
+                Dim Q_Met5 As Double
                 Dim Q_Tax1 As Double
                 Dim Q_Tax2 As Double
                 Dim Q_Tax3 As Double

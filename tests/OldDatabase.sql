@@ -12,7 +12,7 @@ INSERT INTO CatExt VALUES (1, 'Bob''s Garden', 1, 2);
 CREATE TABLE Related (RelatedID INT PRIMARY KEY, RelKey INT, ProKey INT);
 INSERT INTO Related VALUES (1, 1, 2), (2, 1, 99);
 CREATE TABLE Shipping (ID INT PRIMARY KEY, Location TEXT, "Met 1" DOUBLE, "Met 2" DOUBLE, "Met 3" DOUBLE, "Met 4" DOUBLE, "Met 5" DOUBLE, "Tax 1" DOUBLE, "Tax 2" DOUBLE, "Tax 3" DOUBLE, Position INT);
-INSERT INTO Shipping VALUES (1, 'Illinois', 5, 0, 0, 0, 0, 8.25, 0, 0, 1);
+INSERT INTO Shipping VALUES (1, 'Illinois', 5.95, 0, 0, 0, 0, 8.25, 0, 0, 1);
 CREATE TABLE ExPages (ID INT PRIMARY KEY, Position INT, Name TEXT, Type TEXT, URL TEXT, PageText TEXT, Hyperlink YESNO, DisableLink YESNO);
 INSERT INTO ExPages VALUES (1, 1, 'About Us', 'ABOUT', 'aboutus.html', '<p style=''color:red''>Old story</p>', 0, 0);
 CREATE TABLE Orders (ID INT PRIMARY KEY, "Order Number" INT, "Name Billing" TEXT, Amount TEXT);

@@ -163,7 +163,7 @@ Public Class OrdersTests
         Assert.Equal("<p style='color:red'>Old story</p>", Query("SELECT PageText FROM ExPages").Rows(0)(0))
         Assert.Equal("10", CStr(Query("SELECT KeyName FROM Options WHERE ID = 11").Rows(0)(0)))
         Assert.Equal("Old Shop", Query("SELECT CompanyName FROM General").Rows(0)(0))
-        Assert.Equal({"Illinois", "8.25"}, {CStr(Query("SELECT Location FROM Locations").Rows(0)(0)), CStr(Query("SELECT [Tax 1] FROM Locations").Rows(0)(0))})
+        Assert.Equal({"Illinois", "5.95", "8.25"}, Query("SELECT Location, [Met 1], [Tax 1] FROM Locations").Rows(0).ItemArray.Select(Function(v) CStr(v)))
         Assert.Equal("Ann Smith", Query("SELECT [Name Billing] FROM Orders").Rows(0)(0))
         Assert.True(File.Exists(Path.Combine(vFolder, "Images", "hammer.gif")))
     End Sub
