@@ -42,6 +42,9 @@ Public Class Category
         ' The focus handlers below reverse this.
         Me.ChPriceTextBox.DataBindings(0).FormatString = "P"
         Application.DoEvents()
+
+        'UNDO
+        frmUndoRedoManager = New UndoRedoManager(Me, txtRedo, txtUndo)
     End Sub
 
     Private Sub CategoryTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryTextBox.TextChanged

@@ -46,6 +46,10 @@ Partial Public Class ProductBrowser
         End Try
     End Sub
 
+    Private Sub PrintProductsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintProductsButton.Click
+        PrintDataGridView.Print_DataGridView(ProductsDataGridView)
+    End Sub
+
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
             ' A single page is drawn at the page origin; a missing capture leaves it blank.
