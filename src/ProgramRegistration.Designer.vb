@@ -77,7 +77,6 @@ Partial Class ProgramRegistration
         Me.ButtonCancel.AccessibleName = Nothing
         resources.ApplyResources(Me.ButtonCancel, "ButtonCancel")
         Me.ButtonCancel.BackgroundImage = Nothing
-        Me.ButtonCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ButtonCancel.Font = Nothing
         Me.ButtonCancel.Name = "ButtonCancel"
         '

@@ -40,7 +40,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub ExpiredTrialEndsTheProgram()
+    Public Sub ExpiredTrialAndCancelEndTheProgram()
         NewAppFolder()
         StartTrial(0)
         Dim vSeen As New List(Of String)
@@ -53,6 +53,18 @@ Public Class StartTests
             StartTrial(30)
         End Try
         Assert.Equal({"0 day"}, vSeen.ToArray())
+        Assert.False(UiRunning)
+        ' Cancel ends it too, with days left.
+        NewAppFolder()
+        DialogHandler = Function(f)
+                            If Not TypeOf f Is ProgramRegistration Then Return False
+                            CType(f, ProgramRegistration).ButtonCancel.PerformClick()
+                            Return True
+                        End Function
+        Try
+            OnUi(Sub() VALVOFEN.My.MyProject.Forms.MDIMain.Show())
+        Catch ex As Exception
+        End Try
         Assert.False(UiRunning)
     End Sub
 
