@@ -494,13 +494,13 @@ Public Class ExportOrder
                     If vInstrCountCounter < vInstrCount - 1 Then
                         vPosition1 = InStr(1, vInstrCountStr, "Price:$") + 7
                         vPosition2 = InStr(1, vInstrCountStr, "Item:" & vInstrCountCounter + 2 & " - Qty:")
-                        vprice = Trim(Mid(vInstrCountStr, vPosition1, vPosition2 - vPosition1))
+                        vprice = Trim(Replace(Mid(vInstrCountStr, vPosition1, vPosition2 - vPosition1), vbCrLf, ""))
                         vInstrLocPointer = InStr(1, vInstrCountStr, "Item:" & vInstrCountCounter + 2 & " - Qty:")
-                        vInstrCountStr = Trim(Mid(vInstrCountStr, vInstrLocPointer, Len(vInstrCountStr) - vInstrLocPointer))
+                        vInstrCountStr = Trim(Mid(vInstrCountStr, vInstrLocPointer))
                     Else
                         vPosition1 = InStr(1, vInstrCountStr, "Price:$") + 7
                         vPosition2 = InStr(1, vInstrCountStr, vbCrLf & vbCrLf) - 3
-                        vprice = Trim(Mid(vInstrCountStr, vPosition1, Len(vInstrCountStr) - vPosition1))
+                        vprice = Trim(Mid(vInstrCountStr, vPosition1))
                     End If
 
                     vTRNSID = CStr(VInvoiceNumber1)

@@ -63,7 +63,8 @@ Public Class CreateTests
         Assert.Contains("Wrench", Out(vFolder, "cat2.html"))
         Dim vCheckout As String = Out(vFolder, "checkout.html")
         For Each vText As String In {"<option value=""0"">Texas</option>", "tax_rate[0] = new Array(8.25,0,0);", "ship_cost[0] = new Array(5,10,0,0,0);", "* weight",
-                                     "<option value=""1"">Ground</option><option value=""2"">Express</option>", "<option value='VISA'>VISA</option>", "if (sales_tax<0) {sales_tax=0}"}
+                                     "<option value=""1"">Ground</option><option value=""2"">Express</option>", "<option value='VISA'>VISA</option>", "if (sales_tax<0) {sales_tax=0}",
+                                     "'Item:' + (i + 1) + ' - Qty:' + parent.bill_arr3[i] + ', ' + parent.bill_arr1[i] + ', Price:$'"}
             Assert.Contains(vText, vCheckout)
         Next
         Assert.Contains("<frame name=""main"" src=""startup.html"">", Out(vFolder, "index.html"))

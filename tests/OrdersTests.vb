@@ -55,19 +55,30 @@ Public Class OrdersTests
     End Sub
 
     <Fact>
-    Public Sub AnOrderIsEnteredFromTheDecryptedEmail()
-        ThreeOrders()
+    Public Sub AnOrderIsEnteredFromTheDecryptedEmailAndExportedWithItsItems()
+        Dim vOut As String = Directory.CreateDirectory(Path.Combine(ThreeOrders(), "export")).FullName
         Dim vEmail As String = Join({"New order from Demo Store", "Order Number: 1004", "Date: 05/01/2024", "Email: dee@example.com",
             "Billing Address", "Name: Dee Park", "Company: Park & Co", "Address: 1 Main St", "City: Springfield", "State: IL", "Zip: 62701", "Country: USA", "Phone: 555-0104",
             "Shipping Address", "Name: Eve Park", "Address: 2 Side St", "City: Shelbyville", "State: IL", "Zip: 62565", "Country: USA", "Phone: 555-0105",
-            "Item:1 - Qty:2, Hammer, Price:$9.50", "Item:2 - Qty:1, Spade, Price:$12.00",
+            "Description: Item:1 - Qty:2, Hammer, Price:$9.50", "Item:2 - Qty:1, Spade, Price:$12.00",
             "SubTotal: 31.00", "Freight: 4.00", "Method: Ground", "Tax: 1.00", "Amount: 36.00",
             "Type of Payment: Visa", "Name on Card: Dee Park", "Card Number: KJKIL5138889UJLK2777778IUOIU8", "Issuing Bank: First Bank", "Expiration Date: 12/27",
             "Gift Note: Happy birthday"}, vbCrLf)
+        ' The items come one to a line in the checkout's Description field, as the QuickBooks export reads them.
+        Query("UPDATE General SET DomainName = 'http://127.0.0.1/shop/'")
         OnUi(Sub()
                  Main.EncryptedEmailToolStripMenuItem.PerformClick()
                  Orders.NewTextBox.Text = vEmail
                  Orders.ButtonSave.PerformClick()
+                 Main.RestoreToolStripMenuItem.PerformClick()
+                 Orders.ExportToolStripButton.PerformClick()
+                 Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
+                 vExport.FromOrderTextBox.Text = "1004"
+                 vExport.ToOrderTextBox.Text = "1004"
+                 vExport.ExporLocationtTextBox.Text = vOut
+                 vExport.ToQB.PerformClick()
+                 vExport.QB_InvoiceN_TextBox.Text = "500"
+                 vExport.ExportButton.PerformClick()
              End Sub)
         Dim vOrder As DataRow = Query("SELECT * FROM Orders WHERE ID = 4").Rows(0)
         Dim vExpected As New Dictionary(Of String, String) From {{"Order Number", "1004"}, {"Email", "dee@example.com"}, {"Name Billing", "Dee Park"},
@@ -78,6 +89,10 @@ Public Class OrdersTests
             Assert.Equal(vPair.Key & "=" & vPair.Value, vPair.Key & "=" & CStr(vOrder(vPair.Key)))
         Next
         Assert.Contains("Billing Address", CStr(vOrder("Email Order")))
+        ' Item lines: amount, name, quantity and price (a line the saved file wraps after a tab is joined again).
+        Dim vIif As String = Replace(Replace(File.ReadAllText(Directory.GetFiles(vOut, "QB-*").Single()), vbCr, ""), vbTab & vbLf, vbTab)
+        Assert.Contains(Join({"Sales", "", "-19", "", "Hammer", "-2", "9.50", ""}, vbTab), vIif)
+        Assert.Contains(Join({"Sales", "", "-12", "", "Spade", "-1", "12.00", ""}, vbTab), vIif)
     End Sub
 
     <Fact>
