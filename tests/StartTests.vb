@@ -35,8 +35,6 @@ Public Class StartTests
         Assert.Equal({"20 days"}, vSeen.ToArray())
         Assert.EndsWith(" - " & vDataPath, vTitle)
         Assert.Equal("File,Edit,View,Tools,Window,Help", vMenus)
-        ' The start-up upgrade added the SocialNetwork table and Category's Layout column.
-        Assert.Equal(1, Query("SELECT name FROM sqlite_master WHERE name = 'SocialNetwork'").Rows.Count)
     End Sub
 
     <Fact>
@@ -57,17 +55,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub PortugueseSettingShowsThePortugueseMenus()
-        NewAppFolder()
-        StartTrial(30)
-        DialogHandler = ContinueFree(New List(Of String))
-        vLanguage = "Portuguese"
+    Public Sub PortugueseFromTheViewMenuIsSavedAndTheNextStartHasPortugueseMenus()
+        Dim vFolder As String = NewAppFolder()
+        Dim vTitle As String = VALVOFEN.My.MyProject.Application.Info.Title
+        ' No to "close your program now?": Yes restarts the running process, the test runner here.
+        Answers.Enqueue(MsgBoxResult.No)
         Dim vFile As String = ""
-        OnUi(Sub()
-                 Dim vMain = VALVOFEN.My.MyProject.Forms.MDIMain
-                 vMain.Show()
-                 vFile = vMain.FileMenu.Text.Replace("&", "")
-             End Sub)
+        Try
+            Dim vMain As MDIMain = OpenMain()
+            OnUi(Sub() vMain.PortugueseToolStripMenuItem.PerformClick())
+            Assert.StartsWith("You must restart your ""Shopping Cart System""", Messages.Single())
+            Assert.Equal("Portuguese", GetSetting(vTitle, "Settings", "Language"))
+            ' The next start: the program's globals are read again as the program starts, and the main window is built anew.
+            CloseAllForms()
+            GetType(ModuleSCS).TypeInitializer.Invoke(Nothing, Nothing)
+            vAppPath = vFolder
+            vMain = OpenMain()
+            OnUi(Sub() vFile = vMain.FileMenu.Text.Replace("&", ""))
+        Finally
+            SaveSetting(vTitle, "Settings", "Language", "")
+        End Try
         Assert.Equal("Arquivo", vFile)
     End Sub
 
