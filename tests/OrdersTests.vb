@@ -200,7 +200,6 @@ Public Class OrdersTests
                  ' Help contents is also the last toolbar button; there is no .chm viewer here.
                  Main._Toolbar1_Button24.PerformClick()
                  vHelp = Main.HelpProvider1.HelpNamespace
-                 Main.IndexToolStripMenuItem.PerformClick()
                  ' The preview button needs a site built first.
                  Main._Toolbar1_Button22.PerformClick()
              End Sub)

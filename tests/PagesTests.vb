@@ -22,7 +22,7 @@ Public Class PagesTests
         NewAppFolder()
         OpenMain()
         Dim vTypes() As String = {"STARTUP", "CONTACT", "CHECK", "ABOUT", "PRODUCTS", "CONDITIONS", "STATUS"}
-        Dim vTabs As New List(Of String)
+        Dim vTabs As New List(Of String), vOpened As New List(Of String)
         OnUi(Sub()
                  Dim vItems() As ToolStripMenuItem = {Main.StoreFirstPageToolStripMenuItem, Main.ContactUsPageToolStripMenuItem, Main.CheckOutPageToolStripMenuItem,
                      Main.AboutUsPageToolStripMenuItem, Main.PriceListPageToolStripMenuItem, Main.ConditionsPageToolStripMenuItem, Main.OrderStatusPageToolStripMenuItem}
@@ -32,7 +32,13 @@ Public Class PagesTests
                      Editor.AxHTMLed1.DocumentHTML = "<p>" & vTypes(i) & " text</p>"
                      Editor.ButtonApply.PerformClick()
                  Next
+                 ' The toolbar's page buttons 10-14 open the first five.
+                 For Each vButton As ToolStripItem In {Main._Toolbar1_Button10, Main._Toolbar1_Button11, Main._Toolbar1_Button12, Main._Toolbar1_Button13, Main._Toolbar1_Button14}
+                     vButton.PerformClick()
+                     vOpened.Add(Editor.AxHTMLed1.DocumentHTML)
+                 Next
              End Sub)
+        Assert.Equal({"STARTUP", "CONTACT", "CHECK", "ABOUT", "CONDITIONS"}.Select(Function(t) "<p>" & t & " text</p>").ToArray(), vOpened.ToArray())
         For Each vType As String In vTypes
             Assert.Equal("<p>" & vType & " text</p>", Page(vType)("PageText"))
         Next
@@ -136,12 +142,13 @@ Public Class PagesTests
                  vPicker.ExPagesBindingSource.Position = vPicker.ExPagesBindingSource.Find("URL", "contact.html")
                  vPicker.SelectOK.PerformClick()
                  vPicked = Editor.ConfirmationTextBox.Text
-                 ' The PayPal return page, as General Information asks for it.
-                 vPicker = VALVOFEN.My.MyProject.Forms.GetConfirmationPage
-                 vPicker.MdiParent = Main
-                 vPicker.Show()
-                 vPicker.TextBoxType.Text = "PAYPAL_COMPLETE"
-                 vPicker.CreateButton.PerformClick()
+                 ' The PayPal return page, from General Information's button.
+                 Main.GeneralInformationToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.TabControl1.SelectedTab = VALVOFEN.My.MyProject.Forms.GeneralInformation.TabPage2
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.EnablePayPalCheckBox.Checked = True
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.optPayPalCheckout.Checked = True
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.GetPageButton1.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.GetConfirmationPage.CreateButton.PerformClick()
                  vPayPal = VALVOFEN.My.MyProject.Forms.GeneralInformation.GroupName2TextBox.Text
              End Sub)
         Assert.Equal("page1.html", vCreated)
