@@ -57,72 +57,90 @@ Public Class FtpTests
         Return vForm.Controls.Find(vName, True)(0)
     End Function
 
-    ''' <summary>A new program folder with a small site in Out\, the login saved through FtpLogin, and the main window shown.</summary>
+    ''' <summary>A new program folder and the main window shown; the login is saved in FtpLogin as Inventory opens it for a shop without one.</summary>
     Private Function NewSite(ByVal vPassword As String) As String
         Dim vFolder As String = NewAppFolder()
-        File.WriteAllText(Path.Combine(vFolder, "Out", "index.html"), "<html>shop</html>")
-        File.WriteAllText(Path.Combine(vFolder, "Out", "style.css"), "body {}")
-        Directory.CreateDirectory(Path.Combine(vFolder, "Out", "images"))
-        File.WriteAllBytes(Path.Combine(vFolder, "Out", "images", "logo.gif"), New Byte(999) {})
+        Query("UPDATE General SET EnableInventory = 1, DomainName = 'http://127.0.0.1:9/'")
         Dim vMain As MDIMain = OpenMain()
         OnUi(Sub()
+                 vMain.InventoryControlToolStripMenuItem.PerformClick()
+                 Forms.Inventory.ButtonUpload.PerformClick()
                  Dim vLogin As FtpLogin = Forms.FtpLogin
-                 vLogin.MdiParent = vMain
-                 vLogin.Show()
                  vLogin.SiteFTPTextBox.Text = "127.0.0.1"
                  vLogin.UserFTPTextBox.Text = "shop"
                  vLogin.PasswordTextBox.Text = vPassword
                  vLogin.ValidateChildren()
                  vLogin.ButtonSave.PerformClick()
+                 Forms.Inventory.Close()
              End Sub)
+        Assert.Equal("Your ""Password"" or ""Username"" is not correct." & vbNewLine & "Fix the problem then try again.", Messages.Last())
         Assert.Equal("127.0.0.1 shop " & vPassword, String.Join(" ", Query("SELECT SiteFTP, UserFTP, Password FROM General").Rows(0).ItemArray))
+        ' Off again: Create with inventory on stops at an order form that names no gateway ("Local-5", reported).
+        Query("UPDATE General SET EnableInventory = 0")
+        Messages.Clear()
         Return vFolder
     End Function
 
-    ''' <summary>Opens Tools > Upload and connects to the test server (its port typed in the window).</summary>
+    ''' <summary>Opens the FTP window with the toolbar's button 23 and connects with its Connect button (the test server's port typed in the window).</summary>
     Private Function Connect() As FTPForm
         Dim vForm As FTPForm = Nothing
         OnUi(Sub()
-                 VALVOFEN.My.MyProject.Forms.MDIMain.UploadFTPTransferToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.MDIMain._Toolbar1_Button23.PerformClick()
                  vForm = Forms.FTPForm
                  Ctl(vForm, "txtPort").Text = vServer.Port.ToString()
-                 vForm.GoConnect(Nothing, EventArgs.Empty)
+                 Ctl(vForm, "btnConnect").PerformClick()
              End Sub)
         Return vForm
     End Function
+
+    ''' <summary>Builds the site with Tools > Create Shopping Cart, choosing what to do after creating it.</summary>
+    Private Shared Sub CreateSite(ByVal vAfter As String)
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.MDIMain.CreatingShoppingCartToolStripMenuItem.PerformClick()
+                 Ctl(Forms.Create, vAfter).Checked = True
+                 Forms.Create.ButtonStart.PerformClick()
+             End Sub)
+    End Sub
 
     Private Shared Function Names(ByVal vList As Object) As String
         Return String.Join(",", CType(vList, ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t, StringComparer.Ordinal))
     End Function
 
+    ''' <summary>The files under a folder, as paths relative to it.</summary>
+    Private Shared Function Tree(ByVal vRoot As String) As String()
+        Return Directory.GetFiles(vRoot, "*", SearchOption.AllDirectories).Select(Function(f) f.Substring(vRoot.Length)).OrderBy(Function(f) f, StringComparer.Ordinal).ToArray()
+    End Function
+
     <Fact>
-    Public Sub UploadConnectsWithTheSavedLoginAndUploadsTheWholeSite()
+    Public Sub CreateConnectsWithTheSavedLoginAndUploadsTheWholeSite()
         Dim vFolder As String = NewSite("secret")
-        Dim vForm As FTPForm = Connect()
-        Dim vRemote As String = ""
-        OnUi(Sub()
-                 vRemote = Names(Ctl(vForm, "listRemote"))
-                 vForm.GoAllFiles(Nothing, EventArgs.Empty)
-             End Sub)
-        Assert.Equal("..", vRemote)
+        Directory.CreateDirectory(Path.Combine(vFolder, "Out", "images"))
+        File.WriteAllBytes(Path.Combine(vFolder, "Out", "images", "logo.gif"), New Byte(999) {})
+        ' The FTP window is not open: Create opens it and connects, on its port 21.
+        CreateSite("UploadAllRadioButton")
         Assert.Equal({"*** FTP program has transferred all your files. ***"}, Messages.ToArray())
-        Assert.Equal("<html>shop</html>", File.ReadAllText(Path.Combine(vServer.Root, "index.html")))
-        Assert.Equal(1000, New FileInfo(Path.Combine(vServer.Root, "images", "logo.gif")).Length)
-        Assert.Equal("..,images,index.html,style.css", Names(Ctl(vForm, "listRemote")))
+        Dim vOut As String = Path.Combine(vFolder, "Out")
+        Assert.Contains("/images/logo.gif", Tree(vOut))
+        Assert.Contains("/index.html", Tree(vOut))
+        Assert.Equal(Tree(vOut), Tree(vServer.Root))
+        Assert.Equal(File.ReadAllText(Path.Combine(vOut, "index.html")), File.ReadAllText(Path.Combine(vServer.Root, "index.html")))
+        OnUi(Sub() Assert.Contains(",images,index.html,", Names(Ctl(Forms.FTPForm, "listRemote"))))
     End Sub
 
     <Fact>
-    Public Sub OnlyChangedFilesAreUploaded()
-        NewSite("secret")
-        File.WriteAllText(Path.Combine(vServer.Root, "index.html"), "<html>SHOP</html>")
-        File.WriteAllText(Path.Combine(vServer.Root, "style.css"), "old")
-        Dim vForm As FTPForm = Connect()
-        OnUi(Sub() vForm.GoModifyFiles(Nothing, EventArgs.Empty))
+    Public Sub CreateUploadsOnlyTheChangedFiles()
+        Dim vFolder As String = NewSite("secret")
+        CreateSite("DoNothigRadioButton")
+        Dim vOut As String = Path.Combine(vFolder, "Out")
+        ' Same name and size as the site's index.html: left as it is; the sitemap's other size: replaced.
+        File.WriteAllBytes(Path.Combine(vServer.Root, "index.html"), Enumerable.Repeat(CByte(65), File.ReadAllBytes(Path.Combine(vOut, "index.html")).Length).ToArray())
+        File.WriteAllText(Path.Combine(vServer.Root, "sitemap.xml"), "old")
+        Connect()
+        CreateSite("UploadNewRadioButton")
         Assert.Equal({"*** FTP program has transferred all your files. ***"}, Messages.ToArray())
-        ' Same name and size: left as it is; folders are not compared.
-        Assert.Equal("<html>SHOP</html>", File.ReadAllText(Path.Combine(vServer.Root, "index.html")))
-        Assert.Equal("body {}", File.ReadAllText(Path.Combine(vServer.Root, "style.css")))
-        Assert.False(Directory.Exists(Path.Combine(vServer.Root, "images")))
+        Assert.True(File.ReadAllBytes(Path.Combine(vServer.Root, "index.html")).All(Function(b) b = 65))
+        Assert.Equal(File.ReadAllText(Path.Combine(vOut, "sitemap.xml")), File.ReadAllText(Path.Combine(vServer.Root, "sitemap.xml")))
+        Assert.Equal(Tree(vOut), Tree(vServer.Root))
     End Sub
 
     ''' <summary>Ends a label edit of a list item as the list view does when the user has typed the new name.</summary>
@@ -179,7 +197,7 @@ Public Class FtpTests
     <Fact>
     Public Sub InventoryUploadAsksForTheLoginThenSendsInvData()
         Dim vFolder As String = NewSite("wrong")
-        Query("UPDATE General SET EnableInventory = 1, DomainName = 'http://127.0.0.1:9/'")
+        Query("UPDATE General SET EnableInventory = 1")
         Query("INSERT INTO Products (ID, Name, Inventory) VALUES (1, 'Hammer', 5), (2, 'Saw', 0)")
         OnUi(Sub()
                  VALVOFEN.My.MyProject.Forms.MDIMain.InventoryControlToolStripMenuItem.PerformClick()

@@ -163,6 +163,7 @@ Public Module TestHost
     Public Function NewAppFolder() As String
         CloseAllForms()
         ModuleSCS.vLanguage = "English"
+        ModuleSCS.vFTPFormLoaded = False
         Messages.Clear()
         Answers.Clear()
         DialogHandler = Nothing
