@@ -39,15 +39,15 @@ Public Class MainWindowTests
                  vMain.RestoreToolStripMenuItem.PerformClick()
                  vMain.WebSitePageManagerToolStripMenuItem.PerformClick()
                  Dim vOne As Form = Forms.Orders, vTwo As Form = Forms.SitePages
-                 For Each vItem As ToolStripMenuItem In {vMain.CascadeToolStripMenuItem, vMain.TileVerticalToolStripMenuItem, vMain.TileHorizontalToolStripMenuItem}
+                 For Each vItem As ToolStripMenuItem In {vMain.TileVerticalToolStripMenuItem, vMain.TileHorizontalToolStripMenuItem, vMain.CascadeToolStripMenuItem}
                      vItem.PerformClick()
                      vLayouts.Add((vTwo.Left <> vOne.Left) & "," & (vTwo.Top <> vOne.Top))
                  Next
                  vMain.CloseAllToolStripMenuItem.PerformClick()
                  vLayouts.Add(vMain.MdiChildren.Length & "," & vOne.IsDisposed)
              End Sub)
-        ' Cascade steps the windows right and down; vertical tiles stand side by side, horizontal ones one above the other.
-        Assert.Equal({"True,True", "True,False", "False,True", "0,True"}, vLayouts.ToArray())
+        ' Vertical tiles stand side by side, horizontal ones one above the other; cascade steps the windows right and down.
+        Assert.Equal({"True,False", "False,True", "True,True", "0,True"}, vLayouts.ToArray())
     End Sub
 
     <Fact>
