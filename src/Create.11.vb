@@ -78,7 +78,7 @@ Partial Public Class Create
     End Sub
 
     Public Sub LoadLanguage()
-        If vLanguage = "Spanish" Then
+        If languageComboBox.Text = "Spanish" Then
             vClearViewedList = "Borrar lista vistos"
             vSearchTEXT = "Búsqueda"
             vApply = "Aplicar"
@@ -93,7 +93,7 @@ Partial Public Class Create
             vAllManufacturers = "Mostrar Todos"
 
             vZipCodeTEXT = "<b><font face='Arial' color='#000000' size='2'>Código postal: </font></b>"
-        ElseIf vLanguage = "Portuguese" Then
+        ElseIf languageComboBox.Text = "Portuguese" Then
             vClearViewedList = "Limpar Lista de Vistos"
             vSearchTEXT = "Busca"
             vApply = "Aplicar"

@@ -242,7 +242,7 @@ Partial Public Class Create
 
     ''' <summary>
     ''' Lists the shop (name and e-mail) and every product with its price and options, adds a plain
-    ''' link per product to vHiddenHyperlink and an "ID|stock" line per product to vInvData, the
+    ''' link per product to vHiddenHyperlink and an "Inv<ID>=<stock>; " entry per product to vInvData, the
     ''' stock list send_order.asp checks orders against. One progress unit per product.
     ''' </summary>
     Public Function GetProductsList() As String
@@ -257,7 +257,7 @@ Partial Public Class Create
                     GetProductsList &= "  " & DbText(vOption("OptName")) & "|" & DbText(vOption("Price")) & vbCrLf
                 Next
                 vHiddenHyperlink &= "<a href=""" & vID & ".html"">" & DbText(vRow("Name")) & "</a>" & vbCrLf
-                vInvData &= vID & "|" & CInt(Val(DbText(vRow("Inventory")))) & vbCrLf
+                vInvData &= "Inv" & vID & "=" & CInt(Val(DbText(vRow("Inventory")))) & "; "
                 OPBarAdd(1)
             Next
         Catch ex As Exception
@@ -394,11 +394,7 @@ Partial Public Class Create
             vHead &= StyleMenuJavascrip(vMetaTag) & vbCrLf & vSearchData & "<script type=""text/javascript"">var PayPalBusiness = '" & JsText(General("Email")) & "';</script>" & vbCrLf
             If DbFlag(GeneralBindingSource.Current("EnableInventory")) Then
                 ' Product buttons test the stock variables Inv<ID> (GetProductVARI).
-                vHead &= "<script type=""text/javascript"">"
-                For Each vLine As String In Split(vInvData, vbCrLf)
-                    If InStr(vLine, "|") > 0 Then vHead &= "var Inv" & Replace(vLine, "|", "=") & ";"
-                Next
-                vHead &= "</script>" & vbCrLf
+                vHead &= "<script type=""text/javascript"">" & Replace(vInvData, "Inv", "var Inv") & "</script>" & vbCrLf
             End If
             Dim vLogo As String = General("LogoImage")
             If vLogo <> "" And vLogo <> "blank.gif" And IO.File.Exists(vAppPath & "\Images\" & vLogo) Then

@@ -335,7 +335,7 @@ Partial Public Class FTPForm
                 Dim zipHlp As ZipHelper = New ZipHelper
                 ' Files are extracted into the Data folder, so extracted files replace local files
                 ' with the same names.
-                zipHlp.ExtractFilesFromZip(vDownloadedDataFile, vAppPath & "\Data\", "YOUR_BACKUP_PASSWORD")
+                zipHlp.ExtractFilesFromZip(vDownloadedDataFile, vAppPath & "\Data\", "ZIP_PASSWORD_PLACEHOLDER")
             End If
             DeleteAllFiles(vAppPath & "\Data\backdata.bak")
 

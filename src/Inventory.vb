@@ -98,7 +98,7 @@ Public Class Inventory
             Application.DoEvents()
 
             Try
-                sText = WebBrowser1.Document.Body.InnerText
+                sText = If(WebBrowser1.Document Is Nothing, New WebClient().DownloadString(Trim(vDomainName & "InvData.txt")), WebBrowser1.Document.Body.InnerText)
             Catch ex As Exception
                 Dim myDelay As Date = Now.AddSeconds(2)
                 Do Until Now >= myDelay

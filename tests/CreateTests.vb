@@ -9,14 +9,13 @@ Public Class CreateTests
 
     ''' <summary>
     ''' A program folder with a small shop (Hand Tools inside Tools; a hammer on sale, a spade on the first page,
-    ''' a wrench with sizes and the hammer as related product; Texas with tax and two shipping methods), and the
-    ''' Create window open with the tree menu and nothing to do after the run.
+    ''' a wrench with sizes and the hammer as related product; Texas with tax and two shipping methods; inventory control
+    ''' on, with the new shop's order form), and the Create window open with the tree menu and nothing to do after the run.
     ''' </summary>
     Private Shared Function SampleShop() As String
         Dim vFolder As String = NewAppFolder()
         Query("UPDATE General SET CompanyName = 'Demo Shop', Email = 'shop@example.com', DomainName = 'http://127.0.0.1/shop/', CurrencyType = '$', " &
-                        "ItemsRow = 2, ItemsPerScreen = 10, BasketType = '1', EnablePayOptions = 1, EnablePayPal = 0, Payment = 'VISA^CHECK^', " &
-                        "FieldSendInfo = '<form name=""Send"" method=""post"" action=""send_order.asp"" onsubmit=""return CheckField();"">'")
+                        "ItemsRow = 2, ItemsPerScreen = 10, BasketType = '1', EnablePayOptions = 1, EnablePayPal = 0, Payment = 'VISA^CHECK^', EnableInventory = 1")
         Query("UPDATE Shipping SET TypeShipping = 1, Method1Name = 'Ground', Method2Name = 'Express', Enable2Method = 1")
         Query("INSERT INTO Category (CatCtrl, TreeID, Category, Position, Layout) VALUES (1, 0, 'Tools', 1, '3 columns'), (2, 1, 'Hand_Tools', 2, '1 column')")
         Query("INSERT INTO Products (ID, ItemN, CatCtrl, Name, Description, [Special Price], [Sales Price], Weigth, Image, ShowFirstPage, MinQty, MaxQty, SteQty, " &
@@ -45,7 +44,10 @@ Public Class CreateTests
     <Fact>
     Public Sub StartWritesTheWholeSite()
         Dim vFolder As String = SampleShop()
-        OnUi(Sub() Create.ButtonStart.PerformClick())
+        OnUi(Sub()
+                 Create.languageComboBox.Text = "Portuguese"
+                 Create.ButtonStart.PerformClick()
+             End Sub)
         Assert.Empty(Messages)
         For Each vFile As String In {"index.html", "index1.html", "toolbar.html", "basket.html", "startup.html", "aboutus.html", "checkout.html", "conditions.html", "contact.html",
                                      "status.html", "products.html", "services.html", "cat1.html", "cat2.html", "1.html", "2.html", "3.html", "sitemap.xml", "InvData.txt",
@@ -54,7 +56,7 @@ Public Class CreateTests
         Next
         Assert.Equal(8, Query("SELECT * FROM ExPages").Rows.Count)
         Dim vWrench As String = Out(vFolder, "3.html")
-        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.order", "Related Products", "1.html"}
+        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.order", "Produtos Relacionados", "1.html"}
             Assert.Contains(vText, vWrench)
         Next
         Assert.Contains("Spade", Out(vFolder, "startup.html"))
@@ -63,7 +65,8 @@ Public Class CreateTests
         Assert.Contains("Wrench", Out(vFolder, "cat2.html"))
         Dim vCheckout As String = Out(vFolder, "checkout.html")
         For Each vText As String In {"<option value=""0"">Texas</option>", "tax_rate[0] = new Array(8.25,0,0);", "ship_cost[0] = new Array(5,10,0,0,0);", "* weight",
-                                     "<option value=""1"">Ground</option><option value=""2"">Express</option>", "<option value='VISA'>VISA</option>", "if (sales_tax<0) {sales_tax=0}"}
+                                     "<option value=""1"">Ground</option><option value=""2"">Express</option>", "<option value='VISA'>VISA</option>", "if (sales_tax<0) {sales_tax=0}",
+                                     "<form action='send_order.asp'"}
             Assert.Contains(vText, vCheckout)
         Next
         Assert.Contains("<frame name=""main"" src=""startup.html"">", Out(vFolder, "index.html"))
@@ -71,7 +74,7 @@ Public Class CreateTests
         For Each vPage As String In Directory.GetFiles(Path.Combine(vFolder, "Out"), "*.html")
             Assert.Contains("<loc>http://127.0.0.1/shop/" & Path.GetFileName(vPage) & "</loc>", vSiteMap)
         Next
-        Assert.Equal("1|5" & vbLf & "2|7" & vbLf & "3|9", Replace(Out(vFolder, "InvData.txt"), vbCr, "").Trim())
+        Assert.Equal("Inv1=5; Inv2=7; Inv3=9;", Out(vFolder, "InvData.txt"))
     End Sub
 
     <Fact>

@@ -166,7 +166,8 @@ CREATE VIEW [QueryRelated] AS
     SELECT [Related].[RelatedID], [Related].[RelKey], [Related].[ProKey], [Products].*
     FROM [Related] INNER JOIN [Products] ON [Related].[ProKey] = [Products].[ID];
 
--- The single settings rows the forms read without a count check.
+-- The single settings rows the forms read without a count check; the order form (SendType,
+-- FieldSendInfo) as GeneralInformation writes it for its default gateway (SetFenmeRiaGateway).
 INSERT INTO [General] ([GeneralID]) VALUES (1);
 UPDATE [General] SET
     [CompanyName] = '', [Address] = '', [City] = '', [State] = '', [Zip] = '', [Country] = '',
@@ -178,10 +179,11 @@ UPDATE [General] SET
     [DispSearch] = 1, [DispBlend] = 0, [DomainName] = '', [UserFTP] = '', [Password] = '',
     [SiteFTP] = '', [PathFTP] = '', [ImageControl] = 0, [ImagesWidth] = 100, [ImagesHeigth] = 100,
     [MenuWidth] = 150, [CurrencyType] = '$', [ConfirmationEmail] = '', [Keywords] = '',
-    [Encrypted] = 0, [PassEncrypt] = 0, [SendType] = 2,
+    [Encrypted] = 0, [PassEncrypt] = 0, [SendType] = 1,
     [FieldItems] = 'Description', [FieldTotal] = 'SubTotal', [FieldFreight] = 'Freight',
     [FieldSalesTax] = 'Tax', [FieldTotalOrder] = 'Amount', [FieldPayType] = 'Type',
-    [FieldOrder] = 'Order', [FieldConfirmation] = 'Confirmation', [FieldSendInfo] = '',
+    [FieldOrder] = 'Order', [FieldConfirmation] = 'Confirmation', [FieldSendInfo] = '<form action=''https://www.fenmeria.biz/scspro/order_form/sslorder.asp'' target=''_blank'' method=''post'' name=''Send'' OnSubmit=''if (CheckField()) return true; else return false;''>' || char(13, 10) ||
+        '<input type=''hidden'' name=''SendType'' value=''1''>' || char(13, 10),
     [SingleLine] = 0, [DisplayTotalOrder] = 1, [PayPal] = '', [EnablePayPal] = 0,
     [PayPalCurrency] = 'USD', [EnablePayOptions] = 1, [CreditCardField] = 0,
     [GroupName1] = '', [GroupName2] = '', [GroupName3] = '', [GroupName4] = '',

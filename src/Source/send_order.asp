@@ -1,12 +1,14 @@
 <%
 ' Order relay of the shop: refuses an order for more than the stock listed in InvData.txt
-' ("ID|stock" lines), otherwise posts the order on to the payment address in its Action field.
+' ("Inv<ID>=<n>; " entries, as Inventory writes it), otherwise posts the order on to the payment address in its Action field.
 Dim vStock, vFile, vLine, vItem, vField
 Set vStock = CreateObject("Scripting.Dictionary")
 Set vFile = CreateObject("Scripting.FileSystemObject").OpenTextFile(Server.MapPath("VARI=Subfolders"), 1)
 Do While Not vFile.AtEndOfStream
-  vLine = Split(vFile.ReadLine, "|")
-  If UBound(vLine) >= 1 Then vStock(vLine(0)) = CLng(vLine(1))
+  For Each vItem In Split(vFile.ReadLine, ";")
+    vLine = Split(Trim(vItem), "=")
+    If UBound(vLine) >= 1 Then vStock(Mid(vLine(0), 4)) = CLng(vLine(1))
+  Next
 Loop
 vFile.Close
 For Each vItem In Split(Request.Form("Inv"), ",")
