@@ -77,6 +77,34 @@ Public Class CreateTests
         Assert.Equal("Inv1=5; Inv2=7; Inv3=9;", Out(vFolder, "InvData.txt"))
     End Sub
 
+    ''' <summary>Tools > Inventory Control > Download reads the stock back from the site Create wrote (served over HTTP at the shop's address).</summary>
+    <Fact>
+    Public Sub InventoryDownloadReadsBackTheStockCreateWrote()
+        Dim vFolder As String = SampleShop()
+        OnUi(Sub() Create.ButtonStart.PerformClick())
+        Dim vFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        vFree.Start()
+        Dim vPort As Integer = CType(vFree.LocalEndpoint, Net.IPEndPoint).Port
+        vFree.Stop()
+        Using vSite As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m http.server " & vPort & " --bind 127.0.0.1 --directory " & Path.Combine(vFolder, "Out")) With
+                                                  {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Try
+                ' It says "Serving HTTP on ..." once it listens.
+                vSite.StandardOutput.ReadLine()
+                Query("UPDATE General SET DomainName = 'http://127.0.0.1:" & vPort & "/'")
+                Query("UPDATE Products SET Inventory = 0")
+                OnUi(Sub()
+                         PagesTests.Main.InventoryControlToolStripMenuItem.PerformClick()
+                         Forms.Inventory.ButtonDownload.PerformClick()
+                     End Sub)
+            Finally
+                vSite.Kill()
+            End Try
+        End Using
+        Assert.Equal("Local inventory has been updated successfully.", Messages.Last())
+        Assert.Equal({5, 7, 9}, Query("SELECT Inventory FROM Products ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub ASecondStartWritesTheSameFiles()
         Dim vFolder As String = SampleShop()

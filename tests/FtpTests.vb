@@ -196,6 +196,33 @@ Public Class FtpTests
         Assert.Equal(File.ReadAllText(Path.Combine(vFolder, "InvData.txt")), File.ReadAllText(Path.Combine(vServer.Root, "InvData.txt")))
     End Sub
 
+    ''' <summary>The site as Create writes it (its database backup and logo) stands on the server; Restore Data and Restore Images bring them back.</summary>
+    <Fact>
+    Public Sub RestoreDataAndImagesBringBackTheSitesDatabaseAndPictures()
+        Dim vFolder As String = NewSite("secret")
+        File.WriteAllBytes(Path.Combine(vFolder, "Images", "logo.gif"), New Byte(999) {})
+        Query("UPDATE General SET LogoImage = 'logo.gif'")
+        Query("INSERT INTO Products (ID, Name) VALUES (1, 'Hammer')")
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.MDIMain.CreatingShoppingCartToolStripMenuItem.PerformClick()
+                 Forms.Create.DoNothigRadioButton.Checked = True
+                 Forms.Create.ButtonStart.PerformClick()
+             End Sub)
+        For Each vFile As String In {"backdata.bak", "logo.gif"}
+            File.Copy(Path.Combine(vFolder, "Out", vFile), Path.Combine(vServer.Root, vFile))
+        Next
+        Query("DELETE FROM Products")
+        File.Delete(Path.Combine(vFolder, "Images", "logo.gif"))
+        Dim vForm As FTPForm = Connect()
+        OnUi(Sub()
+                 Ctl(vForm, "btnRestoreData").PerformClick()
+                 Ctl(vForm, "btnRestoreImages").PerformClick()
+             End Sub)
+        Assert.Equal("Hammer", Query("SELECT Name FROM Products").Rows(0)(0))
+        Assert.Equal(1000, New FileInfo(Path.Combine(vFolder, "Images", "logo.gif")).Length)
+        Assert.False(File.Exists(Path.Combine(vFolder, "Data", "backdata.bak")))
+    End Sub
+
     ''' <summary>The update check names its own server, so it is not run here: the download it offers runs
     ''' with the window's FTP object pointed at the test server.</summary>
     <Fact>
