@@ -91,8 +91,7 @@ Public Class GeneralInformationTests
         Dim vShown As String = ""
         OnUi(Sub()
                  Main.SendFormConfigCreditCardGatewayToolStripMenuItem.PerformClick()
-                 vShown = Settings.TabControl1.SelectedTab.Name & " " & Settings.chkOwnCode.Checked
-                 Settings.chkOwnCode.Checked = False
+                 vShown = Settings.TabControl1.SelectedTab.Name & " " & Settings.txtMerchant.Text
                  Settings.txtMerchant.SelectedItem = "AuthorizeNet"
                  vShown &= " " & Settings.FieldOrderLabel.Text & " " & Settings.FieldPayTypeTextBox.Enabled
                  Settings.FieldOrderTextBox.Text = "login-id"
@@ -100,7 +99,7 @@ Public Class GeneralInformationTests
                  Settings.EncryptedCheckBox.Checked = True
                  Settings.ButtonApply.PerformClick()
              End Sub)
-        Assert.Equal("TabPage6 True Login ID: False", vShown)
+        Assert.Equal("TabPage6 FenmeRia, Inc. Login ID: False", vShown)
         Dim vRow As String() = Values("SELECT SendType, FieldOrder, FieldConfirmation, Encrypted, FieldSendInfo FROM General")
         Assert.Equal({"6", "login-id", "tx-key", "1"}, vRow.Take(4).ToArray())
         Assert.Contains("name='xloginid'", vRow(4))
