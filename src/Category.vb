@@ -40,6 +40,7 @@ Public Class Category
 
         ' The "P" format shows the stored fraction as a percentage, so 0.15 displays as 15.00 %.
         ' The focus handlers below reverse this.
+        Me.ChPriceTextBox.DataBindings(0).FormattingEnabled = True ' the designer's True, which Mono's Binding drops
         Me.ChPriceTextBox.DataBindings(0).FormatString = "P"
         Application.DoEvents()
     End Sub
@@ -559,6 +560,8 @@ Public Class Category
                 Exit Sub
             End If
 
+            ' The new name and path are written before the loop leaves the row, as .NET does on a move.
+            Validate()
             ' The filter is removed so the loop walks every category row, not just the visible
             ' ones.
             Me.CategoryBindingSource.RemoveFilter()
@@ -673,6 +676,10 @@ Public Class Category
             ' The typed percentage is stored as a fraction: Val("15.00 ") is 15, which is saved as
             ' 0.15.
             Me.ChPriceTextBox.Text = Val(Me.ChPriceTextBox.Text) / 100
+            ' Mono validates before LostFocus (the typed 15 is written) and shows a written value
+            ' unformatted: the fraction is written and shown as .NET does, 15.00 %.
+            Me.ChPriceTextBox.DataBindings(0).WriteValue()
+            Me.ChPriceTextBox.DataBindings(0).ReadValue()
         Catch ex As Exception
         End Try
     End Sub

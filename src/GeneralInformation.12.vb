@@ -1,13 +1,11 @@
 Partial Public Class GeneralInformation
     Inherits System.Windows.Forms.Form
 
-    ' The value each binding last put into its control (see Validate).
-    Private vShownValues As New Dictionary(Of Binding, Object)
-
     Private Sub GeneralInformation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
+        Product.FollowNewRows(DiscountsBindingSource)
         For Each vSource As BindingSource In BoundSources()
             For Each vBinding As Binding In vSource.CurrencyManager.Bindings
-                AddHandler vBinding.Format, AddressOf Binding_Format
                 AddHandler vBinding.Parse, AddressOf Binding_Parse
             Next
         Next
@@ -73,12 +71,6 @@ Partial Public Class GeneralInformation
         Return New BindingSource() {GeneralBindingSource, FormFieldsBindingSource, DiscountsBindingSource, ShippingBindingSource, AddOnBindingSource}
     End Function
 
-    Private Sub Binding_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        vShownValues(sender) = e.Value
-        ' Mono cannot put DBNull into a check box (it throws): an empty yes/no column shows unchecked.
-        If IsDBNull(e.Value) And CType(sender, Binding).PropertyName = "Checked" Then e.Value = False
-    End Sub
-
     Private Sub Binding_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
         ' .NET reads a number in any style, as the code writes them ("$51.00", "1,234.50"); Mono's
         ' converters take plain numbers only.
@@ -89,35 +81,12 @@ Partial Public Class GeneralInformation
     End Sub
 
     ''' <summary>
-    ''' Writes to their rows the values the user or the code put into bound controls, as .NET's
-    ''' Validate and EndEdit do: Mono's ContainerControl.Validate does nothing, so the values the
-    ''' code sets (basket type, gateway fields, a new discount's codes) would never be saved. Only
-    ''' controls that differ from what their binding last showed are written, so the seven handling
-    ''' fee boxes of one column do not undo each other; a number that cannot be read is left out.
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
     ''' </summary>
     Public Shadows Function Validate() As Boolean
-        For Each vSource As BindingSource In BoundSources()
-            For Each vBinding As Binding In vSource.CurrencyManager.Bindings
-                Dim vShown As Object = ""
-                vShownValues.TryGetValue(vBinding, vShown)
-                If IsDBNull(vShown) Then vShown = ""
-                If CStr(CallByName(vBinding.Control, vBinding.PropertyName, CallType.Get)) <> CStr(vShown) Then
-                    Try
-                        vBinding.WriteValue()
-                    Catch ex As ArgumentException
-                    End Try
-                End If
-            Next
-        Next
+        Product.WriteBoundValues(Me)
         Return True
     End Function
-
-    ''' <summary>
-    ''' The navigator's Add New leaves Mono's binding source on the row it was on, where .NET moves
-    ''' to the new row; the code then fills the new row's boxes, so the new row is made current.
-    ''' </summary>
-    Private Sub DiscountsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DiscountsBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then DiscountsBindingSource.Position = e.NewIndex
-    End Sub
 
 End Class

@@ -14,9 +14,8 @@ Public Class Locations
   End Sub
 
   Private Sub Locations_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-    For Each vBinding As Binding In LocationsBindingSource.CurrencyManager.Bindings
-      AddHandler vBinding.Format, AddressOf Binding_Format
-    Next
+    Product.BindCheckStates(Me)
+    Product.FollowNewRows(LocationsBindingSource)
     LocationsTableAdapter.Fill(DemoStore6DataSet.Locations)
     LocationsBindingSource.Sort = "ID"
     If LocationsBindingSource.Count > 0 Then
@@ -279,39 +278,12 @@ Public Class Locations
     End Try
   End Sub
 
-  ' The value each binding last put into its box (see Validate).
-  Private vShownValues As New Dictionary(Of Binding, Object)
-
-  Private Sub Binding_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
-    vShownValues(sender) = e.Value
-  End Sub
-
   ''' <summary>
-  ''' Writes to the row the values put into the bound boxes (by AddButton and LocationEditor), as
-  ''' .NET's Validate and EndEdit do; Mono's ContainerControl.Validate does nothing. Boxes still
-  ''' showing what their binding last put there are left alone, so they do not undo the edits made
-  ''' in the grid or by Up and Down; a number that cannot be read is left out.
+  ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+  ''' Validate and EndEdit would (see Product.WriteBoundValues).
   ''' </summary>
   Public Shadows Function Validate() As Boolean
-    For Each vBinding As Binding In LocationsBindingSource.CurrencyManager.Bindings
-      Dim vShown As Object = ""
-      vShownValues.TryGetValue(vBinding, vShown)
-      If IsDBNull(vShown) Then vShown = ""
-      If vBinding.Control.Text <> CStr(vShown) Then
-        Try
-          vBinding.WriteValue()
-        Catch ex As ArgumentException
-        End Try
-      End If
-    Next
+    Product.WriteBoundValues(Me)
     Return True
   End Function
-
-  ''' <summary>
-  ''' The navigator's Add New leaves Mono's binding source on the row it was on, where .NET moves
-  ''' to the new row; AddButton then fills the new row's boxes, so the new row is made current.
-  ''' </summary>
-  Private Sub LocationsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles LocationsBindingSource.ListChanged
-    If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then LocationsBindingSource.Position = e.NewIndex
-  End Sub
 End Class

@@ -15,6 +15,7 @@ Partial Public Class Orders
     End Sub
 
     Private Sub Orders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
         Product.FollowNewRows(OrdersBindingSource)
         Me.OrdersTableAdapter.Fill(Me.DemoStore6DataSet.Orders)
         Me.OrdersBindingSource.Sort = "ID DESC"
@@ -224,5 +225,14 @@ Partial Public Class Orders
         Next
         vOrder.EndEdit()
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
 
 End Class

@@ -178,11 +178,12 @@ Partial Public Class Product
     ''' bind check boxes' CheckState to Boolean columns, a conversion Mono's Binding cannot make (it
     ''' throws on the first row): True/False become Checked/Unchecked, DBNull Indeterminate, and back.
     ''' Nor can it put DBNull into a number property (a NumericUpDown's Value): it shows 0 instead.
-    ''' What every binding puts into its box is also kept, for WriteBoundValues.
+    ''' What every binding puts into its box, or writes from it, is also kept, for WriteBoundValues.
     ''' </summary>
     Friend Shared Sub BindCheckStates(ByVal vParent As Control)
         For Each vControl As Control In vParent.Controls
             For Each vBinding As Binding In vControl.DataBindings
+                AddHandler vBinding.Parse, AddressOf RememberShown
                 If vBinding.PropertyName = "CheckState" Then
                     AddHandler vBinding.Format, AddressOf FormatCheckState
                     AddHandler vBinding.Parse, AddressOf ParseCheckState
@@ -213,10 +214,12 @@ Partial Public Class Product
     End Sub
 
     ''' <summary>
-    ''' Writes into the current rows the boxes whose value is no longer what their binding put there
-    ''' (nothing, if it has put nothing yet): set by the code or typed. The others are left alone: Mono does not refresh a box when its
+    ''' Writes into the current rows the boxes whose value is no longer what their binding last put
+    ''' there or wrote from it (nothing, if neither yet): set by the code, typed or picked, as .NET
+    ''' writes the boxes whose value changed. The others are left alone: Mono does not refresh a box when its
     ''' row is changed directly, so they must not undo such changes. A value that cannot be read
-    ''' (a number box holding text) is left out.
+    ''' (a number box holding text) is left out, and so is a list that holds no value (SelectedValue
+    ''' of a list without a data source), which nobody picked.
     ''' </summary>
     Friend Shared Sub WriteBoundValues(ByVal vParent As Control)
         For Each vControl As Control In vParent.Controls
@@ -224,7 +227,7 @@ Partial Public Class Product
                 Dim vValue As Object = ""
                 Dim vNow As Object = CallByName(vControl, vBinding.PropertyName, CallType.Get)
                 vShown.TryGetValue(vBinding, vValue)
-                If CStr(vNow & "") <> CStr(vValue & "") Then
+                If vNow IsNot Nothing AndAlso CStr(vNow & "") <> CStr(vValue & "") Then
                     Try
                         If vBinding.IsBinding Then
                             vBinding.WriteValue()
@@ -234,6 +237,7 @@ Partial Public Class Product
                             If TypeOf vNow Is CheckState Then vNow = IIf(vNow = CheckState.Indeterminate, "", vNow = CheckState.Checked)
                             If CStr(vNow & "") = "" Then vNow = DBNull.Value
                             vBinding.DataSource.Current(vBinding.BindingMemberInfo.BindingField) = vNow
+                            vShown(vBinding) = CallByName(vControl, vBinding.PropertyName, CallType.Get)
                         End If
                     Catch ex As ArgumentException
                     End Try

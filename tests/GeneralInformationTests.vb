@@ -49,6 +49,10 @@ Public Class GeneralInformationTests
                  Settings.ItemsRowTextBox.Text = "4"
                  Settings.MenuWidthTextBox.Text = "180"
                  Settings.DomainNameTextBox.Text = "www.acme.example"
+                 ' The logo box emptied and left is refilled by the checks, and saved so.
+                 Settings.LogoImageTextBox.Focus()
+                 Settings.LogoImageTextBox.Text = ""
+                 Settings.CompanyNameTextBox.Focus()
                  Settings.ButtonApply.PerformClick()
                  Settings.CompanyNameTextBox.Text = "Other Name"
                  Settings.ButtonCancel.PerformClick()
@@ -56,8 +60,8 @@ Public Class GeneralInformationTests
                  vShown = Settings.CompanyNameTextBox.Text & "|" & Settings.MenuWidthTextBox.Text
              End Sub)
         Assert.Equal("Acme Tools|180", vShown)
-        Assert.Equal({"Acme Tools", "Canada", "shop@acme.example", "http://www.acme.example/", "20", "4", "180"},
-                     Values("SELECT CompanyName, Country, Email, DomainName, ItemsPerScreen, ItemsRow, MenuWidth FROM General"))
+        Assert.Equal({"Acme Tools", "Canada", "shop@acme.example", "http://www.acme.example/", "20", "4", "180", "blank.gif"},
+                     Values("SELECT CompanyName, Country, Email, DomainName, ItemsPerScreen, ItemsRow, MenuWidth, LogoImage FROM General"))
     End Sub
 
     <Fact>

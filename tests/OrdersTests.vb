@@ -37,7 +37,6 @@ Public Class OrdersTests
                  vFound.Add(Orders.OrdersBindingSource.Count & " " & Orders.OrdersBindingSource.Current("Name Billing"))
                  Orders.EditToolStripButton.PerformClick()
                  Orders.Name_BillingTextBox.Text = "Ann Taylor"
-                 Orders.Name_BillingTextBox.DataBindings(0).WriteValue()
                  Orders.SaveToolStripButton.PerformClick()
                  Orders.NameTextBox.Text = "Bob"
                  Orders.DeleteToolStripButton.PerformClick()

@@ -98,7 +98,6 @@ Public Class PagesTests
                  Editor.SubjectTextBox.Text = "Question"
                  Editor.ConfirmationTextBox.Text = "thanks.html"
                  Editor.SmtpFormTextBox.Text = "127.0.0.1"
-                 Editor.ValidateChildren(ValidationConstraints.None)
                  Editor.ButtonApply.PerformClick()
                  Main.ContactUsPageToolStripMenuItem.PerformClick()
                  Editor.AddOnTab.SelectedTab = Editor.TabPage10
@@ -107,7 +106,6 @@ Public Class PagesTests
                  Assert.True(Editor.MsnIDTextBox.Enabled)
                  Editor.MsnIDTextBox.Text = "shop@messenger"
                  Editor.Msn2ChatCheckBox.Checked = True
-                 Editor.ValidateChildren(ValidationConstraints.None)
                  Editor.ButtonApply.PerformClick()
              End Sub)
         Dim vAddOn As DataRow = Query("SELECT * FROM AddOn").Rows(0)
