@@ -18,6 +18,8 @@ Public Class Options
 
         OptionsBindingSource.RemoveFilter()
         Application.DoEvents()
+        ' Mono keeps the position when a filter shortens the list: the slice is entered from its first row.
+        OptionsBindingSource.MoveFirst()
         ' All methods share this one binding source, so each resets the filter to the slice it
         ' needs before walking or searching it.
         OptionsBindingSource.Filter = "KeyName = '0' And ProductID = '" & KeyTextBox.Text & "'"
@@ -48,6 +50,7 @@ Public Class Options
 
         OptionsBindingSource.RemoveFilter()
         Application.DoEvents()
+        OptionsBindingSource.MoveFirst()
         OptionsBindingSource.Filter = "KeyName = '" & CurrentMainID.Text & "' And ProductID = '" & KeyTextBox.Text & "'"
         OptionsBindingSource.Sort = "Position"
 

@@ -144,6 +144,8 @@ Public Class SitePages
         End If
 
         Me.ExPagesBindingSource.RemoveFilter()
+        ' Mono keeps the position when a filter shortens the list: the filter is applied from the first row.
+        Me.ExPagesBindingSource.MoveFirst()
 
         If Trim(txtName.Text) <> "" Or Trim(txtURL.Text) <> "" Or _
             Trim(ComboBoxType.Text) <> "" Then

@@ -156,9 +156,14 @@ Public Class PagesTests
     Public Sub LinksAndTheImageListAreEditedAndSaved()
         NewAppFolder()
         OpenMain()
-        Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
+        Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES " &
+              "(1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0), (2, 2, 'Contact Us', 'CONTACT', 'contact.html', 0, '', 0, 0, 1)")
+        Dim vRows As Integer
         OnUi(Sub()
-                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 ' The page manager as General Information's Extra Links opens it: the links alone.
+                 Main.GeneralInformationToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.ButtonExtraLinks.PerformClick()
+                 vRows = VALVOFEN.My.MyProject.Forms.SitePages.ExPagesDataGridView.RowCount
                  VALVOFEN.My.MyProject.Forms.SitePages.ButtonEdit.PerformClick()
                  Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
                  vLink.URLTextBox.Text = "http://127.0.0.1/b"
@@ -173,6 +178,7 @@ Public Class PagesTests
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner2.gif"
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
              End Sub)
+        Assert.Equal(1, vRows)
         Assert.Equal("http://127.0.0.1/b", Page("HYPERLINK1")("URL"))
         Assert.Equal("True", CStr(Page("HYPERLINK1")("TopLink")))
         Dim vImage As DataRow = Query("SELECT * FROM Images").Rows(0)
