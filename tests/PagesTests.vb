@@ -46,6 +46,7 @@ Public Class PagesTests
     Public Sub PageManagerAddsReordersEditsAndDeletesPagesAndLinks()
         NewAppFolder()
         OpenMain()
+        Dim vReached As Boolean
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
                  Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
@@ -55,6 +56,8 @@ Public Class PagesTests
                  Editor.ButtonOK.PerformClick()
                  vPages.HyperlinkToolStripMenuItem1.PerformClick()
                  Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
+                 ' Its buttons lie inside the window, which the form holds at 494 by 202.
+                 vReached = {vLink.ButtonOK, vLink.ButtonCancel, vLink.ButtonApply}.All(Function(b) vLink.ClientRectangle.Contains(b.Bounds))
                  vLink.LinkTypeTextBox.Text = "_blank"
                  vLink.NameTextBox.Text = "Partner"
                  vLink.URLTextBox.Text = "http://127.0.0.1/partner"
@@ -68,6 +71,7 @@ Public Class PagesTests
                  Editor.NameTextBox.Text = "Our History"
                  Editor.ButtonOK.PerformClick()
              End Sub)
+        Assert.True(vReached)
         Assert.Equal(1, Page("HYPERLINK2")("Position"))
         Assert.Equal("http://127.0.0.1/partner", Page("HYPERLINK2")("URL"))
         Assert.Equal(2, Page("EXTRA1")("Position"))
