@@ -97,7 +97,7 @@ Partial Class MenuOrder
         Me.CategoryDataGridView.MultiSelect = False
         Me.CategoryDataGridView.Name = "CategoryDataGridView"
         Me.CategoryDataGridView.RowHeadersVisible = False
-        Me.CategoryDataGridView.RowTemplate.Height = 16
+        Me.CategoryDataGridView.RowTemplate.Height = 18
         Me.CategoryDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         '
         'CatCtrl
