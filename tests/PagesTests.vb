@@ -52,6 +52,7 @@ Public Class PagesTests
     Public Sub PageManagerAddsReordersEditsAndDeletesPagesAndLinks()
         NewAppFolder()
         OpenMain()
+        Dim vReached As Boolean
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
                  Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
@@ -61,6 +62,8 @@ Public Class PagesTests
                  Editor.ButtonOK.PerformClick()
                  vPages.HyperlinkToolStripMenuItem1.PerformClick()
                  Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
+                 ' Its buttons lie inside the window, which the form holds at 494 by 202.
+                 vReached = {vLink.ButtonOK, vLink.ButtonCancel, vLink.ButtonApply}.All(Function(b) vLink.ClientRectangle.Contains(b.Bounds))
                  vLink.LinkTypeTextBox.Text = "_blank"
                  vLink.NameTextBox.Text = "Partner"
                  vLink.URLTextBox.Text = "http://127.0.0.1/partner"
@@ -74,6 +77,7 @@ Public Class PagesTests
                  Editor.NameTextBox.Text = "Our History"
                  Editor.ButtonOK.PerformClick()
              End Sub)
+        Assert.True(vReached)
         Assert.Equal(1, Page("HYPERLINK2")("Position"))
         Assert.Equal("http://127.0.0.1/partner", Page("HYPERLINK2")("URL"))
         Assert.Equal(2, Page("EXTRA1")("Position"))
@@ -171,9 +175,14 @@ Public Class PagesTests
     Public Sub LinksAndTheImageListAreEditedAndSaved()
         NewAppFolder()
         OpenMain()
-        Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
+        Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES " &
+              "(1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0), (2, 2, 'Contact Us', 'CONTACT', 'contact.html', 0, '', 0, 0, 1)")
+        Dim vRows As Integer
         OnUi(Sub()
-                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 ' The page manager as General Information's Extra Links opens it: the links alone.
+                 Main.GeneralInformationToolStripMenuItem.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.GeneralInformation.ButtonExtraLinks.PerformClick()
+                 vRows = VALVOFEN.My.MyProject.Forms.SitePages.ExPagesDataGridView.RowCount
                  VALVOFEN.My.MyProject.Forms.SitePages.ButtonEdit.PerformClick()
                  Dim vLink = VALVOFEN.My.MyProject.Forms.Hyperlink
                  vLink.URLTextBox.Text = "http://127.0.0.1/b"
@@ -188,6 +197,7 @@ Public Class PagesTests
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner2.gif"
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
              End Sub)
+        Assert.Equal(1, vRows)
         Assert.Equal("http://127.0.0.1/b", Page("HYPERLINK1")("URL"))
         Assert.Equal("True", CStr(Page("HYPERLINK1")("TopLink")))
         Dim vImage As DataRow = Query("SELECT * FROM Images").Rows(0)
