@@ -229,7 +229,7 @@ Public Class ExportOrder
                 Application.DoEvents()
             Next
             RichTextBox1.Text = Ax
-            RichTextBox1.SaveFile(ExporLocationtTextBox.Text & "\CSV-" & VOrderNum & VOrderNum2 & ".CSV", RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(ExporLocationtTextBox.Text & "\CSV-" & VOrderNum & VOrderNum2 & ".CSV", RichTextBox1.Text)
             If vLanguage = "Portuguese" Then
                 MsgBox("Arquivo criado com sucesso." & vbCrLf & vbCrLf & ExporLocationtTextBox.Text & "\CSV-" & VOrderNum & VOrderNum2 & ".CSV")
             Else
@@ -622,7 +622,7 @@ Public Class ExportOrder
                 Application.DoEvents()
             Next
             RichTextBox1.Text = Ax
-            RichTextBox1.SaveFile(ExporLocationtTextBox.Text & "\QB-" & VOrderNum & VOrderNum2 & ".IIF", RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(ExporLocationtTextBox.Text & "\QB-" & VOrderNum & VOrderNum2 & ".IIF", RichTextBox1.Text)
             If vLanguage = "Portuguese" Then
                 MsgBox("Arquivo criado com sucesso." & vbCrLf & vbCrLf & "Inicie o QuickBooks. No menu Arquivo, escolha Utilities. Em seguida, escolha Importar e introduza o nome e o caminho do arquivo que você acabou de criar. Clique em OK." & vbCrLf & vbCrLf & ExporLocationtTextBox.Text & "\QB-" & VOrderNum & VOrderNum2 & ".IIF")
             Else

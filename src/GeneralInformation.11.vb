@@ -24,12 +24,12 @@ Partial Public Class GeneralInformation
                     Dim cnt As Integer = 0
                     Dim sChar As String = ""
 
-                    ' Walks back from the last character to the final backslash, so vFn keeps only
+                    ' Walks back from the last character to the final backslash (or slash, as Mono's dialog gives), so vFn keeps only
                     ' the bare file name (at most 100 characters).
                     vFn = .FileName
                     cnt = Len(vFn)
                     sChar = Mid(vFn, cnt, 1)
-                    Do While sChar <> "\" And cnt > 0
+                    Do While sChar <> "\" And sChar <> "/" And cnt > 0
                         cnt = cnt - 1
                         sChar = Mid(vFn, cnt, 1)
                     Loop

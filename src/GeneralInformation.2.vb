@@ -249,12 +249,12 @@ Partial Public Class GeneralInformation
                         Dim vCharCount1 As Integer = 0
                         Dim vChar1 As String = ""
                         fileChosenImage = .FileName
-                        ' This walks back to the last backslash and keeps only the file name, at
+                        ' This walks back to the last backslash (or slash, as Mono's dialog gives) and keeps only the file name, at
                         ' most 100 characters. For example, "C:\pics\Logo.JPG" becomes "Logo.jpg".
                         ' Only ".JPG" and ".GIF" in upper case are lowered; ".PNG" stays as it is.
                         vCharCount1 = Len(fileChosenImage)
                         vChar1 = Mid(fileChosenImage, vCharCount1, 1)
-                        Do While vChar1 <> "\" And vCharCount1 > 0
+                        Do While vChar1 <> "\" And vChar1 <> "/" And vCharCount1 > 0
                             vCharCount1 = vCharCount1 - 1
                             vChar1 = Mid(fileChosenImage, vCharCount1, 1)
                         Loop

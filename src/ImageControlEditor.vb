@@ -15,11 +15,11 @@ Public Class ImageControlEditor
                     Dim vCount As Integer = 0
                     Dim vLastChar As String = ""
                     oFile = .FileName
-                    ' Keeps only the text after the last backslash, at most 100 characters. For
+                    ' Keeps only the text after the last backslash (or slash, as Mono's dialog gives), at most 100 characters. For
                     ' example, "C:\Pics\cat.png" gives "cat.png".
                     vCount = Len(oFile)
                     vLastChar = Mid$(oFile, vCount, 1)
-                    Do While vLastChar <> "\" And vCount > 0
+                    Do While vLastChar <> "\" And vLastChar <> "/" And vCount > 0
                         vCount = vCount - 1
                         vLastChar = Mid$(oFile, vCount, 1)
                     Loop

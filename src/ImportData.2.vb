@@ -48,10 +48,10 @@ Partial Public Class ImportData
 
             r = Mid(vDataFileName, T, 1)
 
-            ' Walks back from the last character to the last "\", so "C:\ScS5\Data\store.mdb"
+            ' Walks back from the last character to the last "\" (or "/", as Mono's dialog gives), so "C:\ScS5\Data\store.mdb"
             ' leaves T on the final backslash and vDataFileName becomes "store.mdb".
             ' OpenFileDialog returns a full path, so a backslash is expected to be found.
-            Do While r <> "\" And T > 0
+            Do While r <> "\" And r <> "/" And T > 0
                 T = T - 1
                 r = Mid(vDataFileName, T, 1)
             Loop

@@ -147,9 +147,9 @@ Public Class TemplateEditor
             Application.DoEvents()
 
 
-            ' The RichTextBox is used only to read and write the file as plain text. Its content
-            ' is replaced on every save.
-            AuxRichText.LoadFile(vAppPath + "\Source\Model.html", RichTextBoxStreamType.PlainText)
+            ' The RichTextBox only holds the file's text, read and written as it is (Mono's LoadFile and SaveFile
+            ' change its line breaks). Its content is replaced on every save.
+            AuxRichText.Text = IO.File.ReadAllText(vAppPath + "\Source\Model.html")
 
             Dim vNewText As String = AuxRichText.Text
 
@@ -167,7 +167,7 @@ Public Class TemplateEditor
 
             AuxRichText.Text = vNewText
 
-            AuxRichText.SaveFile(vAppPath + "\Source\Model.html", RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(vAppPath + "\Source\Model.html", AuxRichText.Text)
 
 
             Exit Sub

@@ -78,6 +78,11 @@ Assert.True(Query("SELECT * FROM Category").Columns.Contains("Layout"))
     <Fact>
     Public Sub DatabaseRepairStartsTheRepairProgramAndEndsThisOne()
         Dim vFolder As String = NewAppFolder()
+        ' Room left by deleted rows, which the repair's compacting gives back.
+        Query("CREATE TABLE Filler (Data BLOB)")
+        Query("INSERT INTO Filler VALUES (randomblob(2000000))")
+        Query("DROP TABLE Filler")
+        Dim vSize As Long = New FileInfo(vDataPath).Length
         Dim vMain = OpenMain()
         Try
             OnUi(Sub() vMain.DatabaseRepairToolStripMenuItem.PerformClick())
@@ -94,7 +99,13 @@ Assert.True(Query("SELECT * FROM Category").Columns.Contains("Layout"))
             Thread.Sleep(100)
         Next
         Assert.NotNull(vRepair)
+        ' The repair compacts the database named in the program's configuration, then shows its result.
+        For vTry As Integer = 1 To 100
+            If New FileInfo(vDataPath).Length < vSize Then Exit For
+            Thread.Sleep(100)
+        Next
         vRepair.Kill()
+        Assert.InRange(New FileInfo(vDataPath).Length, 0, vSize - 1000000)
     End Sub
 
     Private Shared Function CommandLine(ByVal vProcess As Process) As String

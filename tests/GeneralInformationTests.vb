@@ -44,7 +44,9 @@ Public Class GeneralInformationTests
     Public Sub CompanyDetailsAndLayoutAreAppliedAndCancelDiscards()
         OpenSettings()
         Dim vShown As String = ""
+        AnswerFileDialog(Picture("logo.gif"))
         OnUi(Sub()
+                 Settings.ButtonGetImageS.PerformClick()
                  Settings.ItemsPerScreenTextBox.Text = "20"
                  Settings.ItemsRowTextBox.Text = "4"
                  Settings.MenuWidthTextBox.Text = "180"
@@ -53,24 +55,26 @@ Public Class GeneralInformationTests
                  Settings.CompanyNameTextBox.Text = "Other Name"
                  Settings.ButtonCancel.PerformClick()
                  Main.GeneralInformationToolStripMenuItem.PerformClick()
-                 vShown = Settings.CompanyNameTextBox.Text & "|" & Settings.MenuWidthTextBox.Text
+                 vShown = Settings.CompanyNameTextBox.Text & "|" & Settings.MenuWidthTextBox.Text & "|" & Settings.LogoImageTextBox.Text
              End Sub)
-        Assert.Equal("Acme Tools|180", vShown)
-        Assert.Equal({"Acme Tools", "Canada", "shop@acme.example", "http://www.acme.example/", "20", "4", "180"},
-                     Values("SELECT CompanyName, Country, Email, DomainName, ItemsPerScreen, ItemsRow, MenuWidth FROM General"))
+        Assert.Equal("Acme Tools|180|logo.gif", vShown)
+        Assert.True(File.Exists(Path.Combine(vAppPath, "Images", "logo.gif")))
+        Assert.Equal({"Acme Tools", "Canada", "shop@acme.example", "http://www.acme.example/", "20", "4", "180", "logo.gif"},
+                     Values("SELECT CompanyName, Country, Email, DomainName, ItemsPerScreen, ItemsRow, MenuWidth, LogoImage FROM General"))
     End Sub
 
     <Fact>
     Public Sub BasketPaymentListAndPayPalAreSaved()
         OpenSettings()
         Dim vList As String = ""
+        AnswerFileDialog(Picture("paypal.gif"))
         OnUi(Sub()
                  ClickTab(Settings.TabPage2)
                  Settings.EnablePayPalCheckBox.Checked = True
                  Settings.optPayPalCheckout.Checked = True
                  Settings.PayPalTextBox.Text = "pay@acme.example"
                  Settings.PayPalCurrencyTextBox.Text = "Euros"
-                 Settings.GroupName1TextBox.Text = "https://acme.example/logo.gif"
+                 Settings.Button3.PerformClick()
                  For Each vOption As String In {"Cash", "Check"}
                      Settings.txtAddOption.Text = vOption
                      Settings.ButtonAdd.PerformClick()
@@ -81,7 +85,8 @@ Public Class GeneralInformationTests
                  Settings.ButtonOK.PerformClick()
              End Sub)
         Assert.Equal("Cash,Check|True", vList)
-        Assert.Equal({"3", "1", "pay@acme.example", "Euros", "Cash^Check^", "https://acme.example/logo.gif"},
+        Assert.True(File.Exists(Path.Combine(vAppPath, "Images", "paypal.gif")))
+        Assert.Equal({"3", "1", "pay@acme.example", "Euros", "Cash^Check^", "paypal.gif"},
                      Values("SELECT BasketType, EnablePayPal, PayPal, PayPalCurrency, Payment, GroupName1 FROM General"))
     End Sub
 

@@ -107,6 +107,8 @@ Public Class OrdersTests
             Assert.DoesNotContain("Cid Moore", vText)
         Next
         Assert.StartsWith("Order Number,Date,Email", vCsv)
+        ' A heading and one line for each order.
+        Assert.Equal(3, File.ReadAllLines(Directory.GetFiles(vOut, "CSV-*").Single()).Length)
         Assert.StartsWith("!TRNS", vIif)
         Assert.Contains("Spade", vIif)
     End Sub
@@ -148,7 +150,7 @@ Public Class OrdersTests
         Dim vOld As String = Path.Combine(vFolder, "old", "Data", "shop.mdb")
         Query(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(OrdersTests).Assembly.Location), "..", "OldDatabase.sql")), vOld)
         OpenMain()
-        AnswerFileDialog(Replace(vOld, "/", "\"))
+        AnswerFileDialog(vOld)
         OnUi(Sub()
                  Main.ImportFromV3xOrV4xToolStripMenuItem.PerformClick()
                  VALVOFEN.My.MyProject.Forms.ImportData.ButtonChange.PerformClick()

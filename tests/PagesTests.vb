@@ -157,6 +157,7 @@ Public Class PagesTests
         NewAppFolder()
         OpenMain()
         Query("INSERT INTO ExPages (ID, Position, Name, Type, URL, Hyperlink, LinkType, DisableLink, TopLink, HTML) VALUES (1, 1, 'Partner', 'HYPERLINK1', 'http://127.0.0.1/a', 1, '_blank', 0, 0, 0)")
+        Dim vPicked As String = Picture("banner2.gif")
         OnUi(Sub()
                  Main.WebSitePageManagerToolStripMenuItem.PerformClick()
                  VALVOFEN.My.MyProject.Forms.SitePages.ButtonEdit.PerformClick()
@@ -170,13 +171,15 @@ Public Class PagesTests
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner.gif"
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
                  vList.EditToolbarButton.PerformClick()
-                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = "banner2.gif"
+                 AnswerFileDialog(vPicked)
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonGetImageS.PerformClick()
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
              End Sub)
         Assert.Equal("http://127.0.0.1/b", Page("HYPERLINK1")("URL"))
         Assert.Equal("True", CStr(Page("HYPERLINK1")("TopLink")))
         Dim vImage As DataRow = Query("SELECT * FROM Images").Rows(0)
         Assert.Equal({"banner2.gif", "EXTRA"}, {vImage("Name"), vImage("Location")})
+        Assert.True(File.Exists(Path.Combine(vAppPath, "Images", "banner2.gif")))
     End Sub
 
     <Fact>
@@ -209,20 +212,27 @@ Public Class PagesTests
                         End Function
         Dim vCostume As String = Path.Combine(vFolder, "Model", "Costume Themes")
         Dim vAfterSave As String = ""
+        Dim vModel As String = Path.Combine(vFolder, "Source", "Model.html")
+        Dim vInstalled As Byte() = Nothing, vApplied As Byte() = Nothing
         OnUi(Sub()
                  Main.TemplatesToolStripMenuItem.PerformClick()
                  Dim vThemes = VALVOFEN.My.MyProject.Forms.Templates
                  vThemes.ListBox1.SelectedItem = "001 ScSv6 Theme.zip"
                  vThemes.ButtonInstall.PerformClick()
+                 vInstalled = File.ReadAllBytes(vModel)
                  vThemes.ButtonEdit.PerformClick()
                  Dim vEditor = VALVOFEN.My.MyProject.Forms.TemplateEditor
+                 ' Apply with no change leaves the file as it was.
+                 vEditor.ButtonApply.PerformClick()
+                 vApplied = File.ReadAllBytes(vModel)
                  vEditor.AxHTMLed1.DocumentHTML = "<html><body>Red</body></html>"
                  vEditor.NameTextBox.Text = "Red"
                  vEditor.ButtonSave.PerformClick()
-                 vAfterSave = File.ReadAllText(Path.Combine(vFolder, "Source", "Model.html"))
+                 vAfterSave = File.ReadAllText(vModel)
                  vThemes.ListBox1.SelectedItem = "Red.zip"
                  vThemes.ButtonRename.PerformClick()
              End Sub)
+        Assert.Equal(vInstalled, vApplied)
         Assert.Contains("Red", vAfterSave)
         Assert.Contains("Template successfully installed.", Messages(0))
         Assert.True(File.Exists(Path.Combine(vCostume, "Crimson.zip")))

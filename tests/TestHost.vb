@@ -124,9 +124,14 @@ Public Module TestHost
     Public Sub AnswerFileDialog(ByVal ParamArray vFiles() As String)
         Dim vQueue As New Queue(Of String)(vFiles)
         Dim vFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim vOpened As New Dictionary(Of Form, Date)
         DialogHandler = Function(f)
                             Dim vOwner = f.GetType().GetField("owner", vFlags)
                             If vOwner Is Nothing OrElse Not TypeOf vOwner.GetValue(f) Is FileDialog Then Return False
+                            ' Mono's dialog makes thumbnails of the pictures in its folder on a thread that dead-locks with
+                            ' a close meanwhile: a dialog is answered once it has been open for a second.
+                            If Not vOpened.ContainsKey(f) Then vOpened(f) = Now
+                            If Now < vOpened(f).AddSeconds(1) Then Return False
                             If vQueue.Count = 0 Then f.DialogResult = DialogResult.Cancel : Return True
                             Dim vDialog As Object = vOwner.GetValue(f)
                             CType(GetType(FileDialog).GetField("fileNameComboBox", vFlags).GetValue(vDialog), ComboBox).Text = vQueue.Dequeue()
@@ -134,6 +139,15 @@ Public Module TestHost
                             Return True
                         End Function
     End Sub
+
+    ''' <summary>A small GIF picture of this name in a folder of the user's (pictures\ in the program folder), to be picked in a file dialog.</summary>
+    Public Function Picture(ByVal vName As String) As String
+        Dim vFile As String = Path.Combine(Directory.CreateDirectory(Path.Combine(ModuleSCS.vAppPath, "pictures")).FullName, vName)
+        Using vBitmap As New Drawing.Bitmap(40, 20)
+            vBitmap.Save(vFile, Drawing.Imaging.ImageFormat.Gif)
+        End Using
+        Return vFile
+    End Function
 
     Private Function MessageText(ByVal vForm As Form) As String
         For Each vField In vForm.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)

@@ -5,10 +5,11 @@ Module Repair
 
     ''' <summary>
     ''' Repairs the database named by the connection string VALVOFEN.My.MySettings.DemoStore6ConnectionString
-    ''' in VALVOFEN.exe.config next to this program, and shows the result.
+    ''' in VALVOFEN.exe.config next to this program, and shows the result. The folder is taken from this program's
+    ''' own file: started as vAppPath & "\Repair.exe", Mono's base directory is the folder above it.
     ''' </summary>
     Sub Main()
-        Dim vFolder As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim vFolder As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, "/"c))
         Dim vPath As String = ""
         Try
             Dim vConfig As New System.Xml.XmlDocument()
