@@ -331,7 +331,7 @@ Partial Class Locations
     Me.LocationsDataGridView.MultiSelect = False
     Me.LocationsDataGridView.Name = "LocationsDataGridView"
     Me.LocationsDataGridView.RowHeadersVisible = False
-    Me.LocationsDataGridView.RowTemplate.Height = 16
+    Me.LocationsDataGridView.RowTemplate.Height = 18
     Me.LocationsDataGridView.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
     Me.LocationsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
     '

@@ -214,7 +214,7 @@ Public Class GeneralInformationTests
     <Fact>
     Public Sub LocationsWithTaxRatesAreAddedEditedReorderedAndDeleted()
         OpenSettings()
-        Dim vPositions As String = ""
+        Dim vPositions As String = "", vInk As Boolean
         OnUi(Sub()
                  ClickTab(Settings.TabPage3)
                  Settings.LocationsButton0.PerformClick()
@@ -228,6 +228,8 @@ Public Class GeneralInformationTests
                      vEditor.OK_Button.PerformClick()
                  Next
                  vLocations.LocationsBindingSource.Position = vLocations.LocationsBindingSource.Find("Location", "Quebec")
+                 ' The first row, not selected, shows its name.
+                 vInk = ShowsText(vLocations.LocationsDataGridView, 0, 1)
                  vLocations.UpButton.PerformClick()
                  vLocations.LocationsDataGridView.CurrentRow.Cells(8).Value = 5
                  vLocations.ButtonSave.PerformClick()
@@ -235,6 +237,7 @@ Public Class GeneralInformationTests
                  vLocations.LocationsBindingSource.Position = vLocations.LocationsBindingSource.Find("Location", "Ontario")
                  vLocations.ButtonDelete.PerformClick()
              End Sub)
+        Assert.True(vInk)
         Assert.Equal("Ontario2,Quebec1", vPositions)
         Assert.Contains("You must enter a Location Name.", Messages)
         Assert.Contains("Are you sure you want to delete the Location (Ontario) ?", Messages)

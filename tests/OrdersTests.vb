@@ -88,8 +88,8 @@ Public Class OrdersTests
             Assert.Equal(vPair.Key & "=" & vPair.Value, vPair.Key & "=" & CStr(vOrder(vPair.Key)))
         Next
         Assert.Contains("Billing Address", CStr(vOrder("Email Order")))
-        ' Item lines: amount, name, quantity and price (a line the saved file wraps after a tab is joined again).
-        Dim vIif As String = Replace(Replace(File.ReadAllText(Directory.GetFiles(vOut, "QB-*").Single()), vbCr, ""), vbTab & vbLf, vbTab)
+        ' Item lines: amount, name, quantity and price.
+        Dim vIif As String = Replace(File.ReadAllText(Directory.GetFiles(vOut, "QB-*").Single()), vbCr, "")
         Assert.Contains(Join({"Sales", "", "-19", "", "Hammer", "-2", "9.50", ""}, vbTab), vIif)
         Assert.Contains(Join({"Sales", "", "-12", "", "Spade", "-1", "12.00", ""}, vbTab), vIif)
     End Sub

@@ -241,6 +241,16 @@ Public Module TestHost
         Next
     End Sub
 
+    ''' <summary>True when a grid's cell, drawn as on the screen, is not all white inside its borders: its text shows.</summary>
+    Public Function ShowsText(ByVal vGrid As DataGridView, ByVal vRow As Integer, ByVal vColumn As Integer) As Boolean
+        Using vShot As New Drawing.Bitmap(vGrid.Width, vGrid.Height)
+            vGrid.DrawToBitmap(vShot, vGrid.ClientRectangle)
+            Dim vCell As Drawing.Rectangle = vGrid.GetCellDisplayRectangle(vColumn, vRow, True)
+            vCell.Inflate(-2, -2)
+            Return Enumerable.Range(vCell.Left, vCell.Width).Any(Function(x) Enumerable.Range(vCell.Top, vCell.Height).Any(Function(y) vShot.GetPixel(x, y).ToArgb() <> Drawing.Color.White.ToArgb()))
+        End Using
+    End Function
+
     ''' <summary>One query's rows from a database file, read directly with SQLite (not through the program).</summary>
     Public Function Query(ByVal vSql As String, Optional ByVal vData As String = Nothing) As DataTable
         Dim vTable As New DataTable
