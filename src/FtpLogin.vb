@@ -12,6 +12,7 @@ Public Class FtpLogin
     End Sub
 
     Private Sub FtpLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
         Me.GeneralTableAdapter.Fill(Me.DemoStore6DataSet.General)
         ' Missing keys load as empty strings.
         Me.txtProxyHost.Text = GetSetting(My.Application.Info.Title, "Settings", "ProxyHost", "")
@@ -33,4 +34,13 @@ Public Class FtpLogin
         Sound.PlayWaveFile(ModuleSCS.vAppPath & "\Sounds\Save.wav")
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
 End Class

@@ -69,7 +69,6 @@ Public Class FtpTests
                  vLogin.SiteFTPTextBox.Text = "127.0.0.1"
                  vLogin.UserFTPTextBox.Text = "shop"
                  vLogin.PasswordTextBox.Text = vPassword
-                 vLogin.ValidateChildren()
                  vLogin.ButtonSave.PerformClick()
                  Forms.Inventory.Close()
              End Sub)
@@ -204,7 +203,6 @@ Public Class FtpTests
                  Forms.Inventory.ButtonUpload.PerformClick()
                  ' The refused login opens FtpLogin; saving there refreshes Inventory's login.
                  Forms.FtpLogin.PasswordTextBox.Text = "secret"
-                 Forms.FtpLogin.ValidateChildren()
                  Forms.FtpLogin.ButtonSave.PerformClick()
                  Forms.Inventory.ButtonUpload.PerformClick()
              End Sub)

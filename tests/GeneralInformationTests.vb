@@ -306,7 +306,6 @@ Public Class GeneralInformationTests
                  vSocial.TabControl1.SelectedTab = vSocial.TabPage2
                  vSocial.TW_viaTextBox.Text = "acmetools"
                  vSocial.FB_EnableCheckBox.Checked = False
-                 vSocial.ValidateChildren()
                  vSocial.Save.PerformClick()
                  vSocial.ButtonCancel.PerformClick()
                  Main.ToolStripMenuItem3.PerformClick()
