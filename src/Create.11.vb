@@ -436,4 +436,14 @@ Partial Public Class Create
             ToolTip1.SetToolTip(HelpButton1, "If you don't know the type of script your server is compatible." & vbCrLf & "Call your internet hosting service provider. They will be able to help you.")
         End If
     End Sub
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing, so the boxes are written as .NET's
+    ''' Validate and EndEdit would (see Product.WriteBoundValues).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Product.WriteBoundValues(Me)
+        Return True
+    End Function
+
 End Class

@@ -285,6 +285,7 @@ Partial Public Class Create
     End Sub
 
     Private Sub Create_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Product.BindCheckStates(Me)
 
         Me.SocialNetworkTableAdapter.Fill(Me.DemoStore6DataSet.SocialNetwork)
         Me.AddOnTableAdapter.Fill(Me.DemoStore6DataSet.AddOn)

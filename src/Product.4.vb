@@ -219,7 +219,7 @@ Partial Public Class Product
     ''' writes the boxes whose value changed. The others are left alone: Mono does not refresh a box when its
     ''' row is changed directly, so they must not undo such changes. A value that cannot be read
     ''' (a number box holding text) is left out, and so is a list that holds no value (SelectedValue
-    ''' of a list without a data source), which nobody picked.
+    ''' of a list without a data source), which nobody picked, and a picture the binding shows.
     ''' </summary>
     Friend Shared Sub WriteBoundValues(ByVal vParent As Control)
         For Each vControl As Control In vParent.Controls
@@ -227,7 +227,7 @@ Partial Public Class Product
                 Dim vValue As Object = ""
                 Dim vNow As Object = CallByName(vControl, vBinding.PropertyName, CallType.Get)
                 vShown.TryGetValue(vBinding, vValue)
-                If vNow IsNot Nothing AndAlso CStr(vNow & "") <> CStr(vValue & "") Then
+                If vNow IsNot Nothing AndAlso Not TypeOf vNow Is Image AndAlso CStr(vNow & "") <> CStr(vValue & "") Then
                     Try
                         If vBinding.IsBinding Then
                             vBinding.WriteValue()

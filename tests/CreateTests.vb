@@ -142,10 +142,13 @@ Public Class CreateTests
         For i As Integer = 0 To vStyles.Length - 1
             OnUi(Sub()
                      Create.StyleMenuComboBox.Text = vStyles(i)
+                     ' The menu width typed in the style's settings is saved by Start.
+                     Create.MenuWidthTextBox1.Text = "300"
                      Create.ButtonStart.PerformClick()
                  End Sub)
             Assert.Contains(vMarks(i), Out(vFolder, "cat2.html"))
         Next
+        Assert.Equal(300, CInt(Query("SELECT MenuWidth FROM General").Rows(0)(0)))
         ' Each style shows its own settings group.
         Dim vGroups As New List(Of String)
         OnUi(Sub()
