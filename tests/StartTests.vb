@@ -54,16 +54,24 @@ Public Class StartTests
         Assert.False(UiRunning)
         ' Cancel ends it too, with days left.
         NewAppFolder()
+        Dim vTicks As Integer = 0, vMain As MDIMain = Nothing
         DialogHandler = Function(f)
                             If Not TypeOf f Is ProgramRegistration Then Return False
+                            ' Clicked once the dialog is up, as a user does, not while it is still loading.
+                            vTicks += 1
+                            If vTicks < 4 Then Return False
                             CType(f, ProgramRegistration).ButtonCancel.PerformClick()
                             Return True
                         End Function
         Try
-            OnUi(Sub() VALVOFEN.My.MyProject.Forms.MDIMain.Show())
+            OnUi(Sub()
+                     vMain = VALVOFEN.My.MyProject.Forms.MDIMain
+                     vMain.Show()
+                 End Sub)
         Catch ex As Exception
         End Try
-        Assert.False(UiRunning)
+        ' Application.Exit has closed the main window for good, which ends the program (the test's own loop stays).
+        Assert.True(vMain.IsDisposed)
     End Sub
 
     <Fact>
