@@ -69,12 +69,7 @@ Public Class OrdersTests
                  Main.EncryptedEmailToolStripMenuItem.PerformClick()
                  Orders.NewTextBox.Text = vEmail
                  Orders.ButtonSave.PerformClick()
-                 Main.RestoreToolStripMenuItem.PerformClick()
-                 Orders.ExportToolStripButton.PerformClick()
-                 Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
-                 vExport.FromOrderTextBox.Text = "1004"
-                 vExport.ToOrderTextBox.Text = "1004"
-                 vExport.ExporLocationtTextBox.Text = vOut
+                 Dim vExport = OpenExport("1004", "1004", vOut)
                  vExport.ToQB.PerformClick()
                  vExport.QB_InvoiceN_TextBox.Text = "500"
                  vExport.ExportButton.PerformClick()
@@ -94,6 +89,17 @@ Public Class OrdersTests
         Assert.Contains(Join({"Sales", "", "-12", "", "Spade", "-1", "12.00", ""}, vbTab), vIif)
     End Sub
 
+    ''' <summary>Opens Edit > Orders, then its Export button, with an order range and the folder typed in (call on the UI thread).</summary>
+    Private Shared Function OpenExport(ByVal vFrom As String, ByVal vTo As String, ByVal vOut As String) As ExportOrder
+        Main.RestoreToolStripMenuItem.PerformClick()
+        Orders.ExportToolStripButton.PerformClick()
+        Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
+        vExport.FromOrderTextBox.Text = vFrom
+        vExport.ToOrderTextBox.Text = vTo
+        vExport.ExporLocationtTextBox.Text = vOut
+        Return vExport
+    End Function
+
     <Fact>
     Public Sub OrdersAreExportedToCsvAndQuickBooks()
         Dim vFolder As String = ThreeOrders()
@@ -101,12 +107,7 @@ Public Class OrdersTests
         ' The QuickBooks export names the shop by its domain.
         Query("UPDATE General SET DomainName = 'http://127.0.0.1/shop/'")
         OnUi(Sub()
-                 Main.RestoreToolStripMenuItem.PerformClick()
-                 Orders.ExportToolStripButton.PerformClick()
-                 Dim vExport = VALVOFEN.My.MyProject.Forms.ExportOrder
-                 vExport.FromOrderTextBox.Text = "1001"
-                 vExport.ToOrderTextBox.Text = "1002"
-                 vExport.ExporLocationtTextBox.Text = vOut
+                 Dim vExport = OpenExport("1001", "1002", vOut)
                  vExport.ToCSV.PerformClick()
                  vExport.ExportButton.PerformClick()
                  vExport.ToQB.PerformClick()
