@@ -42,6 +42,7 @@ Public Class Category
         ' The focus handlers below reverse this.
         Me.ChPriceTextBox.DataBindings(0).FormattingEnabled = True ' the designer's True, which Mono's Binding drops
         Me.ChPriceTextBox.DataBindings(0).FormatString = "P"
+        AddHandler Me.ChPriceTextBox.DataBindings(0).Parse, AddressOf ChPriceTextBox_Parse
         Application.DoEvents()
 
         'UNDO
@@ -685,6 +686,12 @@ Public Class Category
             Me.ChPriceTextBox.DataBindings(0).ReadValue()
         Catch ex As Exception
         End Try
+    End Sub
+
+    Private Sub ChPriceTextBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' Mono's Binding cannot read back the percentage it shows: "15.00 %" is read as the fraction
+        ' 0.15, so that the box validates and the form can close.
+        If InStr(e.Value & "", "%") > 0 Then e.Value = Val(Replace(e.Value, "%", "")) / 100
     End Sub
 
     Private Sub ButtonGetColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetColors.Click

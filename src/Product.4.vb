@@ -220,13 +220,16 @@ Partial Public Class Product
     ''' row is changed directly, so they must not undo such changes. A value that cannot be read
     ''' (a number box holding text) is left out, and so is a list that holds no value (SelectedValue
     ''' of a list without a data source), which nobody picked, and a picture the binding shows.
+    ''' A new row has shown nothing of its own (Mono may leave the previous row's values in its boxes,
+    ''' or show an empty yes/no as unchecked): it gets every value its boxes hold.
     ''' </summary>
     Friend Shared Sub WriteBoundValues(ByVal vParent As Control)
         For Each vControl As Control In vParent.Controls
             For Each vBinding As Binding In vControl.DataBindings
                 Dim vValue As Object = ""
                 Dim vNow As Object = CallByName(vControl, vBinding.PropertyName, CallType.Get)
-                vShown.TryGetValue(vBinding, vValue)
+                Dim vSource As BindingSource = TryCast(vBinding.DataSource, BindingSource)
+                If vSource Is Nothing OrElse Not TypeOf vSource.Current Is DataRowView OrElse Not vSource.Current.IsNew Then vShown.TryGetValue(vBinding, vValue)
                 If vNow IsNot Nothing AndAlso Not TypeOf vNow Is Image AndAlso CStr(vNow & "") <> CStr(vValue & "") Then
                     Try
                         If vBinding.IsBinding Then

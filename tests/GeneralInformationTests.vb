@@ -279,12 +279,16 @@ Public Class GeneralInformationTests
                  vCoupon.CodeTextBox.Text = "SAVE5"
                  vCoupon.CouponTextBox.Text = "5"
                  vCoupon.NameTextBox.Text = "Five off"
-                 vCoupon.CheckOutCheckBox.Checked = True
                  vCoupon.ButtonOK.PerformClick()
+             End Sub)
+        ' Left unticked, the new coupon is stored as not for checkout.
+        Assert.Equal({"0"}, Values("SELECT IFNULL(CheckOut, 'NULL') FROM Discounts WHERE ID = 'C4'"))
+        OnUi(Sub()
                  Settings.DiscountsBindingSource.Position = Settings.DiscountsBindingSource.Find("ID", "C4")
                  Settings.ToolStripButton4.PerformClick()
-                 vCoupon = VALVOFEN.My.MyProject.Forms.Coupon
+                 Dim vCoupon = VALVOFEN.My.MyProject.Forms.Coupon
                  vCoupon.CodeTextBox.Text = "SAVE6"
+                 vCoupon.CheckOutCheckBox.Checked = True
                  vCoupon.ButtonOK.PerformClick()
                  vCount = Settings.DiscountsBindingSource.Count
                  Settings.DiscountsBindingSource.Position = Settings.DiscountsBindingSource.Find("ID", "C1")
