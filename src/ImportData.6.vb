@@ -7,9 +7,9 @@ Partial Public Class ImportData
     Public Sub ImportImagesFiles()
         Try
             Dim ResourceFolder As String
-            ' Both sides are lowercased so the match ignores case, and a "/" path (Mono's dialog) is read as "\"; e.g. "C:\Old\Data\x.mdb"
-            ' becomes "c:\old". If that segment is absent, the text stays whole.
-            ResourceFolder = Replace(LCase(Replace(ImportFileLocationtTextBox.Text, "/", "\")), (LCase("\Data\" & vDataFileName)), "")
+            ' The segment is matched without regard to case, and a "/" path (Mono's dialog) is read as "\"; e.g. "C:\Old\Data\x.mdb"
+            ' becomes "C:\Old". If that segment is absent, the text stays whole.
+            ResourceFolder = Replace(Replace(ImportFileLocationtTextBox.Text, "/", "\"), "\Data\" & vDataFileName, "", , , CompareMethod.Text)
             ResourceFolder = ResourceFolder + "\Images\"
 
             If FolderExists(ResourceFolder) Then

@@ -104,7 +104,7 @@ Public Class Inventory
                 Do Until Now >= myDelay
                     Application.DoEvents()
                 Loop
-                sText = WebBrowser1.Document.Body.InnerText
+                sText = If(WebBrowser1.Document Is Nothing, New WebClient().DownloadString(Trim(vDomainName & "InvData.txt")), WebBrowser1.Document.Body.InnerText)
             End Try
 
             sText = Mid(sText, 1, Len(sText) - 1)

@@ -463,6 +463,8 @@ Public Class Options
 
             OptionsBindingSource.RemoveFilter()
             Application.DoEvents()
+            ' Mono keeps the position when a filter shortens the list: the slice is entered from its first row.
+            OptionsBindingSource.MoveFirst()
 
             OptionsBindingSource.Filter = "KeyName = '0' And ProductID = '" & KeyTextBox.Text & "'"
 
@@ -481,7 +483,7 @@ Public Class Options
             ' entry is removed only further down, and its sub-options are found through that ID.
             OptionsBindingSource.Filter = "KeyName = '" & CurrentMainID.Text & "' And ProductID = '" & KeyTextBox.Text & "'"
 
-            For i = 0 To OptionsBindingSource.Count
+            For i = 0 To OptionsBindingSource.Count - 1
                 OptionsBindingNavigator.DeleteItem.PerformClick()
                 OptionsBindingSource.MoveNext()
             Next i

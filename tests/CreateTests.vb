@@ -98,11 +98,15 @@ Public Class CreateTests
                          PagesTests.Main.InventoryControlToolStripMenuItem.PerformClick()
                          Forms.Inventory.ButtonDownload.PerformClick()
                      End Sub)
+                Assert.Equal("Local inventory has been updated successfully.", Messages.Last())
+                ' With no InvData.txt on the site, the download's own error is shown and the stock stays.
+                File.Delete(Path.Combine(vFolder, "Out", "InvData.txt"))
+                OnUi(Sub() Forms.Inventory.ButtonDownload.PerformClick())
             Finally
                 vSite.Kill()
             End Try
         End Using
-        Assert.Equal("Local inventory has been updated successfully.", Messages.Last())
+        Assert.Contains("404", Messages.Last())
         Assert.Equal({5, 7, 9}, Query("SELECT Inventory FROM Products ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
     End Sub
 

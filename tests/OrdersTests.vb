@@ -161,10 +161,11 @@ Public Class OrdersTests
     <Fact>
     Public Sub AnOlderDatabaseIsImportedIntoAnEmptyOne()
         Dim vFolder As String = NewAppFolder()
-        Directory.CreateDirectory(Path.Combine(vFolder, "old", "Data"))
-        Directory.CreateDirectory(Path.Combine(vFolder, "old", "Images"))
-        File.WriteAllText(Path.Combine(vFolder, "old", "Images", "hammer.gif"), "GIF")
-        Dim vOld As String = Path.Combine(vFolder, "old", "Data", "shop.mdb")
+        ' The old shop's folder name has capitals, as a user's folders do.
+        Directory.CreateDirectory(Path.Combine(vFolder, "ShopOld", "Data"))
+        Directory.CreateDirectory(Path.Combine(vFolder, "ShopOld", "Images"))
+        File.WriteAllText(Path.Combine(vFolder, "ShopOld", "Images", "hammer.gif"), "GIF")
+        Dim vOld As String = Path.Combine(vFolder, "ShopOld", "Data", "shop.mdb")
         Query(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(OrdersTests).Assembly.Location), "..", "OldDatabase.sql")), vOld)
         OpenMain()
         AnswerFileDialog(vOld)
