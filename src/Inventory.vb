@@ -93,18 +93,20 @@ Public Class Inventory
 
     Sub DownloadInventory(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim sText As String
+        ' The site's stock file: as the browser shows it, or read directly when the browser has no document (Mono).
+        Dim ReadInventoryFile = Function() If(WebBrowser1.Document Is Nothing, New WebClient().DownloadString(Trim(vDomainName & "InvData.txt")), WebBrowser1.Document.Body.InnerText)
         Try
             Cursor = Cursors.WaitCursor
             Application.DoEvents()
 
             Try
-                sText = If(WebBrowser1.Document Is Nothing, New WebClient().DownloadString(Trim(vDomainName & "InvData.txt")), WebBrowser1.Document.Body.InnerText)
+                sText = ReadInventoryFile()
             Catch ex As Exception
                 Dim myDelay As Date = Now.AddSeconds(2)
                 Do Until Now >= myDelay
                     Application.DoEvents()
                 Loop
-                sText = If(WebBrowser1.Document Is Nothing, New WebClient().DownloadString(Trim(vDomainName & "InvData.txt")), WebBrowser1.Document.Body.InnerText)
+                sText = ReadInventoryFile()
             End Try
 
             sText = Mid(sText, 1, Len(sText) - 1)

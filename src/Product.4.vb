@@ -234,12 +234,12 @@ Partial Public Class Product
                     Try
                         If vBinding.IsBinding Then
                             vBinding.WriteValue()
-                        ElseIf TypeOf vBinding.DataSource Is BindingSource AndAlso CType(vBinding.DataSource, BindingSource).Count > 0 Then
+                        ElseIf vSource IsNot Nothing AndAlso vSource.Count > 0 Then
                             ' Mono fills a box that was never shown (or bound while its list was
                             ' empty) but does not read it back: the value is put into the row.
                             If TypeOf vNow Is CheckState Then vNow = IIf(vNow = CheckState.Indeterminate, "", vNow = CheckState.Checked)
                             If CStr(vNow & "") = "" Then vNow = DBNull.Value
-                            vBinding.DataSource.Current(vBinding.BindingMemberInfo.BindingField) = vNow
+                            vSource.Current(vBinding.BindingMemberInfo.BindingField) = vNow
                             vShown(vBinding) = CallByName(vControl, vBinding.PropertyName, CallType.Get)
                         End If
                     Catch ex As ArgumentException
