@@ -690,8 +690,9 @@ Public Class Category
 
     Private Sub ChPriceTextBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
         ' Mono's Binding cannot read back the percentage it shows: "15.00 %" is read as the fraction
-        ' 0.15, so that the box validates and the form can close.
+        ' 0.15, and an empty box as no change (NULL), so that the box validates and the form can close.
         If InStr(e.Value & "", "%") > 0 Then e.Value = Val(Replace(e.Value, "%", "")) / 100
+        If Trim(e.Value & "") = "" Then e.Value = DBNull.Value
     End Sub
 
     Private Sub ButtonGetColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetColors.Click

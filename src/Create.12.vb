@@ -596,7 +596,13 @@ Partial Public Class Create
                 If chkItem.Checked Then vList &= "<td width='100'>" & vFont & DbText(vRow("ItemN")) & "</font></td>"
                 If chkName.Checked Then vList &= "<td width='280'>" & vFont & "<a href='" & vRow("ID") & ".html'>" & DbText(vRow("Name")) & "</a></font></td>"
                 If chkMsrp.Checked Then vList &= "<td width='80' align='right'>" & vFont & If(Val(JsNum(vRow("Sales Price"))) > 0, vCurrency & FormatNumber(Val(JsNum(vRow("Sales Price"))), 2), "") & "</font></td>"
-                If chkSales.Checked Then vList &= "<td width='80' align='right'>" & vFont & vCurrency & FormatNumber(Val(JsNum(vRow("Special Price"))), 2) & "</font></td>"
+                ' The sale price with its category's Change (%), as the product's own page shows it.
+                Dim vPrice As Double = Val(JsNum(vRow("Special Price")))
+                For Each vCategory As DataRow In DemoStore6DataSet.Category.Select("CatCtrl=" & Val(DbText(vRow("CatCtrl"))) & " And ChPrice > 0")
+                    If DbText(vCategory("ChType")) = "Increase" Or DbText(vCategory("ChType")) = "Aumentar" Then vPrice += vPrice * vCategory("ChPrice")
+                    If DbText(vCategory("ChType")) = "Decrease" Or DbText(vCategory("ChType")) = "Diminuir" Then vPrice -= vPrice * vCategory("ChPrice")
+                Next
+                If chkSales.Checked Then vList &= "<td width='80' align='right'>" & vFont & vCurrency & FormatNumber(vPrice, 2) & "</font></td>"
                 vList &= "</tr>" & vbCrLf
             Next
             vTotal += vGroup.Length

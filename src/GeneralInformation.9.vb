@@ -64,6 +64,8 @@ Partial Public Class GeneralInformation
             ' stays empty and the filter shows every row.
             If Len(Ender) >= 4 Then Ender = Mid(Ender, 1, Len(Ender) - 4)
 
+        ' Mono keeps the position when a filter shortens the list: the slice is entered from its first row.
+        DiscountsBindingSource.MoveFirst()
         DiscountsBindingSource.Filter = Ender
     End Sub
     Private Sub ComboBoxSort_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxSort.SelectedValueChanged

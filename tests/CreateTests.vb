@@ -8,7 +8,7 @@ Public Class CreateTests
     End Property
 
     ''' <summary>
-    ''' A program folder with a small shop (Hand Tools inside Tools; a hammer on sale, a spade on the first page,
+    ''' A program folder with a small shop (Hand Tools inside Tools, whose prices are 10 % up; a hammer on sale, a spade on the first page,
     ''' a wrench with sizes and the hammer as related product; Texas with tax and two shipping methods; inventory control
     ''' on, with the new shop's order form), and the Create window open with the tree menu and nothing to do after the run.
     ''' </summary>
@@ -17,7 +17,7 @@ Public Class CreateTests
         Query("UPDATE General SET CompanyName = 'Demo Shop', Email = 'shop@example.com', DomainName = 'http://127.0.0.1/shop/', CurrencyType = '$', " &
                         "ItemsRow = 2, ItemsPerScreen = 10, BasketType = '1', EnablePayOptions = 1, EnablePayPal = 0, Payment = 'VISA^CHECK^', EnableInventory = 1")
         Query("UPDATE Shipping SET TypeShipping = 1, Method1Name = 'Ground', Method2Name = 'Express', Enable2Method = 1")
-        Query("INSERT INTO Category (CatCtrl, TreeID, Category, Position, Layout) VALUES (1, 0, 'Tools', 1, '3 columns'), (2, 1, 'Hand_Tools', 2, '1 column')")
+        Query("INSERT INTO Category (CatCtrl, TreeID, Category, Position, Layout, ChPrice, ChType) VALUES (1, 0, 'Tools', 1, '3 columns', 0.1, 'Increase'), (2, 1, 'Hand_Tools', 2, '1 column', NULL, NULL)")
         Query("INSERT INTO Products (ID, ItemN, CatCtrl, Name, Description, [Special Price], [Sales Price], Weigth, Image, ShowFirstPage, MinQty, MaxQty, SteQty, " &
                         "OnSaleFirst, chkSaleCat, EnableRegular, DisplayProduct, txtSales, txtRegular, DisplayOptType, OptionTitle, NoTax, Brand, Position, Inventory) VALUES " &
                         "(1, 'H1', 1, 'Hammer', 'A steel hammer', 12.5, 15, 1.5, '', 0, 1, 10, 1, 1, 1, 1, 0, 'Sale:', 'Regular:', '1', 1, 0, 'Acme', 1, 5), " &
@@ -59,6 +59,10 @@ Public Class CreateTests
         For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.order", "Produtos Relacionados", "1.html"}
             Assert.Contains(vText, vWrench)
         Next
+        ' The price list shows the hammer at the price its own page shows: 12.50 and the category's 10 %.
+        Assert.Contains("$13.75", Out(vFolder, "1.html"))
+        Assert.Contains("$13.75", Out(vFolder, "products.html"))
+        Assert.DoesNotContain("$12.50", Out(vFolder, "products.html"))
         Assert.Contains("Spade", Out(vFolder, "startup.html"))
         Assert.Contains("Hammer", Out(vFolder, "startup.html"))
         Assert.Contains("<a class=""subcategory"" href=""cat2.html"">Hand Tools</a>", Out(vFolder, "cat1.html"))

@@ -244,6 +244,16 @@ Public Class GeneralInformationTests
         Assert.Equal({"2", "Quebec", "15", "5", "1"}, Values("SELECT ID, Location, [Tax 1], [Tax 2], Position FROM Locations"))
     End Sub
 
+    ''' <summary>New > Coupon: "Five off", code SAVE5, 5, left unticked, saved with OK.</summary>
+    Private Shared Sub AddCoupon()
+        Settings.AddNewPageToolStripMenuItem1.PerformClick()
+        Dim vCoupon = VALVOFEN.My.MyProject.Forms.Coupon
+        vCoupon.CodeTextBox.Text = "SAVE5"
+        vCoupon.CouponTextBox.Text = "5"
+        vCoupon.NameTextBox.Text = "Five off"
+        vCoupon.ButtonOK.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub DiscountsAreAddedEditedAndDeleted()
         OpenSettings()
@@ -255,6 +265,9 @@ Public Class GeneralInformationTests
                  vDiscount.DiscountTextBox.Text = "10"
                  vDiscount.NameTextBox.Text = "Buy three"
                  vDiscount.ButtonOK.PerformClick()
+                 ' New > Coupon right after the new discount, in the same opening.
+                 AddCoupon()
+                 Settings.ComboBoxSort.Text = "Discounts"
                  Settings.DiscountsBindingSource.Position = Settings.DiscountsBindingSource.Find("ID", "D5")
                  Settings.ToolStripButton4.PerformClick()
                  vDiscount = VALVOFEN.My.MyProject.Forms.Discount
@@ -265,6 +278,7 @@ Public Class GeneralInformationTests
              End Sub)
         Assert.Contains("Are you sure you want to delete (Discount 1) ?", Messages)
         Assert.Equal({"8", "Discount", "Buy three, save", "10", "3"}, Values("SELECT DiscountID, Type, Name, Discount, Qty FROM Discounts WHERE ID = 'D5'"))
+        Assert.Equal({"Coupon", "Five off", "SAVE5"}, Values("SELECT Type, Name, Code FROM Discounts WHERE ID = 'C4'"))
         Assert.Equal(0, Query("SELECT * FROM Discounts WHERE ID = 'D1'").Rows.Count)
     End Sub
 
@@ -274,12 +288,7 @@ Public Class GeneralInformationTests
         Dim vCount As Integer
         OnUi(Sub()
                  ClickTab(Settings.TabPage5)
-                 Settings.AddNewPageToolStripMenuItem1.PerformClick()
-                 Dim vCoupon = VALVOFEN.My.MyProject.Forms.Coupon
-                 vCoupon.CodeTextBox.Text = "SAVE5"
-                 vCoupon.CouponTextBox.Text = "5"
-                 vCoupon.NameTextBox.Text = "Five off"
-                 vCoupon.ButtonOK.PerformClick()
+                 AddCoupon()
              End Sub)
         ' Left unticked, the new coupon is stored as not for checkout.
         Assert.Equal({"0"}, Values("SELECT IFNULL(CheckOut, 'NULL') FROM Discounts WHERE ID = 'C4'"))
