@@ -124,6 +124,7 @@ Public Class Category
 
                 ' If the dialog was cancelled, FileName is empty and nothing is loaded or stored.
                 If System.IO.File.Exists(.FileName) Then
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                     PictureBox1.Image = Image.FromFile(.FileName)
                     Application.DoEvents()
                     ' A file picked from the Images folder itself is neither copied nor resized.
@@ -139,7 +140,7 @@ Public Class Category
                         ' 600x400 becomes 300x200. An existing file of the same name in Images is
                         ' never overwritten.
                         If vNewWidth > 300 Then
-                            vNewHeigth = Val(FormatNumber((300 * vNewHeigth / vNewWidth), 0))
+                            vNewHeigth = Val(FormatNumber((300 * vNewHeigth / vNewWidth), 0, , , TriState.False))
                             vNewWidth = 300
                             If Not System.IO.File.Exists(vAppPath & "\Images\" & vMyImage) Then
                                 ResizeAndSaveImage(LCase(Extension), vAppPath & "\Images\" & vMyImage, Val(vNewWidth), Val(vNewHeigth))
@@ -149,6 +150,7 @@ Public Class Category
                                 Try
                                     System.IO.File.Copy(.FileName, vAppPath & "\Images\" & vMyImage, True)
                                 Catch ex As Exception
+                                    Throw
                                 End Try
                             End If
                         End If
@@ -215,7 +217,7 @@ Public Class Category
                         ' The large image uses a 550 pixel limit, so 1100x800 becomes 550x400. An
                         ' existing file of the same name is kept.
                         If vNewWidth > 550 Then
-                            vNewHeigth = Val(FormatNumber((550 * vNewHeigth / vNewWidth), 0))
+                            vNewHeigth = Val(FormatNumber((550 * vNewHeigth / vNewWidth), 0, , , TriState.False))
                             vNewWidth = 550
                             If Not System.IO.File.Exists(vAppPath & "\Images\" & vMyImage) Then
                                 ResizeAndSaveImage(LCase(Extension), vAppPath & "\Images\" & vMyImage, Val(vNewWidth), Val(vNewHeigth))
@@ -342,9 +344,9 @@ Public Class Category
                     vCatCtrl = Trim(CategoryBindingSource.Current("CatCtrl"))
                 End If
 
-                ' Every row whose CatPath contains the current path is collected, and the current
-                ' row matches itself.
-                If InStr(1, vText, vCurPath) >= 1 Then
+                ' The current row and every row whose CatPath starts with the current path
+                ' followed by "->" are collected.
+                If vText = vCurPath Or InStr(1, vText, vCurPath & "->") = 1 Then
                     vDeleteArray(vXY) = vCatCtrl
                     vXY += 1
                 End If
@@ -455,7 +457,7 @@ Public Class Category
             Dim vTest As String
             ' This takes the last two characters of the path. A path ending in "->" belongs to a
             ' new row that was created under a parent.
-            vTest = Mid(Me.CatPathTextBox.Text, Len(Me.CatPathTextBox.Text) - 1, 2)
+            vTest = Strings.Right(Me.CatPathTextBox.Text, 2)
             ' The ID is captured now, because UpdateFullPath and the tree reload move the binding
             ' position.
             Dim vCatCtrl As Integer = Me.CatCtrlTextBox.Text
@@ -547,6 +549,7 @@ Public Class Category
             ' vCur is the last path segment: for "Shoes->Boots" the last "->" is found at 6, vX is
             ' 8 and vCur is "Boots".
             vX = (InStrRev(Me.CatPathTextBox.Text, "->", vL) + 2)
+            If vX = 2 Then vX = 1
             vCur = Mid(Me.CatPathTextBox.Text, vX, (vL - vX + 1))
 
             vY = Me.CatPathTextBox.Text
@@ -555,7 +558,7 @@ Public Class Category
             If Trim(vCur) = Trim(Me.CategoryTextBox.Text) Then Exit Sub
             vCatCtrl = Me.CatCtrlTextBox.Text
             vA = vY
-            vA = Replace(vA, vCur, Me.CategoryTextBox.Text)
+            vA = Mid(vY, 1, vX - 1) & Me.CategoryTextBox.Text
             ' An empty CatCtrl or the "Root" entry leaves every path unchanged.
             If Not vCatCtrl = "" And Not vCatCtrl = "Root" Then
                 Me.CategoryTextBox.Text = Me.CategoryTextBox.Text
@@ -632,7 +635,8 @@ Public Class Category
             ' "Shoes->Boots" becomes "Shoes->". GoSave later sees the trailing "->" and appends
             ' the new category's name. This must be read before AddNew, because the bound boxes
             ' show the new blank row afterwards.
-            vTempCatPath = Replace(Me.CatPathTextBox.Text, Me.CategoryTextBox.Text, "")
+            vTempCatPath = Me.CatPathTextBox.Text
+            If vTempCatPath.EndsWith(Me.CategoryTextBox.Text, StringComparison.Ordinal) Then vTempCatPath = Mid(vTempCatPath, 1, Len(vTempCatPath) - Len(Me.CategoryTextBox.Text))
             vTempTreeID = Me.TreeIDTextBox.Text
             Me.CategoryBindingNavigator.AddNewItem.PerformClick()
             Application.DoEvents()
@@ -699,7 +703,7 @@ Public Class Category
         Try
             With Me.ColorDialog1
                 .Color = Me.Label1.ForeColor
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 ' The chosen colour is stored as HTML text. The TextChanged handler below turns
                 ' that text back into the box's colour.
                 Me.BgColorTextBox.Text = RGB2HTMLColor(.Color.R, .Color.G, .Color.B)
@@ -723,7 +727,7 @@ Public Class Category
         Try
             With Me.ColorDialog1
                 .Color = Me.Label1.ForeColor
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 Me.BorderColorTextBox.Text = RGB2HTMLColor(.Color.R, .Color.G, .Color.B)
                 Me.BorderColorTextBox.BackColor = .Color
             End With
