@@ -77,7 +77,7 @@ Public Class CategoryExtra
                                 Dim CatFullPath As String = TreeView1.SelectedNode.FullPath
                                 ' The tree path starts with the root text "Menu". For example,
                                 ' "Menu->Shoes" is stored as "Category->Shoes".
-                                CatFullPath = Replace(CatFullPath, "Menu", "Category")
+                                CatFullPath = Replace(CatFullPath, "Menu", "Category", 1, 1)
                                 CatPathTextBox.Text = CatFullPath
                                 IDTextBox.Text = vNumberCatExtID
                                 ProductIDTextBox.Text = CurrentProduct
@@ -173,6 +173,7 @@ Public Class CategoryExtra
             Dim NodeCount1 As Integer = 0
             Dim NodeCount2 As Integer = 0
             Dim DoSearch As Boolean = True
+            Dim LastNodeCount As Integer = -1
 
             NodeCount2 = CategoryBindingSource.Count
             TreeView1.BeginUpdate()
@@ -215,10 +216,11 @@ Public Class CategoryExtra
                 NodeCount1 = TreeView1.GetNodeCount(True)
 
                 ' The node count includes the root, so a complete tree has one node more than
-                ' there are category rows. A rescan restarts while at least two rows are still
-                ' unplaced, so children whose parent came later in the sort order can attach on a
-                ' later pass.
-                If i = NodeCount2 And NodeCount1 < NodeCount2 Then
+                ' there are category rows. A rescan restarts while any row is still unplaced and
+                ' the previous pass added nodes, so children whose parent came later in the sort
+                ' order can attach on a later pass.
+                If i = NodeCount2 And NodeCount1 <= NodeCount2 And NodeCount1 <> LastNodeCount Then
+                    LastNodeCount = NodeCount1
                     DoSearch = False
                     CategoryBindingSource.MoveFirst()
                     ' After this, the MoveNext below and the loop's increment both step forward
