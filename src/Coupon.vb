@@ -52,7 +52,7 @@ Public Class Coupon
         GeneralInformation.NameTextBox.Text = Trim(NameTextBox.Text)
         ' The main form gets only the number, e.g. "10.00%" becomes "10.00" and "$5.00" becomes
         ' "5.00".
-        GeneralInformation.DiscountTextBox.Text = Replace(Replace(CouponTextBox.Text, "$", ""), "%", "")
+        GeneralInformation.DiscountTextBox.Text = Replace(Replace(Replace(CouponTextBox.Text, "R$", ""), "$", ""), "%", "")
         GeneralInformation.CodeTextBox.Text = Trim(CodeTextBox.Text)
 
         GeneralInformation.CheckOutCheckBox.Checked = CheckOutCheckBox.Checked
