@@ -7,8 +7,8 @@ Partial Public Class Create
     ''' <summary>
     ''' Writes the shop's mail script into the Out folder under the app path. PHP gets send_mail.php
     ''' as a straight copy of phpmail.dat; otherwise send_mail.asp is built from aspmail.dat with
-    ''' the server and domain filled in. Every exception is caught and nothing is reported, so a
-    ''' missing template or Out folder produces no file and no message.
+    ''' the server and domain filled in. Every exception is caught and its message is shown; a
+    ''' missing template produces no file and no message.
     ''' </summary>
     Public Sub SetSemdMail()
         Try
@@ -23,10 +23,11 @@ Partial Public Class Create
             End If
             ' A trailing slash is added first so that the InStr below always finds one, even for a
             ' bare domain. The cut then keeps only the host part.
-            If Mid(vAuxString, Len(vAuxString), 1) <> "/" Then
+            If Not vAuxString.EndsWith("/") Then
                 vAuxString = vAuxString & "/"
             End If
             vAuxString = Replace(LCase(vAuxString), "http://www.", "")
+            vAuxString = Replace(LCase(vAuxString), "http://", "")
             vAuxString = Replace(LCase(vAuxString), "www.", "")
             vAuxInt = InStr(1, LCase(vAuxString), "/") - 1
             vAuxString = Mid(vAuxString, 1, vAuxInt)
@@ -57,6 +58,7 @@ Partial Public Class Create
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -282,13 +284,12 @@ Partial Public Class Create
             AuxString += ".anythingSlider .back                   { background-position: -67px 0; left: -20px; }" & vbCrLf
             AuxString += ".anythingSlider .forward:hover          { background-position: 0 -200px; }" & vbCrLf
             AuxString += ".anythingSlider .back:hover             { background-position: -67px -200px; }" & vbCrLf
-            ' FlashHeight must be purely numeric here. This subtraction converts the whole string,
-            ' whereas Val above reads only its leading digits.
-            AuxString += "#thumbNav                               { position: relative; top: " & vFlashHeight - 25 & "px; text-align: center; }" & vbCrLf
+            ' As above, Val reads only the leading digits of FlashHeight for this subtraction.
+            AuxString += "#thumbNav                               { position: relative; top: " & Val(vFlashHeight) - 25 & "px; text-align: center; }" & vbCrLf
             AuxString += "#thumbNav a                             { color: black; font: 11px/18px Georgia, Serif; display: inline-block; padding: 2px 8px; height: 18px; margin: 0 5px 0 0; background: #c58b04 url(cellshade.png) repeat-x; text-align: center; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
             AuxString += "#thumbNav a:hover                       { background-image: none; }" & vbCrLf
             AuxString += "#thumbNav a.cur                         { background: #e0a213; }" & vbCrLf
-            AuxString += "#start-stop                             { background: green; background-image: url(cellshade.png); background-repeat: repeat-x; color: white; padding: 2px 5px; width: 40px; text-align: center; position: absolute; right: 45px; top: " & vFlashHeight - 25 & "px; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
+            AuxString += "#start-stop                             { background: green; background-image: url(cellshade.png); background-repeat: repeat-x; color: white; padding: 2px 5px; width: 40px; text-align: center; position: absolute; right: 45px; top: " & Val(vFlashHeight) - 25 & "px; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
             AuxString += "#start-stop.playing                     { background-color: red; }" & vbCrLf
             AuxString += "#start-stop:hover                       { background-image: none; }" & vbCrLf
             AuxString += ".anythingSlider .wrapper ul ul          { position: static; margin: 0; background: none; overflow: visible; width: auto; border: 0; }" & vbCrLf
@@ -309,11 +310,11 @@ Partial Public Class Create
             AuxString += ".anythingSlider .back                   { background-position: -67px 0; left: -20px; }" & vbCrLf
             AuxString += ".anythingSlider .forward:hover          { background-position: 0 -200px; }" & vbCrLf
             AuxString += ".anythingSlider .back:hover             { background-position: -67px -200px; }" & vbCrLf
-            AuxString += "#thumbNav                               { position: relative; top: " & vFlashHeight - 25 & "px; text-align: center; }" & vbCrLf
+            AuxString += "#thumbNav                               { position: relative; top: " & Val(vFlashHeight) - 25 & "px; text-align: center; }" & vbCrLf
             AuxString += "#thumbNav a                             { color: black; font: 11px/18px Georgia, Serif; display: inline-block; padding: 2px 8px; height: 18px; margin: 0 5px 0 0; background: #c58b04 url(cellshade.png) repeat-x; text-align: center; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
             AuxString += "#thumbNav a:hover                       { background-image: none; }" & vbCrLf
             AuxString += "#thumbNav a.cur                         { background: #e0a213; }" & vbCrLf
-            AuxString += "#start-stop                             { background: green; background-image: url(cellshade.png); background-repeat: repeat-x; color: white; padding: 2px 5px; width: 40px; text-align: center; position: absolute; right: 45px; top: " & vFlashHeight - 25 & "px; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
+            AuxString += "#start-stop                             { background: green; background-image: url(cellshade.png); background-repeat: repeat-x; color: white; padding: 2px 5px; width: 40px; text-align: center; position: absolute; right: 45px; top: " & Val(vFlashHeight) - 25 & "px; -moz-border-radius-bottomleft: 5px; -moz-border-radius-bottomright: 5px; -webkit-border-bottom-right-radius: 5px; -webkit-border-bottom-left-radius: 5px; }" & vbCrLf
             AuxString += "#start-stop.playing                     { background-color: red; }" & vbCrLf
             AuxString += "#start-stop:hover                       { background-image: none; }" & vbCrLf
             AuxString += ".anythingSlider .wrapper ul ul          { position: static; margin: 0; background: none; overflow: visible; width: auto; border: 0; }" & vbCrLf
