@@ -256,7 +256,7 @@ Partial Public Class Create
             End If
             ' Adds a trailing "/" when missing, so 251 joins "index1.html" without a doubled or
             ' missing slash.
-            If Not Mid(DomainName, Len(DomainName), 1) = "/" Then
+            If Not DomainName.EndsWith("/") Then
                 DomainName = DomainName & "/"
             End If
             ' Example: DomainName "shop/" and a saved value "ok" give "shop/index1.html?ok&1". The
@@ -433,9 +433,11 @@ Partial Public Class Create
                 iniByte = 0
                 HouLen = 0
                 iniByte = InStr(1, LCase(Info), "action='http")
-                CC = Mid(Info, iniByte + 8, Len(Info) - iniByte)
-                HouLen = InStr(1, LCase(CC), "'") - 1
-                UseInventory = Mid(CC, 1, HouLen)
+                If iniByte > 0 Then
+                    CC = Mid(Info, iniByte + 8, Len(Info) - iniByte)
+                    HouLen = InStr(1, LCase(CC), "'") - 1
+                End If
+                If HouLen > 0 Then UseInventory = Mid(CC, 1, HouLen)
                 If AddOnScriptType = "PHP Script" Then
                     Info = Replace(Info, UseInventory, "send_order.php")
                 Else
@@ -842,7 +844,7 @@ Partial Public Class Create
             ' page agree.
             If Val(vSendType) = 3 Or Val(vSendType) = 4 Then vPayType = "v" & vPayType '4.9.0
 
-            Dim SetPayment As String = ""
+            Dim SetPayment As String = vbCrLf & "<script language=javascript>" & vbCrLf & "function PayPalDirect()" & vbCrLf & "{" & vbCrLf & "}" & vbCrLf & "</Script>" & vbCrLf
             ' The list is uppercased, and PAYPAL is put first when PayPal is on and missing.
             ' Example: "visa^check" becomes "PAYPAL^VISA^CHECK".
             If Payment <> "" Then
@@ -885,7 +887,7 @@ Partial Public Class Create
             End If
             ' A PayPal-only basket (type "3", pay options off) always ends with a select holding
             ' only PAYPAL. This overrides whatever was built above, even an empty list. SetPayment
-            ' holds the empty PayPalDirect stub only when Payment was not empty.
+            ' holds at least the empty PayPalDirect stub, so the PayPal button can call it.
             If Not vEnablePayOptions And CheckoutType = "3" Then
                 Payment = SetPayment & "<select name='" & vPayType & "' size='1'><option></option><option value='PAYPAL'>PAYPAL</option></select>"
             End If

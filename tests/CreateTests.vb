@@ -80,6 +80,14 @@ Public Class CreateTests
             Assert.Contains("<loc>http://127.0.0.1/shop/" & Path.GetFileName(vPage) & "</loc>", vSiteMap)
         Next
         Assert.Equal("Inv1=5; Inv2=7; Inv3=9;", Out(vFolder, "InvData.txt"))
+        ' A shop with no domain name yet gets the same checkout page, with no message.
+        File.Delete(Path.Combine(vFolder, "Out", "checkout.html"))
+        OnUi(Sub()
+                 Create.GeneralBindingSource.Current("DomainName") = DBNull.Value
+                 Create.ButtonStart.PerformClick()
+             End Sub)
+        Assert.Empty(Messages)
+        Assert.Contains("<option value='VISA'>VISA</option>", Out(vFolder, "checkout.html"))
     End Sub
 
     ''' <summary>Tools > Inventory Control > Download reads the stock back from the site Create wrote (served over HTTP at the shop's address).</summary>
