@@ -23,11 +23,14 @@ Partial Public Class Create
         DiscountsBindingSource.Filter = "Type='Coupon' And CheckOut='True'"
         DiscountsBindingSource.MoveFirst()
         For I As Integer = 0 To DiscountsBindingSource.Count - 1
-            ' A DBNull field keeps the value read for the previous row, since these locals are not
-            ' reset per iteration.
+            ' A DBNull Name or CheckOut keeps the value read for the previous row; Code and Discount
+            ' are reset per iteration, and an empty Discount counts as 0.
+            vPromotionCode = ""
+            vPercent = ""
             If Not IsDBNull(DiscountsBindingSource.Current("Name")) Then vDescription = DiscountsBindingSource.Current("Name")
             If Not IsDBNull(DiscountsBindingSource.Current("Code")) Then vPromotionCode = DiscountsBindingSource.Current("Code")
             If Not IsDBNull(DiscountsBindingSource.Current("Discount")) Then vPercent = DiscountsBindingSource.Current("Discount")
+            If vPercent.Trim() = "" Then vPercent = "0"
             If Not IsDBNull(DiscountsBindingSource.Current("CheckOut")) Then vCheckOut = DiscountsBindingSource.Current("CheckOut")
             vCouponCheckOut = vPercent
             ' For a percent coupon with Discount 10 this emits "(parent.total_price * 10) / 100";
