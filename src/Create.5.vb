@@ -64,7 +64,7 @@ Partial Public Class Create
             Dim vBanner As String = ""
             If Not IsDBNull(GeneralBindingSource.Current("DomainName")) Then vDomain = GeneralBindingSource.Current("DomainName")
             ' The trailing slash marks the end of the subfolder path taken below.
-            If Mid$(vDomain, Len(vDomain), 1) <> "/" Then vDomain &= "/"
+            If Not vDomain.EndsWith("/") Then vDomain &= "/"
             If vDomain = "http://" Then Exit Sub
             Try
                 Dim vP As Integer
@@ -81,6 +81,7 @@ Partial Public Class Create
             AuxRichText.Text = vSource
             AuxRichText.SaveFile(vAppPath & "\Out\send_order.asp", RichTextBoxStreamType.PlainText)
         Catch ex As Exception
+            If Not vCancel Then MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
