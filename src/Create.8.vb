@@ -190,7 +190,7 @@ Partial Public Class Create
             If Trim(vCoupon9) <> "No Coupon" And Trim(vCoupon9) <> "" Then
                 Me.DiscountsBindingSource.Filter = "ID='" & Replace(vCoupon9, "'", "''") & "'"
             End If
-            If Me.DiscountsBindingSource.Count > 0 And (Trim(vCoupon) <> "No Coupon" Or Trim(vCoupon9) <> "No Coupon") Then
+            If Me.DiscountsBindingSource.Count > 0 And ((Trim(vCoupon) <> "No Coupon" And Trim(vCoupon) <> "") Or (Trim(vCoupon9) <> "No Coupon" And Trim(vCoupon9) <> "")) Then
                 If Not IsDBNull(Me.DiscountsBindingSource.Current("Discount")) Then
                     CouponDisc = Me.DiscountsBindingSource.Current("Discount")
                 End If
@@ -405,7 +405,11 @@ Partial Public Class Create
                     End If
                 End If
             Else
-                vCall = "Price" & vProductID & "(frm" & vProductID & ");parent.order"
+                If EnableInventory Then
+                    vCall = "Price" & vProductID & "(frm" & vProductID & ");parent.add_order"
+                Else
+                    vCall = "Price" & vProductID & "(frm" & vProductID & ");parent.order"
+                End If
             End If
             ' A download file is shown as [file] after the name. Brackets already in the name
             ' become parentheses, so only the file name is in square brackets.

@@ -56,7 +56,7 @@ Public Class CreateTests
         Next
         Assert.Equal(8, Query("SELECT * FROM ExPages").Rows.Count)
         Dim vWrench As String = Out(vFolder, "3.html")
-        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.order", "Produtos Relacionados", "1.html"}
+        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.add_order", "Produtos Relacionados", "1.html"}
             Assert.Contains(vText, vWrench)
         Next
         ' The price list shows the hammer at the price its own page shows: 12.50 and the category's 10 %.
