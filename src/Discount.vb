@@ -53,7 +53,7 @@ Public Class Discount
         End If
 
         GeneralInformation.NameTextBox.Text = Trim(NameTextBox.Text)
-        GeneralInformation.DiscountTextBox.Text = Replace(Replace(DiscountTextBox.Text, "$", ""), "%", "")
+        GeneralInformation.DiscountTextBox.Text = Replace(Replace(Replace(DiscountTextBox.Text, "R$", ""), "$", ""), "%", "")
         ' Val reads leading digits only, so " 12 " saves as 12. An empty field never reaches here
         ' because ValField rejects it.
         GeneralInformation.QtyTextBox.Text = Val(Trim(QtyTextBox.Text))
@@ -169,6 +169,7 @@ Public Class Discount
         DiscountTextBox.Text = Replace(DiscountTextBox.Text, "R$", "")
         DiscountTextBox.Text = Replace(DiscountTextBox.Text, "$", "")
         DiscountTextBox.Text = Replace(DiscountTextBox.Text, "%", "")
+        If Not IsNumeric(Trim(DiscountTextBox.Text)) Then Exit Sub
         ' Both the English and Portuguese type labels are matched. With the % type, "12.5" becomes
         ' "12.50%". If neither label matches, the text is left unformatted.
         If GeneralInformation.DiscountTypeTextBox.Text = "Use $ Discount" Or GeneralInformation.DiscountTypeTextBox.Text = "Use $ Desconto" Then
