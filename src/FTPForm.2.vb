@@ -175,7 +175,7 @@ Partial Public Class FTPForm
                 End If
             Next
 
-            If _ftp.CurrentDirectory <> String.Empty AndAlso Not cmboRemotePath.Items.Contains("/" & _ftp.CurrentDirectory) Then
+            If _ftp.CurrentDirectory <> String.Empty AndAlso Not cmboRemotePath.Items.Contains(_ftp.CurrentDirectory) Then
                 cmboRemotePath.Items.Add(_ftp.CurrentDirectory)
             End If
 
