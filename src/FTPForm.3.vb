@@ -34,6 +34,12 @@ Partial Public Class FTPForm
                 End Try
             End If
         Else
+            Try
+                IO.Directory.GetFileSystemEntries(CurrentLocalDirectory & dirName & "\")
+            Catch ex As UnauthorizedAccessException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            End Try
             ' "C:\a\" plus "b" gives "C:\a\b\", keeping the trailing separator.
             CurrentLocalDirectory = CurrentLocalDirectory & dirName & "\"
         End If
@@ -148,6 +154,7 @@ Partial Public Class FTPForm
 
             Dim proxy As WebProxy
             proxy = getProxyFromGUI()
+            _ftp.Proxy = proxy
 
 
             ' The second session is opened only for express upload. It is connected first, and if
@@ -167,6 +174,7 @@ Partial Public Class FTPForm
 
                 Dim _proxy As WebProxy
                 _proxy = getProxyFromGUI()
+                _ftp2.Proxy = _proxy
 
 
                 Try
@@ -177,6 +185,7 @@ Partial Public Class FTPForm
                     Else
                         MsgBox("FTP cannot connect to the internet", MsgBoxStyle.Information)
                     End If
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End Try
 
@@ -188,11 +197,13 @@ Partial Public Class FTPForm
                 _ftp.Connect()
 
             Catch ex As Exception
+                If chkExpressUpload.Checked Then _ftp2.Disconnect()
                 If ModuleSCS.vLanguage = "Portuguese" Then
                     MsgBox("FTP não pode se conectar à internet", MsgBoxStyle.Information)
                 Else
                     MsgBox("FTP cannot connect to the internet", MsgBoxStyle.Information)
                 End If
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End Try
 
@@ -230,8 +241,8 @@ Partial Public Class FTPForm
                 _c = _ftp.DirectoryExists("mainwebsite_html")
 
                 If Trim(_mainDirectory) <> "" Then
-                    If _a = True Then _mainDirectory = "public_html/" & _mainDirectory
-                    If _b = True Then _mainDirectory = "htdocs/" & _mainDirectory
+                    If _a = True AndAlso Not _b AndAlso Not _c Then _mainDirectory = "public_html/" & _mainDirectory
+                    If _b = True AndAlso Not _c Then _mainDirectory = "htdocs/" & _mainDirectory
                     If _c = True Then _mainDirectory = "mainwebsite_html/" & _mainDirectory
 
                 Else
@@ -343,10 +354,11 @@ Partial Public Class FTPForm
 
                                 End If
 
-                                ' Whichever answer is given, the whole batch ends here. Later
-                                ' selected items are not uploaded, and no refresh or completion
-                                ' message follows.
-                                Exit Sub
+                                ' Whichever answer is given, this item is done and the batch
+                                ' moves on to the next selected item.
+                                i += 1
+                                ProgressTransfer.Value = i
+                                Continue While
 
                             End If
 
@@ -387,26 +399,32 @@ Partial Public Class FTPForm
                         AddHandler _ftp.FileProgressEvent, AddressOf prog.ftp_ProgressEvent
                         AddHandler _ftp.TransferCompleteEvent, AddressOf prog.ftp_TransferCompleteEvent
 
-                        ' Pattern and regex read only txtFilter. Size and date read both boxes as
-                        ' a range. Integer.Parse, Date.Parse and New Regex throw on text they
-                        ' cannot read.
-                        If optNormal.Checked Then
-                            'current directory
-                            _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text)
-                        ElseIf optPattern.Checked Then
-                            _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, txtFilter.Text)
-                        ElseIf optRegex.Checked Then
-                            _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, New Regex(txtFilter.Text))
-                        ElseIf optSize.Checked Then
-                            _ftp.UploadDirectoryAsync(listLocal.SelectedItems(i).Text, CurrentLocalDirectory & listLocal.SelectedItems(i).Text, True, Integer.Parse(txtFilter.Text), Integer.Parse(txtFilter2.Text))
-                        ElseIf optDate.Checked Then
-                            _ftp.UploadDirectoryAsync(listLocal.SelectedItems(i).Text, CurrentLocalDirectory & listLocal.SelectedItems(i).Text, True, Date.Parse(txtFilter.Text), Date.Parse(txtFilter2.Text))
-                        End If
+                        Try
+                            ' Pattern and regex read only txtFilter. Size and date read both boxes as
+                            ' a range. Integer.Parse, Date.Parse and New Regex throw on text they
+                            ' cannot read.
+                            If optNormal.Checked Then
+                                'current directory
+                                _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text)
+                            ElseIf optPattern.Checked Then
+                                _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, txtFilter.Text)
+                            ElseIf optRegex.Checked Then
+                                _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, New Regex(txtFilter.Text))
+                            ElseIf optSize.Checked Then
+                                _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, Integer.Parse(txtFilter.Text), Integer.Parse(txtFilter2.Text))
+                            ElseIf optDate.Checked Then
+                                _ftp.UploadDirectoryAsync(CurrentLocalDirectory & listLocal.SelectedItems(i).Text, listLocal.SelectedItems(i).Text, True, Date.Parse(txtFilter.Text), Date.Parse(txtFilter2.Text))
+                            End If
 
-                        prog.ShowDialog()
+                            prog.ShowDialog()
 
-                        RemoveHandler _ftp.FileProgressEvent, AddressOf prog.ftp_ProgressEvent
-                        RemoveHandler _ftp.TransferCompleteEvent, AddressOf prog.ftp_TransferCompleteEvent
+                        Catch ex As Exception
+                            MessageBox.Show(ex.Message)
+                            Exit Sub
+                        Finally
+                            RemoveHandler _ftp.FileProgressEvent, AddressOf prog.ftp_ProgressEvent
+                            RemoveHandler _ftp.TransferCompleteEvent, AddressOf prog.ftp_TransferCompleteEvent
+                        End Try
 
                         Application.DoEvents()
 

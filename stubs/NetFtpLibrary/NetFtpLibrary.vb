@@ -68,6 +68,8 @@ Namespace Global.KellermanSoftware.NetFtpLibrary
         Public Property UsePassive As Boolean = True
         Public Property OverwriteFiles As Boolean = True
         Public Property OverwriteReadOnlyFiles As Boolean
+        ''' <summary>An HTTP proxy with an address carries the session (HTTP CONNECT); one without is not used.</summary>
+        Public Property Proxy As Net.WebProxy
 
         Private _client As FluentFTP.AsyncFtpClient
         Private _root As String = ""   ' the login folder on the server, without a trailing "/"
@@ -159,7 +161,14 @@ Namespace Global.KellermanSoftware.NetFtpLibrary
         Private Async Function Client(ByVal forceNew As Boolean) As Task(Of FluentFTP.AsyncFtpClient)
             If Not forceNew AndAlso _client IsNot Nothing AndAlso _client.IsConnected Then Return _client
             Drop()
-            Dim c As New FluentFTP.AsyncFtpClient(HostAddress, UserName, Password, Port)
+            Dim c As FluentFTP.AsyncFtpClient
+            If Proxy Is Nothing OrElse Proxy.Address Is Nothing Then
+                c = New FluentFTP.AsyncFtpClient(HostAddress, UserName, Password, Port)
+            Else
+                c = New FluentFTP.Proxy.AsyncProxy.AsyncFtpClientHttp11Proxy(New FluentFTP.FtpProxyProfile With {
+                    .ProxyHost = Proxy.Address.Host, .ProxyPort = Proxy.Address.Port, .ProxyCredentials = Proxy.Credentials,
+                    .FtpHost = HostAddress, .FtpPort = Port, .FtpCredentials = New Net.NetworkCredential(UserName, Password)})
+            End If
             c.Config.ConnectTimeout = Timeout
             c.Config.ReadTimeout = Timeout
             c.Config.DataConnectionConnectTimeout = Timeout
@@ -395,14 +404,7 @@ Namespace Global.KellermanSoftware.NetFtpLibrary
             UploadFiltered(localFolder, remoteFolder, New Filter(recursive, Function(i) i.Modified >= fromDate AndAlso i.Modified <= toDate))
         End Sub
 
-        ' FTPForm passes the size and date forms with the local and remote folders swapped; the existing
-        ' local folder is taken as the local one.
         Private Sub UploadFiltered(ByVal localFolder As String, ByVal remoteFolder As String, ByVal rule As Filter)
-            If Not IO.Directory.Exists(Local(localFolder)) AndAlso IO.Directory.Exists(Local(remoteFolder)) Then
-                Dim s As String = localFolder
-                localFolder = remoteFolder
-                remoteFolder = s
-            End If
             Start(False, Function(c, t) c.UploadDirectory(Local(localFolder), Remote(remoteFolder), FluentFTP.FtpFolderSyncMode.Update, RemoteExists(), FluentFTP.FtpVerify.None, Rules(rule), Me, t))
         End Sub
 
