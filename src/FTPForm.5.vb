@@ -252,7 +252,7 @@ Partial Public Class FTPForm
             Application.DoEvents()
             btnDownload_Click(sender, e)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -342,7 +342,7 @@ Partial Public Class FTPForm
             btnLocalRefresh_Click(sender, e)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
