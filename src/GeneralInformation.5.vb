@@ -14,6 +14,7 @@ Partial Public Class GeneralInformation
         Locations.BringToFront()
         ' Columns are set after Show, so the form's first Load runs before them. The grid needs at
         ' least ten columns; a missing index throws.
+        Locations.LocationsDataGridView.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Locations.LocationsDataGridView.Columns(1).Width = 200
         Locations.LocationsDataGridView.Columns(2).Visible = True
         Locations.LocationsDataGridView.Columns(3).Visible = True
