@@ -25,12 +25,13 @@ Partial Public Class GeneralInformation
         Sh0TableBoxTextBox.Text = Sh0TableBoxTextBoxP.Text
         ' Lets pending window messages run before the field is reformatted.
         Application.DoEvents()
+        ' Empty or non-numeric text is left bare.
+        If Not IsNumeric(Trim(Sh0TableBoxTextBoxP.Text)) Then Exit Sub
         ' The mode is read from RangeCostLabel, so these strings must match the ones
         ' ShRange1_Click writes; any other label leaves the field bare.
         If RangeCostLabel.Text = "Cost $" Then
             ' FormatCurrency uses the current culture's symbol and grouping, e.g. "1234.5" shows
-            ' as "$1,234.50" under en-US, while only "$" is stripped on the way back. Empty or
-            ' non-numeric text throws InvalidCastException.
+            ' as "$1,234.50" under en-US, while only "$" is stripped on the way back.
             Sh0TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh0TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
             ' Two decimals plus a literal "%", e.g. "12.5" shows as "12.50%"; the value is not
@@ -54,6 +55,7 @@ Partial Public Class GeneralInformation
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "$", "")
         Sh1TableBoxTextBoxP.Text = Replace(Sh1TableBoxTextBoxP.Text, "%", "")
         Sh1TableBoxTextBox.Text = Sh1TableBoxTextBoxP.Text
+        If Not IsNumeric(Trim(Sh1TableBoxTextBoxP.Text)) Then Exit Sub
         If RangeCostLabel.Text = "Cost $" Then
             Sh1TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh1TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
@@ -76,6 +78,7 @@ Partial Public Class GeneralInformation
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "$", "")
         Sh2TableBoxTextBoxP.Text = Replace(Sh2TableBoxTextBoxP.Text, "%", "")
         Sh2TableBoxTextBox.Text = Sh2TableBoxTextBoxP.Text
+        If Not IsNumeric(Trim(Sh2TableBoxTextBoxP.Text)) Then Exit Sub
         If RangeCostLabel.Text = "Cost $" Then
             Sh2TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh2TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
@@ -98,6 +101,7 @@ Partial Public Class GeneralInformation
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "$", "")
         Sh3TableBoxTextBoxP.Text = Replace(Sh3TableBoxTextBoxP.Text, "%", "")
         Sh3TableBoxTextBox.Text = Sh3TableBoxTextBoxP.Text
+        If Not IsNumeric(Trim(Sh3TableBoxTextBoxP.Text)) Then Exit Sub
         If RangeCostLabel.Text = "Cost $" Then
             Sh3TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh3TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
@@ -120,6 +124,7 @@ Partial Public Class GeneralInformation
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "$", "")
         Sh4TableBoxTextBoxP.Text = Replace(Sh4TableBoxTextBoxP.Text, "%", "")
         Sh4TableBoxTextBox.Text = Sh4TableBoxTextBoxP.Text
+        If Not IsNumeric(Trim(Sh4TableBoxTextBoxP.Text)) Then Exit Sub
         If RangeCostLabel.Text = "Cost $" Then
             Sh4TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh4TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
@@ -142,6 +147,7 @@ Partial Public Class GeneralInformation
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "$", "")
         Sh5TableBoxTextBoxP.Text = Replace(Sh5TableBoxTextBoxP.Text, "%", "")
         Sh5TableBoxTextBox.Text = Sh5TableBoxTextBoxP.Text
+        If Not IsNumeric(Trim(Sh5TableBoxTextBoxP.Text)) Then Exit Sub
         If RangeCostLabel.Text = "Cost $" Then
             Sh5TableBoxTextBoxP.Text = FormatCurrency(Trim(Sh5TableBoxTextBoxP.Text), 2)
         ElseIf RangeCostLabel.Text = "Cost %" Then
