@@ -169,25 +169,25 @@ Partial Public Class GeneralInformation
         If Val(Replace(Sh6TableBoxTextBox.Text, "$", "")) <= 0 Then
             Sh6TableBoxTextBox.Text = 1
         End If
-        ShTableStart1.Text = FormatCurrency(Val(Replace(Sh6TableBoxTextBox.Text, "$", "")) + 0.01)
+        ShTableStart1.Text = FormatCurrency(Val(Replace(Sh6TableBoxTextBox.Text, "$", "")) + 0.01, GroupDigits:=TriState.False)
         If Val(Replace(Sh7TableBoxTextBox.Text, "$", "")) <= Val(Replace(ShTableStart1.Text, "$", "")) Then
-            Sh7TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart1.Text, "$", "")) + 0.99)
+            Sh7TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart1.Text, "$", "")) + 0.99, GroupDigits:=TriState.False)
         End If
         ' Each step reads the end value the step before may just have corrected, so these steps
         ' must stay in this order from top to bottom.
-        ShTableStart2.Text = FormatCurrency(Val(Replace(Sh7TableBoxTextBox.Text, "$", "")) + 0.01)
+        ShTableStart2.Text = FormatCurrency(Val(Replace(Sh7TableBoxTextBox.Text, "$", "")) + 0.01, GroupDigits:=TriState.False)
         If Val(Replace(Sh8TableBoxTextBox.Text, "$", "")) <= Val(Replace(ShTableStart2.Text, "$", "")) Then
-            Sh8TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart2.Text, "$", "")) + 0.99)
+            Sh8TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart2.Text, "$", "")) + 0.99, GroupDigits:=TriState.False)
         End If
-        ShTableStart3.Text = FormatCurrency(Val(Replace(Sh8TableBoxTextBox.Text, "$", "")) + 0.01)
+        ShTableStart3.Text = FormatCurrency(Val(Replace(Sh8TableBoxTextBox.Text, "$", "")) + 0.01, GroupDigits:=TriState.False)
         If Val(Replace(Sh9TableBoxTextBox.Text, "$", "")) <= Val(Replace(ShTableStart3.Text, "$", "")) Then
-            Sh9TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart3.Text, "$", "")) + 0.99)
+            Sh9TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart3.Text, "$", "")) + 0.99, GroupDigits:=TriState.False)
         End If
-        ShTableStart4.Text = FormatCurrency(Val(Replace(Sh9TableBoxTextBox.Text, "$", "")) + 0.01)
+        ShTableStart4.Text = FormatCurrency(Val(Replace(Sh9TableBoxTextBox.Text, "$", "")) + 0.01, GroupDigits:=TriState.False)
         If Val(Replace(Sh10TableBoxTextBox.Text, "$", "")) <= Val(Replace(ShTableStart4.Text, "$", "")) Then
-            Sh10TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart4.Text, "$", "")) + 0.99)
+            Sh10TableBoxTextBox.Text = FormatCurrency(Val(Replace(ShTableStart4.Text, "$", "")) + 0.99, GroupDigits:=TriState.False)
         End If
-        ShTableStart5.Text = FormatCurrency(Val(Replace(Sh10TableBoxTextBox.Text, "$", "")) + 0.01)
+        ShTableStart5.Text = FormatCurrency(Val(Replace(Sh10TableBoxTextBox.Text, "$", "")) + 0.01, GroupDigits:=TriState.False)
 
     End Sub
 #End Region
@@ -287,8 +287,8 @@ Partial Public Class GeneralInformation
                         ' Two carets in a row add an empty entry. An option that itself contains
                         ' "^" comes back as two entries.
                         vValue = Mid(mString, 1, mPos - 1)
-                        ' Only up to 500 characters of the remaining text are kept on each pass.
-                        mString = Mid(mString, mPos + 1, 500)
+                        ' All of the remaining text is kept for the next pass.
+                        mString = Mid(mString, mPos + 1)
                         mPosX = mPosX + 1
                     End If
 
@@ -321,7 +321,7 @@ Partial Public Class GeneralInformation
             Next
             txtPayment.Text = mString
             If c < 1 Then
-                OptionsList.SelectedIndex = 1
+                If OptionsList.Items.Count > 0 Then OptionsList.SelectedIndex = 0
             Else
                 OptionsList.SelectedIndex = c
             End If

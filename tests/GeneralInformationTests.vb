@@ -152,16 +152,19 @@ Public Class GeneralInformationTests
                  Settings.ButtonApply.PerformClick()
                  ' By range table: each range starts a cent above the end of the one before.
                  Settings.ComboBoxShipping.SelectedIndex = 1
-                 Settings.Sh6TableBoxTextBox.Text = "50"
+                 Settings.Sh6TableBoxTextBox.Text = "1000"
                  Settings.ValidateChildren()
                  Settings.Sh0TableBoxTextBoxP.Text = "7"
                  Raise(Settings.Sh0TableBoxTextBoxP, "LostFocus")
-                 vRanges = Settings.ShTableStart1.Text & " " & Settings.Sh7TableBoxTextBox.Text & " " & Settings.Sh0TableBoxTextBoxP.Text
+                 ' An emptied cost is left empty.
+                 Settings.Sh1TableBoxTextBoxP.Text = ""
+                 Raise(Settings.Sh1TableBoxTextBoxP, "LostFocus")
+                 vRanges = Settings.ShTableStart1.Text & " " & Settings.Sh7TableBoxTextBox.Text & " " & Settings.Sh0TableBoxTextBoxP.Text & " [" & Settings.Sh1TableBoxTextBoxP.Text & "]"
                  Settings.ButtonOK.PerformClick()
              End Sub)
         Assert.Equal({"0C", "3R", "1W", "2W", "True False"}, vModes.ToArray())
-        Assert.Equal("$50.01 $51.00 $7.00", vRanges)
-        Assert.Equal({"3", "1", "Express", "5", "100", "2.5", "50", "51", "7"},
+        Assert.Equal("$1000.01 $1001.00 $7.00 []", vRanges)
+        Assert.Equal({"3", "1", "Express", "5", "100", "2.5", "1000", "1001", "7"},
                      Values("SELECT TypeShipping, Enable2Method, Method2Name, Min1Method, Free1Method, HandlingFee, Sh6TableBox, Sh7TableBox, Sh0TableBox FROM Shipping"))
     End Sub
 
