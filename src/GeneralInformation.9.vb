@@ -82,7 +82,7 @@ Partial Public Class GeneralInformation
         ChangeDiscountType()
         ' Both the English and the Portuguese list texts are matched. The coupon view hides column
         ' 3 and shows column 4, and the discount view does the reverse.
-        If Trim(ComboBoxSort.Text) = "Coupons" Or Trim(ComboBoxSort.Text) = "Coupons" Then
+        If Trim(ComboBoxSort.Text) = "Coupons" Or Trim(ComboBoxSort.Text) = "Cupons" Then
             DiscountsDataGridView.Columns(1).Width = 200
             DiscountsDataGridView.Columns(3).Visible = False
             DiscountsDataGridView.Columns(4).Visible = True
