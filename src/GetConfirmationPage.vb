@@ -170,6 +170,7 @@ Public Class GetConfirmationPage
         ' The caption holds the state. The first click swaps the type box for the page list. The
         ' second click applies the selected page.
         If SelectOK.Text = "Insert" Then 'Select Button
+            If Me.ExPagesBindingSource.Current Is Nothing Then Exit Sub
             vURL = ""
 
             ' A page with no URL clears the target field.
