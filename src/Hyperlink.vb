@@ -18,7 +18,7 @@ Public Class Hyperlink
 
 
     Private Sub TextBoxURL_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles URLTextBox.LostFocus
-        If InStr(LCase(Me.URLTextBox.Text), "http://") = 0 Then
+        If InStr(LCase(Me.URLTextBox.Text), "http://") = 0 And InStr(LCase(Me.URLTextBox.Text), "https://") = 0 Then
             Me.URLTextBox.Text = Trim("http://" & Me.URLTextBox.Text)
         End If
     End Sub
@@ -59,8 +59,8 @@ Public Class Hyperlink
 
     End Sub
     Private Sub Hyperlink_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' SitePages marks a freshly added row with "True"; every close of this dialog, OK
-        ' included, then deletes the last row and clears that mark.
+        ' SitePages marks a freshly added row with "True"; closing this dialog before Apply
+        ' or OK has saved it deletes the last row and clears that mark.
         If SitePages.TextBoxNew.Text = "True" Then
             SitePages.ExPagesBindingSource.MoveLast()
             SitePages.ExPagesBindingNavigator.DeleteItem.PerformClick()
