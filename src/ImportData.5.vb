@@ -28,11 +28,11 @@ Partial Public Class ImportData
 
             For Q_Col As Integer = 0 To Q_BindingSource.Count - 1
 
-                ' Dim inside a loop is not re-initialised on each pass. These three keep the
-                ' previous row's value when their field is null, while the strings below are reset
-                ' to "" by their initialisers.
+                ' Dim inside a loop is not re-initialised on each pass. Q_ID and Q_Position keep the
+                ' previous row's value when their field is null, while Q_Key and the strings below
+                ' are reset by their initialisers.
                 Dim Q_ID As Long
-                Dim Q_Key As Long
+                Dim Q_Key As Long = 0
                 Dim Q_Position As Long
                 Dim Q_KeyName As String = ""
                 Dim Q_OptName As String = ""
