@@ -64,8 +64,8 @@ Public Class ListBoxMonitor
     End Sub
 
     ''' <summary>
-    ''' Skipped while undo or redo runs, because RestoreSelected raises this event for each change
-    ''' it makes.
+    ''' No command is recorded while undo or redo runs, because RestoreSelected raises this event for
+    ''' each change it makes; the stored selection of the focused list box is kept current instead.
     ''' </summary>
     Private Sub Control_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
         If Not isPerformingUndoRedo Then
@@ -79,6 +79,8 @@ Public Class ListBoxMonitor
                 ' immediately preceding selection rather than the one at Enter.
                 Data = NewData
             End If
+        ElseIf DirectCast(sender, Control).Focused Then
+            Data = GetSelected(sender)
         End If
     End Sub
 
