@@ -37,11 +37,11 @@ Public Class Locations
       ' Columns 2 to 6 are Met 1 to Met 5 in designer order. Their "C2" currency format is
       ' replaced only when the shipping choice index is 3. The % in the format multiplies the
       ' shown value by 100.
-      Me.LocationsDataGridView.Columns(2).DefaultCellStyle.Format = "0:00%"
-      Me.LocationsDataGridView.Columns(3).DefaultCellStyle.Format = "0:00%"
-      Me.LocationsDataGridView.Columns(4).DefaultCellStyle.Format = "0:00%"
-      Me.LocationsDataGridView.Columns(5).DefaultCellStyle.Format = "0:00%"
-      Me.LocationsDataGridView.Columns(6).DefaultCellStyle.Format = "0:00%"
+      Me.LocationsDataGridView.Columns(2).DefaultCellStyle.Format = "0.00%"
+      Me.LocationsDataGridView.Columns(3).DefaultCellStyle.Format = "0.00%"
+      Me.LocationsDataGridView.Columns(4).DefaultCellStyle.Format = "0.00%"
+      Me.LocationsDataGridView.Columns(5).DefaultCellStyle.Format = "0.00%"
+      Me.LocationsDataGridView.Columns(6).DefaultCellStyle.Format = "0.00%"
     End If
 
     ' MoveLast above left the cursor on the last row, so selection goes back to the top.
