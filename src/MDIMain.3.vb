@@ -155,6 +155,7 @@ Partial Public Class MDIMain
 
     Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CutToolStripMenuItem.Click
         Dim ActiveChildForm As Form = Me.ActiveMdiChild
+        If ActiveChildForm Is Nothing Then Exit Sub
         Dim FormName As String = ActiveChildForm.Name
         ' The named editors do their own cut first. The Try blocks below then handle plain
         ' controls: each cast succeeds only for its own control type, and the cast errors from the
@@ -184,6 +185,7 @@ Partial Public Class MDIMain
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToolStripMenuItem.Click
         Dim ActiveChildForm As Form = Me.ActiveMdiChild
+        If ActiveChildForm Is Nothing Then Exit Sub
         Dim FormName As String = ActiveChildForm.Name
         If FormName = "CategoryDescription" Then CategoryDescription.GoCopy()
         If FormName = "ProductDescription" Then ProductDescription.GoCopy()
@@ -206,6 +208,7 @@ Partial Public Class MDIMain
 
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PasteToolStripMenuItem.Click
         Dim ActiveChildForm As Form = Me.ActiveMdiChild
+        If ActiveChildForm Is Nothing Then Exit Sub
         Dim iData As IDataObject
         Dim FormName As String = ActiveChildForm.Name
         If FormName = "CategoryDescription" Then CategoryDescription.GoPaste()
