@@ -59,17 +59,19 @@ Partial Public Class MDIMain
     Private Sub InternetWebSiteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InternetWebSiteToolStripMenuItem.Click
         Try
             Dim vSiteAddress As String = ""
-            Dim myConnStringG As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & vDataPath & ";")
-            myConnStringG.Open()
-            Dim myCommG As New System.Data.OleDb.OleDbCommand("select * from [General]", myConnStringG)
-            Dim myGR As OleDbDataReader = myCommG.ExecuteReader
-            ' Reads column 28 of [General]. If there are several rows, the last one wins. A null
-            ' value there raises an error that the Catch reports.
-            While myGR.Read()
-                vSiteAddress = myGR(28)
-            End While
-            myGR.Close()
-            myConnStringG.Close()
+            Using myConnStringG As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & vDataPath & ";")
+                myConnStringG.Open()
+                Dim myCommG As New System.Data.OleDb.OleDbCommand("select * from [General]", myConnStringG)
+                Using myGR As OleDbDataReader = myCommG.ExecuteReader
+                    ' Reads column 28 of [General]. If there are several rows, the last one wins. A null
+                    ' value there raises an error that the Catch reports.
+                    While myGR.Read()
+                        vSiteAddress = myGR(28)
+                    End While
+                    myGR.Close()
+                End Using
+                myConnStringG.Close()
+            End Using
             ' A blank site address closes quietly without opening the browser.
             If Trim(vSiteAddress) = "" Then Exit Sub
             Browser.MdiParent = Me
