@@ -177,6 +177,7 @@ Partial Public Class MDIMain
             Cmd.ExecuteNonQuery()
             Cnn.Close()
         Catch OleDBExcept As OleDbException
+            Cnn.Dispose()
             Return
         Catch MyExcept As Exception
             If Not Cnn Is Nothing Then
