@@ -33,6 +33,7 @@ Public Class MenuOrder
             Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
