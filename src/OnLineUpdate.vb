@@ -19,6 +19,9 @@ Partial Public Class OnLineUpdate
                     lblStatus.Text = "Downloading..."
                 End If
                 Application.DoEvents()
+                If InstallButton.Text = "Reinstall" Or InstallButton.Text = "Reinstalar" Then
+                    _ftp.Connect()
+                End If
 
                 Dim prog As New ProgressFTP()
                 prog._ftp = Me._ftp
@@ -119,7 +122,7 @@ Partial Public Class OnLineUpdate
         FileOpen(intfile, vFilePath, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
 
 
-        Write(1, vDateNew)
+        Write(intfile, vDateNew)
 
         FileClose(intfile)
 
@@ -158,7 +161,8 @@ Partial Public Class OnLineUpdate
             Try
                 System.IO.Directory.CreateDirectory(vAppPath & "\Update")
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
         End If
@@ -185,6 +189,7 @@ Partial Public Class OnLineUpdate
 
             'Are we using a proxy?
             Dim proxy As WebProxy = getProxyFromGUI()
+            _ftp.Proxy = proxy
             Application.DoEvents()
             _ftp.Connect()
             Application.DoEvents()
@@ -234,7 +239,6 @@ Partial Public Class OnLineUpdate
                 End If
                 Application.DoEvents()
                 _ftp.Disconnect()
-                _ftp.Dispose()
                 If vLanguage = "Portuguese" Then
                     lblStatus.Text = "Desconectado"
                     InstallButton.Text = "Reinstalar"
