@@ -114,6 +114,21 @@ Public Class Options
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ' Drop the unsaved row and its list entries so the next add starts clean.
+            OptionsBindingSource.CancelEdit()
+            For Each vRow As DataRow In Me.DemoStore6DataSet.Options.Select("ID = " & vNextOptionID)
+                vRow.Delete()
+            Next
+            Dim vIDs As ComboBox = CurrentSubID, vNames As ListBox = SubOptionsList
+            If vOption = "MainOptions" Then
+                vIDs = CurrentMainID
+                vNames = MainOptionsList
+            End If
+            Dim vIndex As Integer = vIDs.Items.IndexOf(vNextOptionID)
+            If vIndex > -1 Then
+                vIDs.Items.RemoveAt(vIndex)
+                vNames.Items.RemoveAt(vIndex)
+            End If
         End Try
 
     End Sub
@@ -584,7 +599,9 @@ Public Class Options
         If Trim(MainOptionsList.SelectedItem) = "" Then Exit Sub
         If Trim(SubOption.Text) = "" Then Exit Sub
 
+        Dim vID As Integer = vNextOptionID
         AddNew("SubOptions")
+        If vNextOptionID = vID Then Exit Sub
         SubOption.Text = ""
         PriceTextBox.Text = "0.00"
         SubOption.Focus()
@@ -601,7 +618,9 @@ Public Class Options
 
         If Trim(MainOption.Text) = "" Then Exit Sub
 
+        Dim vID As Integer = vNextOptionID
         AddNew("MainOptions")
+        If vNextOptionID = vID Then Exit Sub
         MainOption.Text = ""
         MainOption.Focus()
         Application.DoEvents()
