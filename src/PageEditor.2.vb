@@ -70,6 +70,7 @@ Partial Public Class PageEditor
 
     Public Sub ShowImage(ByVal vImageName As String)
         'Show flash image
+        Dim vOldImage As System.Drawing.Image = PictureBox1.Image
         Try
             PictureBox1.Image = ImageFromFile(vAppPath & "\Flash\" & vImageName)
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -78,6 +79,7 @@ Partial Public Class PageEditor
             ' is cleared instead of raising an error.
             PictureBox1.Image = Nothing
         End Try
+        If vOldImage IsNot Nothing Then vOldImage.Dispose()
     End Sub
 
     Private Sub HelpButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton1.Click
