@@ -110,6 +110,7 @@ Partial Public Class PageEditor
         If ValField() = False Then Exit Sub
         'Save and Close
         ButtonApply_Click(sender, e)
+        If vApplyFailed Then Exit Sub
         SavingSettings()
 
         Me.Close()
@@ -118,6 +119,8 @@ Partial Public Class PageEditor
 #End Region
 
 #Region "BUTTON APPLY"
+    Private vApplyFailed As Boolean
+
     Private Sub ButtonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonApply.Click
         If ValField() = False Then Exit Sub
 
@@ -172,17 +175,20 @@ Partial Public Class PageEditor
         If Layout.Text = "2 columns right menu" Then SitePages.LinkTypeTextBox.Text = "3"
         If Layout.Text = "3 columns" Then SitePages.LinkTypeTextBox.Text = "4"
 
-        ' The page list is saved first. An error in the dataset update below is only shown, and
-        ' the sound and focus still follow.
+        ' The page list is saved first. An error in the dataset update below is shown, and
+        ' the sound and focus are then skipped.
         SitePages.GoSave()
 
         Try
+            vApplyFailed = False
             Me.Validate()
             Me.ChatsBindingSource.EndEdit()
             Me.AddOnBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
         Catch ex As Exception
+            vApplyFailed = True
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
