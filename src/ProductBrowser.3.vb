@@ -6,10 +6,10 @@ Partial Public Class ProductBrowser
     Inherits System.Windows.Forms.Form
 
     Private Sub PrintCategoriesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintCategoriesButton.Click
-        Application.DoEvents()
         ButtonAddC.Visible = False
         ButtonEditC.Visible = False
         ButtonDeleteC.Visible = False
+        Application.DoEvents()
         Dim tvGraphics As Graphics = treeview1.CreateGraphics
         Dim tvDC As IntPtr
         Dim imgDC As IntPtr
