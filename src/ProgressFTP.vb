@@ -45,8 +45,7 @@ Public Class ProgressFTP
             If e.TotalBytesToTransfer > 0 Then
                 progressBar.Value = e.ProgressPercentage
                 tSpan = _ftp.EstimatedTimeRemaining
-                Dim date1 As Date = CDate(tSpan.ToString)
-                lblTimeRemaining.Text = Format(date1, "HH:mm:ss")
+                lblTimeRemaining.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(tSpan.TotalHours), tSpan.Minutes, tSpan.Seconds)
                 lblRemaining.Text = (e.TotalBytesToTransfer - e.BytesTransferred).ToString
             End If
 
