@@ -6,6 +6,8 @@ Public Class SimpleControlMonitor
     Inherits UndoRedoMonitor
 
     Private Data As String
+    ' The control whose change from Data is already recorded in this visit.
+    Private Recorded As Object
 
     Public Sub New(ByVal AUndoRedoManager As UndoRedoManager)
         MyBase.New(AUndoRedoManager)
@@ -29,6 +31,7 @@ Public Class SimpleControlMonitor
 
     Private Sub Control_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
         Data = CType(sender, Control).Text
+        Recorded = Nothing
     End Sub
 
 
@@ -43,16 +46,20 @@ Public Class SimpleControlMonitor
     End Sub
 
     ''' <summary>
-    ''' This fires on every keystroke. Data is only set on Enter, so every command recorded during
-    ''' one visit restores the text the control had when focus arrived.
+    ''' This fires on every keystroke. Data is only set on Enter, so one command is recorded per
+    ''' control and visit, restoring the text the control had when focus arrived; an undo or redo
+    ''' of it lets the next change be recorded again.
     ''' </summary>
     Private Sub Control_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim NewData As String = CType(sender, Control).Text
-        If Not String.Equals(NewData, Data) Then
+        If isPerformingUndoRedo Then
+            Recorded = Nothing
+        ElseIf Not String.Equals(NewData, Data) And sender IsNot Recorded Then
             AddCommand(UndoRedoCommandType.ctUndo, _
                        New VALVOFEN.SimpleControlUndoRedoCommand(Me, _
                                                   CType(sender, Control), _
                                                   Data))
+            Recorded = sender
         End If
     End Sub
 
