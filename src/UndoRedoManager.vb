@@ -238,18 +238,24 @@ Public Class UndoRedoManager
     Public Sub Undo()
         If CanUndo Then
             _undoRedoCommand = UndoRedoCommandType.ctUndo
-            undoStack.Pop.Undo()
-            UpdateCanUndoRedo()
-            _undoRedoCommand = UndoRedoCommandType.ctNone
+            Try
+                undoStack.Pop.Undo()
+                UpdateCanUndoRedo()
+            Finally
+                _undoRedoCommand = UndoRedoCommandType.ctNone
+            End Try
         End If
     End Sub
 
     Public Sub Redo()
         If CanRedo Then
             _undoRedoCommand = UndoRedoCommandType.ctRedo
-            redoStack.Pop.Redo()
-            UpdateCanUndoRedo()
-            _undoRedoCommand = UndoRedoCommandType.ctNone
+            Try
+                redoStack.Pop.Redo()
+                UpdateCanUndoRedo()
+            Finally
+                _undoRedoCommand = UndoRedoCommandType.ctNone
+            End Try
         End If
     End Sub
 
