@@ -265,7 +265,7 @@ Partial Public Class Create
                     ' Out. Otherwise the file is copied unchanged. Related blocks never write
                     ' to Out.
                     If vImageControl = "2" And vImagesWidth < vHTable Then
-                        vWImage = Val(FormatNumber(vImagesWidth * vWImage / vHTable, 0))
+                        vWImage = Val(FormatNumber(vImagesWidth * vWImage / vHTable, 0, , , TriState.False))
                         vHTable = vImagesWidth
                         If vInfoType <> "Related" Then
                             ResizeAndSaveImage(tmpExt, vAppPath & "\Out\" & vImage, Val(vHTable), Val(vWImage))
@@ -347,7 +347,7 @@ Partial Public Class Create
                             ' 700x500 becomes 350x250. ExtImageWidth and ExtImageHigth always
                             ' end up as the size actually written.
                             If vImagesWidth < vTempEx2 Then
-                                vTempEx1 = Val(FormatNumber(vImagesWidth * vTempEx1 / vTempEx2, 0))
+                                vTempEx1 = Val(FormatNumber(vImagesWidth * vTempEx1 / vTempEx2, 0, , , TriState.False))
                                 vTempEx2 = vImagesWidth
                                 ResizeAndSaveImage(tmpExt, vAppPath & "\Out\" & vLImage, Val(vTempEx2), Val(vTempEx1))
 

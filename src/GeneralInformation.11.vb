@@ -55,7 +55,7 @@ Partial Public Class GeneralInformation
                         If y > 600 Then
                             ' Keeps the aspect ratio at a 600 pixel width, e.g. 1200x450 becomes
                             ' 600x225.
-                            x = Val(FormatNumber(600 * x / y, 0))
+                            x = Val(FormatNumber(600 * x / y, 0, , , TriState.False))
                             y = 600
                             ' An existing file of the same name in Images is never overwritten,
                             ' yet its name is still stored below.

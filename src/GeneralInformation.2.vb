@@ -281,7 +281,7 @@ Partial Public Class GeneralInformation
                             ' ratio. For example, 1200x900 becomes 600x450, with the height
                             ' rounded to a whole number.
                             If newImageWidth > 600 Then
-                                newImageHeight = Val(FormatNumber((600 * newImageHeight) / newImageWidth, 0))
+                                newImageHeight = Val(FormatNumber((600 * newImageHeight) / newImageWidth, 0, , , TriState.False))
                                 newImageWidth = 600
                                 ' An existing file of the same name in Images is never
                                 ' overwritten; that file is the one the logo name then refers to.

@@ -60,7 +60,7 @@ Partial Public Class Product
                         ' Wider images are scaled to vMaxWidth pixels wide, keeping the aspect
                         ' ratio; for example, 380x240 becomes 190x120 for the small image.
                         If w > vMaxWidth Then
-                            h = CInt(Val(FormatNumber(((vMaxWidth * h) / w), 0)))
+                            h = CInt(Val(FormatNumber(((vMaxWidth * h) / w), 0, , , TriState.False)))
                             w = vMaxWidth
                             ' An image already in the Images folder under this name is never
                             ' overwritten, whether resized or copied.
