@@ -218,7 +218,7 @@ Public Class Inventory
             If Not IsDBNull(GeneralBindingSource.Current("Password")) Then passFTP = GeneralBindingSource.Current("Password")
             If Not IsDBNull(GeneralBindingSource.Current("DomainName")) Then DomainName = GeneralBindingSource.Current("DomainName")
 
-            If Mid(DomainName, Len(DomainName), 1) <> "/" Then
+            If Not DomainName.EndsWith("/") Then
                 DomainName = DomainName & "/"
             End If
 
