@@ -56,7 +56,7 @@ Public Class CreateTests
         Next
         Assert.Equal(8, Query("SELECT * FROM ExPages").Rows.Count)
         Dim vWrench As String = Out(vFolder, "3.html")
-        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.order", "Produtos Relacionados", "1.html"}
+        For Each vText As String In {"<h1>Wrench</h1>", "$8.00", "<option value=""Large"">Large</option>", "P31 = new Array (0.00,2.50);", "parent.add_order", "Produtos Relacionados", "1.html"}
             Assert.Contains(vText, vWrench)
         Next
         ' The price list shows the hammer at the price its own page shows: 12.50 and the category's 10 %.
@@ -80,6 +80,14 @@ Public Class CreateTests
             Assert.Contains("<loc>http://127.0.0.1/shop/" & Path.GetFileName(vPage) & "</loc>", vSiteMap)
         Next
         Assert.Equal("Inv1=5; Inv2=7; Inv3=9;", Out(vFolder, "InvData.txt"))
+        ' A shop with no domain name yet gets the same checkout page, with no message.
+        File.Delete(Path.Combine(vFolder, "Out", "checkout.html"))
+        OnUi(Sub()
+                 Create.GeneralBindingSource.Current("DomainName") = DBNull.Value
+                 Create.ButtonStart.PerformClick()
+             End Sub)
+        Assert.Empty(Messages)
+        Assert.Contains("<option value='VISA'>VISA</option>", Out(vFolder, "checkout.html"))
     End Sub
 
     ''' <summary>Tools > Inventory Control > Download reads the stock back from the site Create wrote (served over HTTP at the shop's address).</summary>
