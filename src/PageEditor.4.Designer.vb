@@ -1,4 +1,0 @@
-Partial Class PageEditor
-    Inherits System.Windows.Forms.Form
-
-End Class
