@@ -15,7 +15,7 @@ Namespace My
         End Property
 
         ' Mono's settings class ignores <connectionStrings> for a connection string setting, while the program
-        ' writes the chosen database only there (MDIMain.3.vb, MDIMain.4.vb): so that entry is read first.
+        ' writes the chosen database only there (MDIMain.FileEditWindowMenus.vb, MDIMain.DatabaseAndPages.vb): so that entry is read first.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _

@@ -1,5 +1,5 @@
 ' Stands in for Repair.exe, the outside Jet compact-and-repair tool that VALVOFEN starts from
-' Tools > Database Repair (MDIMain.5.vb) and then exits. The database is an SQLite file here (see
+' Tools > Database Repair (MDIMain.ToolsAndPages.vb) and then exits. The database is an SQLite file here (see
 ' stubs/OleDb), so this compacts it with VACUUM and checks it with PRAGMA integrity_check.
 Module Repair
 
