@@ -165,9 +165,9 @@ Public Class Category
             ' reports that error as number 7.
             If Err.Number = 7 Then
                 If vLanguage = "Portuguese" Then
-                    MsgBox("Esta Imagem está corrompida ou está usando um formato errado, por favor corrija a Imagem utilizando um editor de Imagem.", 64)
+                    MsgBox("Esta Imagem está corrompida ou está usando um formato errado, por favor corrija a Imagem utilizando um editor de Imagem.", vbInformation)
                 Else
-                    MsgBox("This Image is corrupted or is using wrong format; please fix the image using an Image editor.", 64)
+                    MsgBox("This Image is corrupted or is using wrong format; please fix the image using an Image editor.", vbInformation)
                 End If
             Else
                 MsgBox(Err.Description & " Error:" & Err.Number)
@@ -240,9 +240,9 @@ Public Class Category
             ' Error 7 comes from Image.FromFile failing to decode the chosen file.
             If Err.Number = 7 Then
                 If vLanguage = "Portuguese" Then
-                    MsgBox("Esta Imagem está corrompida ou está usando um formato errado, por favor corrija a Imagem utilizando um editor de Imagem.", 64)
+                    MsgBox("Esta Imagem está corrompida ou está usando um formato errado, por favor corrija a Imagem utilizando um editor de Imagem.", vbInformation)
                 Else
-                    MsgBox("This Image is corrupted or is using wrong format; please fix the image using an Image editor.", 64)
+                    MsgBox("This Image is corrupted or is using wrong format; please fix the image using an Image editor.", vbInformation)
                 End If
             Else
                 MsgBox(Err.Description & " Error:" & Err.Number)
@@ -316,12 +316,12 @@ Public Class Category
             vCurPath = Me.CatPathTextBox.Text
             If vLanguage = "Portuguese" Then
                 Dim vAnswer
-                vAnswer = MsgBox("Tem certeza de que deseja excluir (" & Me.CategoryTextBox.Text & ") ?", 36)
-                If Not vAnswer = 6 Then Exit Sub
+                vAnswer = MsgBox("Tem certeza de que deseja excluir (" & Me.CategoryTextBox.Text & ") ?", vbQuestion + vbYesNo)
+                If Not vAnswer = vbYes Then Exit Sub
             Else
                 Dim vAnswer
-                vAnswer = MsgBox("Are you sure you want to delete (" & Me.CategoryTextBox.Text & ") ?", 36)
-                If Not vAnswer = 6 Then Exit Sub
+                vAnswer = MsgBox("Are you sure you want to delete (" & Me.CategoryTextBox.Text & ") ?", vbQuestion + vbYesNo)
+                If Not vAnswer = vbYes Then Exit Sub
             End If
 
             CategoryBindingSource.MoveFirst()
@@ -666,7 +666,7 @@ Public Class Category
 
             Me.CategoryTextBox.Focus()
         Catch
-            MsgBox(Err.Description, 64)
+            MsgBox(Err.Description, vbInformation)
         End Try
     End Sub
 

@@ -87,7 +87,7 @@ Partial Public Class Product
             ShowImage()
             NameTextBox.Focus()
         Catch
-            MsgBox(Err.Description, 64)
+            MsgBox(Err.Description, vbInformation)
         End Try
     End Sub
 
