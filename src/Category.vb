@@ -147,11 +147,7 @@ Public Class Category
                             End If
                         Else
                             If Not System.IO.File.Exists(vAppPath & "\Images\" & vMyImage) Then
-                                Try
-                                    System.IO.File.Copy(.FileName, vAppPath & "\Images\" & vMyImage, True)
-                                Catch ex As Exception
-                                    Throw
-                                End Try
+                                System.IO.File.Copy(.FileName, vAppPath & "\Images\" & vMyImage, True)
                             End If
                         End If
 
