@@ -861,12 +861,11 @@ Partial Public Class Create
                     Payment = "<select name='" & vPayType & "' size='1'><option></option><option value='PAYPAL'>PAYPAL</option></select>" '5.2.1.0
                 Else
                     ' PayPalDirect is always defined on this path, because the PayPal button calls
-                    ' it. Only type "3" with both PayPal and pay options gets a body: it hides
-                    ' select PayType1 and shows the read-only PAYPAL box.
+                    ' it: SetPayment starts as the empty stub. Only type "3" with both PayPal and
+                    ' pay options gets a body: it hides select PayType1 and shows the read-only
+                    ' PAYPAL box.
                     If CheckoutType = "3" And vEnablePayPal And vEnablePayOptions Then
                         SetPayment = vbCrLf & "<script language=javascript>" & vbCrLf & "function PayPalDirect()" & vbCrLf & "{" & vbCrLf & "var obj1 = document.getElementById('PayType1');" & vbCrLf & "obj1.style.display='none';" & vbCrLf & "var obj2 = document.getElementById('PayType2');" & vbCrLf & "obj2.style.display='block';" & vbCrLf & "}" & vbCrLf & "</Script>" & vbCrLf
-                    Else
-                        SetPayment = vbCrLf & "<script language=javascript>" & vbCrLf & "function PayPalDirect()" & vbCrLf & "{" & vbCrLf & "}" & vbCrLf & "</Script>" & vbCrLf
                     End If
                     Payment = SetPayment & "<select id='PayType1' name='" & vPayType & "' size='1'><option></option><option value='" & Payment & "</option></select><input readonly type=""text"" id=""PayType2"" name=""PayType2"" style=""display:none; float:left;"" value=""PAYPAL"" size=""8"">"
                 End If
