@@ -115,9 +115,7 @@ Public Class SitePages
     End Sub
 
     Private Sub ExPagesBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExPagesBindingNavigatorSaveItem.Click
-        Me.Validate()
-        Me.ExPagesBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.DemoStore6DataSet)
+        GoSave()
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click

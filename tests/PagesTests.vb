@@ -100,6 +100,17 @@ Public Class PagesTests
         Assert.Equal(2, vAll)
         ' Closing renumbers the pages 1..n.
         Assert.Equal({1, 2}, Query("SELECT Position FROM ExPages ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
+        ' A new page saved with the navigator's own Save button stays when its editor and the manager close.
+        OnUi(Sub()
+                 Main.WebSitePageManagerToolStripMenuItem.PerformClick()
+                 Dim vPages = VALVOFEN.My.MyProject.Forms.SitePages
+                 vPages.PageToolStripMenuItem1.PerformClick()
+                 vPages.NameTextBox.Text = "Returns"
+                 vPages.ExPagesBindingNavigatorSaveItem.PerformClick()
+                 Editor.Close()
+                 vPages.ButtonCancel.PerformClick()
+             End Sub)
+        Assert.Equal("page4.html", Page("EXTRA4")("URL"))
     End Sub
 
     <Fact>
