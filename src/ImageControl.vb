@@ -93,6 +93,8 @@ Public Class ImageControl
 
     Private Sub EditToolbarButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolbarButton.Click
         If ImagesBindingSource.Count = 0 Then Exit Sub
+        ' A new row not yet saved stays with the editor that New opened for it.
+        If TextBoxNew.Text = "True" Then Exit Sub
         If Trim(ImagesBindingSource.Current("ID")) = "" Then Exit Sub
         ImageControlEditor.MdiParent = MDIMain
         ImageControlEditor.Show()

@@ -209,7 +209,16 @@ Public Class PagesTests
                  AnswerFileDialog(vPicked)
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonGetImageS.PerformClick()
                  VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
+                 ' Edit while New's row waits in its editor leaves that row new, so the next New takes the next ID.
+                 For Each vName As String In {"top.gif", "side.gif"}
+                     vList.NewToolbarButton.PerformClick()
+                     vList.EditToolbarButton.PerformClick()
+                     VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text = vName
+                     VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonOK.PerformClick()
+                 Next
              End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"banner2.gif", "top.gif", "side.gif"}, Query("SELECT Name FROM Images ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
         Assert.Equal(1, vRows)
         Assert.Equal("http://127.0.0.1/b", Page("HYPERLINK1")("URL"))
         Assert.Equal("True", CStr(Page("HYPERLINK1")("TopLink")))
