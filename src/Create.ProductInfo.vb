@@ -274,6 +274,9 @@ Partial Public Class Create
                         System.IO.File.Copy(vAppPath & "\Images\" & vImage, vAppPath & "\Out\" & vImage, True)
                     End If
                 Catch ex As Exception
+                    ' A picture that cannot be read gives its tags no size, and the thumbnails
+                    ' below read a blank 1x1 picture, not the one the last product left.
+                    PictureBox1.Image = New Bitmap(1, 1)
                     If vInfoType <> "Related" Then
                         System.IO.File.Copy(vAppPath & "\Images\" & vImage, vAppPath & "\Out\" & vImage, True)
                     End If
@@ -612,10 +615,10 @@ Partial Public Class Create
 
             AuxRichText.Text = Replace(AuxRichText.Text, "VARI=SelecType", vSelecType)
 
-            ' Weight is formatted to two decimals before FixNum is applied.
+            ' Weight is formatted to two decimals before FixNum is applied; no weight gives 0.00.
             vWeigthTxt = ""
-            vWeigthTxt = FormatNumber(vWeigth, 2)
-            If IsDBNull(vWeigth) Then vWeigthTxt = FormatNumber(0, 2)
+            If vWeigth <> "" Then vWeigthTxt = FormatNumber(vWeigth, 2)
+            If vWeigth = "" Then vWeigthTxt = FormatNumber(0, 2)
             vWeigthTxt = FixNum(vWeigthTxt)
             AuxRichText.Text = Replace(AuxRichText.Text, "VARI=Weigth", vWeigthTxt)
 

@@ -52,7 +52,7 @@ Partial Public Class Create
             vShowTitle = False
             vSelecType = False
             JS_Options = ""
-            vOptionTitle = ""
+            vOptionTitle = "False"
             vProductID = 0
             vProductSku = ""
             vCatCtrl = 0
@@ -76,7 +76,7 @@ Partial Public Class Create
             vName = ""
             vBasket = ""
             vCostPrice = ""
-            vDisplayProduct = ""
+            vDisplayProduct = "False"
             EnablePayOptions = False
             PayPalON = False
             Email = ""
@@ -226,9 +226,8 @@ Partial Public Class Create
             vSelecType = False
             ' DisplayOptType 2 lays the selects out in a table.
             If Val(vProductText) = 2 Then vSelecType = True
-            ' OptionTitle here and DisplayProduct further down go through CBool, so they must hold
-            ' True, False or a number. Any other text, including an empty one, throws and ends in
-            ' the Catch with all g outputs left empty.
+            ' OptionTitle here and DisplayProduct further down go through CBool; a field left empty
+            ' (as in a product imported from an older shop) keeps the "False" it starts with.
             vShowTitle = CBool(vOptionTitle)
             If vSelecType Then
                 vOptions = "<p><table border='0' cellspacing='0' cellpadding='0'><tr>"

@@ -122,6 +122,30 @@ Public Class CreateTests
         Assert.Equal({5, 7, 9}, Query("SELECT Inventory FROM Products ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray())
     End Sub
 
+    ''' <summary>A product from an older shop has no weight, option title or display flag; a picture can turn unreadable.</summary>
+    <Fact>
+    Public Sub EmptyProductFieldsAndAnUnreadablePictureStillGiveThePages()
+        Dim vFolder As String = SampleShop()
+        File.WriteAllText(Path.Combine(vFolder, "Images", "broken.jpg"), "not a picture")
+        OnUi(Sub()
+                 For Each vProduct As DataRow In Create.DemoStore6DataSet.Products.Rows
+                     If vProduct("ID") = 1 Then vProduct("Image") = "broken.jpg"
+                     If vProduct("ID") = 3 Then
+                         For Each vField As String In {"Weigth", "OptionTitle", "DisplayProduct"}
+                             vProduct(vField) = DBNull.Value
+                         Next
+                     End If
+                 Next
+                 Create.ButtonStart.PerformClick()
+             End Sub)
+        Assert.Empty(Messages)
+        Dim vWrench As String = Out(vFolder, "3.html")
+        For Each vText As String In {"<h1>Wrench</h1>", "<option value=""Large"">Large</option>", "parent.add_order", "src='broken.jpg' width='60'height='60'"}
+            Assert.Contains(vText, vWrench)
+        Next
+        Assert.Contains("<h1>Hammer</h1>", Out(vFolder, "1.html"))
+    End Sub
+
     <Fact>
     Public Sub ASecondStartWritesTheSameFiles()
         Dim vFolder As String = SampleShop()
