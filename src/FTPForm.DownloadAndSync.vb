@@ -117,6 +117,8 @@ Partial Public Class FTPForm
 
         Catch objException As WebException
             MessageBox.Show("Web error:" + objException.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
@@ -233,25 +235,34 @@ Partial Public Class FTPForm
 
                     '' begin transfer
 
-                    If optNormal.Checked Then
-                        _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text)
+                    Try
+                        If optNormal.Checked Then
+                            _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text)
 
-                    ElseIf optPattern.Checked Then
-                        _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, txtFilter.Text)
+                        ElseIf optPattern.Checked Then
+                            _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, txtFilter.Text)
 
-                    ElseIf optRegex.Checked Then
-                        _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, New Text.RegularExpressions.Regex(txtFilter.Text))
+                        ElseIf optRegex.Checked Then
+                            _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, New Text.RegularExpressions.Regex(txtFilter.Text))
 
-                    ElseIf optSize.Checked Then
-                        ' Both filter boxes must hold integers here, and Integer.Parse throws
-                        ' FormatException otherwise.
-                        _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, Integer.Parse(txtFilter.Text), Integer.Parse(txtFilter2.Text))
+                        ElseIf optSize.Checked Then
+                            ' Both filter boxes must hold integers here, and Integer.Parse throws
+                            ' FormatException otherwise.
+                            _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, Integer.Parse(txtFilter.Text), Integer.Parse(txtFilter2.Text))
 
-                    ElseIf optDate.Checked Then
-                        ' Both filter boxes must hold dates that Date.Parse accepts in the current
-                        ' culture.
-                        _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, Date.Parse(txtFilter.Text), Date.Parse(txtFilter2.Text))
-                    End If
+                        ElseIf optDate.Checked Then
+                            ' Both filter boxes must hold dates that Date.Parse accepts in the current
+                            ' culture.
+                            _ftp.DownloadDirectoryAsync(CurrentLocalDirectory, listRemote.SelectedItems(iCount).Text, True, Date.Parse(txtFilter.Text), Date.Parse(txtFilter2.Text))
+                        End If
+                    Catch ex As Exception
+                        ' A filter that does not parse (a size or date that is no number or date, a
+                        ' pattern that is no regular expression) ends the batch with its message.
+                        RemoveHandler _ftp.OverallProgressEvent, AddressOf objProgress.ftp_ProgressEvent
+                        RemoveHandler _ftp.TransferCompleteEvent, AddressOf objProgress.ftp_TransferCompleteEvent
+                        MsgBox(ex.Message & " - " & Err.Number, MsgBoxStyle.OkOnly)
+                        Exit Sub
+                    End Try
 
                     If Not (objProgress.IsDisposed) Then
                         objProgress.ShowDialog()

@@ -162,6 +162,12 @@ Public Class FtpTests
         Dim vForm As FTPForm = Connect()
         OnUi(Sub()
                  Dim vList As ListView = Ctl(vForm, "listRemote")
+                 ' A size filter that is no number is reported, and the download runs once the filter is off.
+                 SelectOnly(vList, "docs")
+                 Ctl(vForm, "optSize").Checked = True
+                 Ctl(vForm, "txtFilter").Text = "ten"
+                 Ctl(vForm, "btnDownload").PerformClick()
+                 Ctl(vForm, "optNormal").Checked = True
                  SelectOnly(vList, "page.html", "docs")
                  Ctl(vForm, "btnDownload").PerformClick()
                  Ctl(vForm, "btnRemoteNewFolder").PerformClick()
@@ -181,8 +187,15 @@ Public Class FtpTests
         Assert.Equal("remote page", File.ReadAllText(Path.Combine(vFolder, "Out", "page.html")))
         Assert.Equal("remote a", File.ReadAllText(Path.Combine(vFolder, "Out", "docs", "a.txt")))
         Assert.Equal({"docs"}, Directory.GetFileSystemEntries(vServer.Root).Select(Function(f) Path.GetFileName(f)).ToArray())
-        Assert.Equal({"You have selected a total of 2 file(s)." & vbCrLf & " Are you sure you want to delete all files?",
+        Assert.Equal({"Input string was not in a correct format. - 13", "You have selected a total of 2 file(s)." & vbCrLf & " Are you sure you want to delete all files?",
                       "*** FTP program has deleted all your files selected. ***", "215 UNIX Type: L8"}, Messages.ToArray())
+        ' A local folder gone since the list was read is reported when it is deleted.
+        Directory.Delete(Path.Combine(vFolder, "Out", "docs"), True)
+        OnUi(Sub()
+                 SelectOnly(Ctl(vForm, "listLocal"), "docs")
+                 Ctl(vForm, "btnLocalDelete").PerformClick()
+             End Sub)
+        Assert.Contains("docs", Messages.Last())
     End Sub
 
     <Fact>
