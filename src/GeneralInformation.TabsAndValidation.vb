@@ -157,7 +157,7 @@ Partial Public Class GeneralInformation
         If Val(Me.ItemsRowTextBox.Text) < 1 Then
             Me.ItemsRowTextBox.Text = 1
         End If
-        If InStr(LCase(Me.DomainNameTextBox.Text), "http://") = 0 Then
+        If InStr(LCase(Me.DomainNameTextBox.Text), "http://") = 0 And InStr(LCase(Me.DomainNameTextBox.Text), "https://") = 0 Then
             Me.DomainNameTextBox.Text = "http://" + Me.DomainNameTextBox.Text
         End If
 
@@ -333,12 +333,14 @@ Partial Public Class GeneralInformation
             ' exactly ImageWidth x ImageHeight pixels.
             myImaged.DrawImage(myImageg, New Rectangle(0, 0, ImageWidth, ImageHeight), New Rectangle(0, 0, myImageg.Width, myImageg.Height), GraphicsUnit.Pixel)
             myImaged.Dispose()
-            ' Only .jpg and .gif are written. The caller passes the extension in lower case so
-            ' that ".JPG" matches.
+            ' Only .jpg, .gif and .png are written. The caller passes the extension in lower case
+            ' so that ".JPG" matches.
             If Extension = ".jpg" Then
                 myImageo.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Jpeg)
             ElseIf Extension = ".gif" Then
                 myImageo.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Gif)
+            ElseIf Extension = ".png" Then
+                myImageo.Save(Replace(DestinationPath, "\", "/"), System.Drawing.Imaging.ImageFormat.Png)
             End If
             myImageg.Dispose()
             myImageo.Dispose()
@@ -347,7 +349,7 @@ Partial Public Class GeneralInformation
         End Try
     End Sub
     Private Sub DomainNameTextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainNameTextBox.LostFocus
-        If InStr(LCase(Me.DomainNameTextBox.Text), "http://") = 0 Then
+        If InStr(LCase(Me.DomainNameTextBox.Text), "http://") = 0 And InStr(LCase(Me.DomainNameTextBox.Text), "https://") = 0 Then
             Me.DomainNameTextBox.Text = "http://" + Me.DomainNameTextBox.Text
         End If
 

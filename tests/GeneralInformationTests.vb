@@ -66,6 +66,23 @@ Public Class GeneralInformationTests
         Assert.True(File.Exists(Path.Combine(vAppPath, "Images", "logo.gif")))
         Assert.Equal({"Acme Tools", "Canada", "shop@acme.example", "http://www.acme.example/", "20", "4", "180", "blank.gif"},
                      Values("SELECT CompanyName, Country, Email, DomainName, ItemsPerScreen, ItemsRow, MenuWidth, LogoImage FROM General"))
+        ' An https address is kept as typed, and a PNG logo wider than 600 pixels is stored 600 wide.
+        Dim vWide As String = Path.Combine(vAppPath, "pictures", "wide.png")
+        Using vBitmap As New Drawing.Bitmap(1200, 300)
+            vBitmap.Save(vWide, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        AnswerFileDialog(vWide)
+        OnUi(Sub()
+                 Settings.ButtonGetImageS.PerformClick()
+                 Settings.DomainNameTextBox.Focus()
+                 Settings.DomainNameTextBox.Text = "https://www.acme.example"
+                 Settings.CompanyNameTextBox.Focus()
+                 Settings.ButtonApply.PerformClick()
+             End Sub)
+        Using vLogo As Drawing.Image = Drawing.Image.FromFile(Path.Combine(vAppPath, "Images", "wide.png"))
+            Assert.Equal(New Drawing.Size(600, 150), vLogo.Size)
+        End Using
+        Assert.Equal({"https://www.acme.example/", "wide.png"}, Values("SELECT DomainName, LogoImage FROM General"))
     End Sub
 
     <Fact>
