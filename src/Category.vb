@@ -223,6 +223,8 @@ Public Class Category
                                 Try
                                     System.IO.File.Copy(.FileName, vAppPath & "\Images\" & vMyImage, True)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             End If
                         End If

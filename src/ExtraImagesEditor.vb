@@ -123,10 +123,11 @@ Public Class ExtraImagesEditor
                         Try
 
                             ' An existing image of the same name is overwritten, and a failed copy
-                            ' still sets the file name below.
+                            ' is reported and leaves the file name as it was.
                             System.IO.File.Copy(fd.FileName, vAppPath & "\Images\" & FFile, True)
                         Catch ex As Exception
-
+                            MsgBox(ex.Message)
+                            Exit Sub
 
                         End Try
 

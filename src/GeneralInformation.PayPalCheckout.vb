@@ -65,10 +65,12 @@ Partial Public Class GeneralInformation
                         Else
                             If System.IO.File.Exists(vAppPath & "\Images\" & vFn) = False Then
                                 Try
-                                    ' A failed copy is ignored and the name is still put in the
-                                    ' text box.
+                                    ' A failed copy is reported, and the name in the text box is
+                                    ' left as it was.
                                     File.Copy(ofd.FileName, vAppPath & "\Images\" & vFn, True)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             End If
                         End If

@@ -292,11 +292,12 @@ Partial Public Class GeneralInformation
                             Else
                                 If System.IO.File.Exists(vAppPath + "\Images\" + fileChosenImage) = False Then
                                     Try
-                                        ' A failed copy is ignored, and the logo name is still set
-                                        ' below.
+                                        ' A failed copy is reported, and the logo name is left as it
+                                        ' was.
                                         System.IO.File.Copy(CDOpenImageFile.FileName, vAppPath + "\Images\" + fileChosenImage, True)
                                     Catch ex As Exception
-
+                                        MsgBox(ex.Message)
+                                        Exit Sub
                                     End Try
                                 End If
                             End If

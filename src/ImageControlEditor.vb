@@ -32,6 +32,8 @@ Public Class ImageControlEditor
                         ' Copy PHOTO on folder.."IMAGES"
                         System.IO.File.Copy(fd.FileName, vAppPath + "\Images\" + oFile, True)
                     Catch ex As Exception
+                        MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                     Application.DoEvents()
                     FileNameTextBox.Text = oFile

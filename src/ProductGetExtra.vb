@@ -68,10 +68,11 @@ Partial Public Class Product
                         Else
                             If Not IO.File.Exists(vAppPath & "\Images\" & VFileName) Then
                                 Try
-                                    ' A failed copy is swallowed; the text box still receives the
-                                    ' name.
+                                    ' A failed copy is reported; the text box keeps its name.
                                     System.IO.File.Copy(.FileName, vAppPath & "\Images\" & VFileName, True)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             End If
                         End If

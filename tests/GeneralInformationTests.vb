@@ -83,6 +83,19 @@ Public Class GeneralInformationTests
             Assert.Equal(New Drawing.Size(600, 150), vLogo.Size)
         End Using
         Assert.Equal({"https://www.acme.example/", "wide.png"}, Values("SELECT DomainName, LogoImage FROM General"))
+        ' A logo or PayPal picture that cannot be copied into Images (the folder is gone) is reported and not named.
+        Directory.Delete(Path.Combine(vAppPath, "Images"), True)
+        AnswerFileDialog(Picture("new.gif"), Picture("pay.gif"))
+        Dim vBefore As String = "", vAfter As String = ""
+        OnUi(Sub()
+                 vBefore = Settings.LogoImageTextBox.Text & "|" & Settings.GroupName1TextBox.Text
+                 Settings.ButtonGetImageS.PerformClick()
+                 ClickTab(Settings.TabPage2)
+                 Settings.Button3.PerformClick()
+                 vAfter = Settings.LogoImageTextBox.Text & "|" & Settings.GroupName1TextBox.Text
+             End Sub)
+        Assert.Equal(vBefore, vAfter)
+        Assert.Equal(2, Messages.Where(Function(m) m.Contains("Images")).Count())
     End Sub
 
     <Fact>

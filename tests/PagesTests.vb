@@ -225,6 +225,17 @@ Public Class PagesTests
         Dim vImage As DataRow = Query("SELECT * FROM Images").Rows(0)
         Assert.Equal({"banner2.gif", "EXTRA"}, {vImage("Name"), vImage("Location")})
         Assert.True(File.Exists(Path.Combine(vAppPath, "Images", "banner2.gif")))
+        ' A picture that cannot be copied into Images (the folder is gone) is reported and not named.
+        Directory.Delete(Path.Combine(vAppPath, "Images"), True)
+        Dim vNamed As String = Nothing
+        AnswerFileDialog(vPicked)
+        OnUi(Sub()
+                 VALVOFEN.My.MyProject.Forms.ImageControl.NewToolbarButton.PerformClick()
+                 VALVOFEN.My.MyProject.Forms.ImageControlEditor.ButtonGetImageS.PerformClick()
+                 vNamed = VALVOFEN.My.MyProject.Forms.ImageControlEditor.FileNameTextBox.Text
+             End Sub)
+        Assert.Equal("", vNamed)
+        Assert.Contains(Messages, Function(m) m.Contains("Images"))
     End Sub
 
     <Fact>
